@@ -1,0 +1,57 @@
+Partial Class MyActivities
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolStripMenuItem57 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem58 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem59 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem60 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem61 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem63 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem64 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem65 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TimeToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ClockToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CalendarToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuStrip4 As System.Windows.Forms.MenuStrip
+    Friend WithEvents ToolStripMenuItem66 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem70 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem71 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem72 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem76 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem77 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem78 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RomanNumbersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NumberToWordsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem79 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem80 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem81 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem82 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem83 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CalculateAgeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem84 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem85 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem86 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VocuToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VisualDictionaryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem87 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem88 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem89 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem90 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem91 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem92 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TimeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ClockToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CalendarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem93 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem94 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem95 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ScrambleNumbersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem96 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem97 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem98 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem99 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem100 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem101 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PhotoAlbumsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MyAddressBookToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,3 @@
+Partial Public Class Translate
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,53 @@
+Partial Class Translate
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents VietnameseToRussianToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VietnameseToFrenchToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VietnameseToItalianToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VietnameseToGermanToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VietnameseToPortugueseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VietnameseToSpanishToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VietnameseToEnglishToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents JapaneseToToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents JapaneseToVietnameseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents JapaneseToChineseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents JapaneseToRussianToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents JapaneseToFrenchToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents JapaneseToItalianToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents JapaneseToGermanToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents JapaneseToPortugueseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents JapaneseToSpanishToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator11 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripDropDownButton10 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ToolStripDropDownButton11 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ToolStripSeparator12 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents GreekToEnglishToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GreekToSpanishToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GreekToKoreanToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GreekToJapaneseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GreekToVietnameseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GreekToChineseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GreekToRussianToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GreekToFrenchToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GreekTItalianToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GreekToGermanToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GreekToPortugueseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KoreanToItalianToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KoreanToGermanToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KoreanToPortugueseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KoreanToSpanishToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KoreanToEnglishToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KoreanToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EnglishToKoreanToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EnglishToGreekToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,49 @@
+Imports System.Runtime.InteropServices
+
+Public Class Wall_Paper
+    Dim strpath1 As String
+    ''' <summary>
+    ''' The ANSI alias passes the path as ANSI text.
+    ''' </summary>
+    Private Declare Function SystemParametersInfo Lib "user32" _
+    Alias "SystemParametersInfoA" (ByVal uAction As Integer, ByVal uParam As Integer, _
+    ByVal lpvParam As String, ByVal fuWinIni As Integer) As Integer
+
+    Private Const SPI_SETDESKWALLPAPER = 20
+    ''' <summary>
+    ''' Saves the change to the user profile so it persists.
+    ''' </summary>
+    Private Const SPIF_UPDATEINIFILE = &H1
+    Private Sub btn_browse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_browse.Click
+        wall_open()
+    End Sub
+    Private Sub btn_set_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_set.Click
+        set_wall()
+    End Sub
+    Private Sub wall_open()
+        Dim oDialog As New OpenFileDialog
+        oDialog.Filter = "Image Files (*.bmp, *.gif, *.jpg)|*.bmp;*.gif;*.jpg"
+        oDialog.Title = "Select the image to load."
+        If oDialog.ShowDialog() <> Windows.Forms.DialogResult.Cancel Then
+            ' FromFile keeps the chosen file locked while shown.
+            pb_image.Image = Image.FromFile(oDialog.FileName)
+            oDialog.Dispose()
+        End If
+    End Sub
+    Private Sub set_wall()
+        Dim path As String = System.Windows.Forms.Application.StartupPath & "\myNewWallpaper.bmp"
+        MsgBox(path)
+
+        If pb_image.Image Is Nothing Then Exit Sub
+
+        ' The wallpaper call below reads this file, so it must be saved first; each run overwrites
+        ' it.
+        pb_image.Image.Save(path, System.Drawing.Imaging.ImageFormat.Bmp)
+
+        ' Change the wallpaper. 
+
+        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, path, SPIF_UPDATEINIFILE)
+    End Sub
+
+
+End Class
