@@ -1,4 +1,4 @@
-Imports System.Deployment
+Imports System.Deployment.Application
 Imports Microsoft.Win32
 Imports System.IO
 

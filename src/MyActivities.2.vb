@@ -44,7 +44,7 @@ Partial Public Class MyActivities
         Loop
         fs.Close()
         Lreader.Close()
-        mac = GenUserID().ToString
+        mac = MyFunctions.GenUserID().ToString
         For pos = 0 To keys.Length - 1
             Char1 = keys.Chars(pos)
             x = x + Asc(Char1)
@@ -86,7 +86,7 @@ Partial Public Class MyActivities
             Thread.Sleep(10000)
             If PassOK Then
                 'Check for upgrade and evaluation period
-                Dim FileName As String = Application.StartupPath + "\Evtelor.Exe"
+                Dim FileName As String = Application.StartupPath + "\Evtelor.exe"
                 Dim date1 As Date
                 Dim strDate As String
                 Dim dtEvaluation As Date
@@ -109,7 +109,7 @@ Partial Public Class MyActivities
                 objTrial = New Simple3Des
                 Dim strRegKeyvalue As String
                 Dim strregkey As String
-                strRegKeyvalue = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\TestKey99", "TestValue", 0)
+                strRegKeyvalue = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\TestKey99", "TestValue", Nothing)
                 If strRegKeyvalue <> Nothing Then
                     strmin = Convert.ToInt64(objTrial.DecryptData(strRegKeyvalue))
                 Else
@@ -122,7 +122,7 @@ Partial Public Class MyActivities
                     "TestValue", strregkey)
                 End If
                 'Readthe Value for the processing
-                strRegKeyvalue = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\TestKey99", "TestValue", 0)
+                strRegKeyvalue = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\TestKey99", "TestValue", Nothing)
                 strmin = Convert.ToInt64(objTrial.DecryptData(strRegKeyvalue))
                 strmin = strmin + 1
                 strregkey = objTrial.EncryptData(strmin.ToString)

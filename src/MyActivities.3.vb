@@ -701,7 +701,7 @@ Partial Public Class MyActivities
 
 
     Private Sub OnlineRadioToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim myradio As New Radio
+        Dim myradio As New OnlineRadio
         myradio.ShowDialog()
     End Sub
     Private Sub LengthConversionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

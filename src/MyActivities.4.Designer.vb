@@ -2503,7 +2503,6 @@ Partial Class MyActivities
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.MainMenuStrip = Me.MenuStrip1
         Me.MaximizeBox = False
-        Me.Menu = Me.MainMenu1
         Me.Name = "MyActivities"
         Me.Text = "My Activity List"
         Me.TabControl1.ResumeLayout(False)

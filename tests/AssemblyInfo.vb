@@ -1,0 +1,2 @@
+' The forms share one user-interface thread: no two tests run at once.
+<Assembly: Xunit.CollectionBehavior(DisableTestParallelization:=True)>

@@ -1,0 +1,69 @@
+Imports System.Reflection
+
+''' <summary>
+''' Drives the program's forms as a user would: opens them, answers the message boxes they show
+''' and reads what the stand-ins write to standard output.
+''' </summary>
+Public Module Ui
+    ''' <summary>Runs the action and returns what it wrote to standard output.</summary>
+    Public Function Output(ByVal action As Action) As String
+        Dim saved = Console.Out
+        Dim writer As New StringWriter
+        Console.SetOut(writer)
+        Try
+            action()
+        Finally
+            Console.SetOut(saved)
+        End Try
+        Return writer.ToString()
+    End Function
+
+    ''' <summary>Runs the action, closes each message box it shows, and returns their texts.</summary>
+    Public Function Messages(ByVal action As Action) As List(Of String)
+        Dim texts As New List(Of String)
+        Dim closer As New Timer With {.Interval = 50}
+        AddHandler closer.Tick, Sub()
+                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                        If f.GetType().Name = "MessageBoxForm" Then
+                                            Dim field = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                            texts.Add(CStr(field.GetValue(f)))
+                                            f.Close()
+                                        End If
+                                    Next
+                                End Sub
+        closer.Start()
+        Try
+            action()
+        Finally
+            closer.Stop()
+            closer.Dispose()
+        End Try
+        Return texts
+    End Function
+
+    ''' <summary>Shows the form as the menus do, without waiting for it to close; Load runs.</summary>
+    Public Function Open(Of T As {Form, New})() As T
+        Dim f As New T
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    ''' <summary>Calls a form's own (private) handler as its control's event would.</summary>
+    Public Sub Raise(ByVal target As Object, ByVal handler As String, Optional ByVal e As EventArgs = Nothing)
+        Dim m = target.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance)
+        m.Invoke(target, New Object() {target, If(e, EventArgs.Empty)})
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>A private field of a form.</summary>
+    Public Function Field(ByVal target As Object, ByVal name As String) As Object
+        Return target.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(target)
+    End Function
+
+    Public ReadOnly Property StartupPath As String
+        Get
+            Return Application.StartupPath
+        End Get
+    End Property
+End Module
