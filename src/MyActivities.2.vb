@@ -258,7 +258,7 @@ Partial Public Class MyActivities
         addnumber.ShowDialog()
     End Sub
 
-    Private Sub mDictionary_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mDictionary_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mDictionary.Click
         Dim dict As New Dictionary
         dict.ShowDialog()
     End Sub
@@ -338,12 +338,12 @@ Partial Public Class MyActivities
         mathmultiplication.ShowDialog()
     End Sub
 
-    Private Sub mAddressBook_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mAddressBook_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mAddressBook.Click
         Dim addressbook As New MyAddressBook
         addressbook.ShowDialog()
     End Sub
 
-    Private Sub mBirthdayList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mBirthdayList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mBirthdayList.Click
         Dim brithdaylist As New BirthDays
         brithdaylist.ShowDialog()
     End Sub

@@ -344,26 +344,26 @@ Partial Public Class MyActivities
         Dim myphonebook As New PhoneBook
         myphonebook.ShowDialog()
     End Sub
-    Private Sub MyBirthdayListToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MyBirthdayListToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBirthdayListToolStripMenuItem.Click
         Dim mybirthday As New BirthdayList
         mybirthday.ShowDialog()
     End Sub
-    Private Sub SnakeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SnakeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SnakeToolStripMenuItem.Click
         Dim mysnake As New SnakeGame
         mysnake.ShowDialog()
     End Sub
-    Private Sub MovingToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MovingToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MovingToolStripMenuItem.Click
         Dim myblockform As New BlockForm
         myblockform.ShowDialog()
     End Sub
-    Private Sub InternetToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub InternetToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InternetToolStripMenuItem.Click
         Dim internetform As New Myinternet
         internetform.ShowDialog()
     End Sub
     ''' <summary>
     ''' Same steps as ToolStripMenuItem64_Click. The three agent handlers must be kept in step.
     ''' </summary>
-    Private Sub ToolStripMenuItem104_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem104_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem104.Click
         Dim myagntfunctns As New MyAgentFunctions
         Dim myDirpath As String
         Dim index As Integer
@@ -413,7 +413,7 @@ Partial Public Class MyActivities
     ''' <summary>
     ''' Same steps as ToolStripMenuItem65_Click. The three cursor handlers must be kept in step.
     ''' </summary>
-    Private Sub ToolStripMenuItem105_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem105_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem105.Click
         Dim myDirpath As String
         Dim newfilename As String
         Dim myaddcursors As New AddCursors
@@ -656,7 +656,7 @@ Partial Public Class MyActivities
         ' executable.
         Help.ShowHelp(Me, Application.StartupPath & "\evtelorhelp.chm")
     End Sub
-    Private Sub CalendarToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CalendarToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CalendarToolStripMenuItem2.Click
         ' This entry opens Draw_Calendar, not the Calendar form that the other calendar entries
         ' open.
         Dim mycalendar As New Draw_Calendar
@@ -666,27 +666,27 @@ Partial Public Class MyActivities
         Dim mysnake As New SnakeGame
         mysnake.ShowDialog()
     End Sub
-    Private Sub ASCIITableToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ASCIITableToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ASCIITableToolStripMenuItem.Click
         Dim myascii As New ASCII
         myascii.ShowDialog()
     End Sub
-    Private Sub HardwareInfoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HardwareInfoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HardwareInfoToolStripMenuItem.Click
         Dim myhardware As New HardwareInfo
         myhardware.ShowDialog()
     End Sub
-    Private Sub EmptyRecycleBinToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EmptyRecycleBinToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EmptyRecycleBinToolStripMenuItem.Click
         Dim myrecycle As New EmptyRecycleBin
         myrecycle.ShowDialog()
     End Sub
-    Private Sub WorldClockToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub WorldClockToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WorldClockToolStripMenuItem.Click
         Dim myworldclock As New WorldClock
         myworldclock.ShowDialog()
     End Sub
-    Private Sub WallPaperToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub WallPaperToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WallPaperToolStripMenuItem.Click
         Dim wallpaper As New Wall_Paper
         wallpaper.ShowDialog()
     End Sub
-    Private Sub MediaManagementToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MediaManagementToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MediaManagementToolStripMenuItem.Click
         Dim mymedia As New MediaManagement
         mymedia.ShowDialog()
     End Sub
@@ -700,11 +700,11 @@ Partial Public Class MyActivities
     End Sub
 
 
-    Private Sub OnlineRadioToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnlineRadioToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OnlineRadioToolStripMenuItem.Click
         Dim myradio As New OnlineRadio
         myradio.ShowDialog()
     End Sub
-    Private Sub LengthConversionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LengthConversionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LengthConversionToolStripMenuItem.Click
         Dim mylength As New LengthConversion()
         mylength.ShowDialog()
     End Sub
@@ -716,7 +716,7 @@ Partial Public Class MyActivities
         Dim mylength As New LengthConversion()
         mylength.ShowDialog()
     End Sub
-    Private Sub LanguageTranslateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LanguageTranslateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LanguageTranslateToolStripMenuItem.Click
         Dim mylanguage As New Translate()
         mylanguage.ShowDialog()
     End Sub
@@ -728,7 +728,7 @@ Partial Public Class MyActivities
         Dim mylanguage As New Translate()
         mylanguage.ShowDialog()
     End Sub
-    Private Sub TemperatureConversionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TemperatureConversionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TemperatureConversionToolStripMenuItem.Click
         Dim mytemp As New TempCon
         mytemp.ShowDialog()
     End Sub
@@ -744,21 +744,21 @@ Partial Public Class MyActivities
         Dim canvas As New MyCanvas
         canvas.ShowDialog()
     End Sub
-    Private Sub ToolStripMenuItem142_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem142_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem142.Click
         Dim mybirthdaylist As New BirthdayList
         mybirthdaylist.ShowDialog()
     End Sub
-    Private Sub ToolStripMenuItem141_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem141_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem141.Click
         Dim myphonebook As New PhoneBook
         myphonebook.ShowDialog()
     End Sub
-    Private Sub ToolStripMenuItem119_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem119_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem119.Click
         Dim myvisualdictionary As New VisualDictionary
 
         myvisualdictionary.ShowDialog()
     End Sub
 
-    Private Sub CalculatorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CalculatorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CalculatorToolStripMenuItem.Click
         Dim mycalculator As New frmCalculator
         mycalculator.ShowDialog()
 
@@ -772,129 +772,129 @@ Partial Public Class MyActivities
         mycalculator.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem68_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem68_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem68.Click
         Dim ialpha As New IdentifyAlphabets
         ialpha.ShowDialog()
     End Sub
-    Private Sub ToolStripMenuItem69_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem69_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem69.Click
         Dim missingalphabets As New MissingLetters
         missingalphabets.ShowDialog()
     End Sub
-    Private Sub ToolStripMenuItem74_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem74_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem74.Click
         Dim numcount As New numcounting
         numcount.ShowDialog()
     End Sub
-    Private Sub ToolStripMenuItem75_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem75_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem75.Click
         Dim mymissingnumbers As New MissingNumbers
         mymissingnumbers.ShowDialog()
     End Sub
-    Private Sub ToolStripMenuItem106_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem106_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem106.Click
         Dim numspell As New SpellNumbers
         numspell.ShowDialog()
     End Sub
-    Private Sub ToolStripMenuItem107_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem107_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem107.Click
         Dim roman As New RomanNum
         roman.ShowDialog()
     End Sub
-    Private Sub ToolStripMenuItem108_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem108_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem108.Click
         Dim numword As New Numtowords
         numword.ShowDialog()
     End Sub
-    Private Sub ToolStripMenuItem110_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem110_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem110.Click
         Dim numad As New NumbersAdd
         numad.ShowDialog()
 
     End Sub
-    Private Sub ToolStripMenuItem111_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem111_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem111.Click
         Dim numsub As New NumbersSub
         numsub.ShowDialog()
     End Sub
-    Private Sub ToolStripMenuItem112_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem112_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem112.Click
         Dim mymultiplicaton As New MathMulti
         mymultiplicaton.ShowDialog()
     End Sub
-    Private Sub ToolStripMenuItem113_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem113_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem113.Click
         Dim tables As New MathTables
         tables.ShowDialog()
     End Sub
-    Private Sub ToolStripMenuItem114_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem114_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem114.Click
         Dim calage As New CalcAge
         calage.ShowDialog()
     End Sub
-    Private Sub ToolStripMenuItem116_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem116_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem116.Click
         Dim mylearn As New LearnWords
         mylearn.ShowDialog()
     End Sub
-    Private Sub ToolStripMenuItem117_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem117_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem117.Click
         Dim myspeller As New Spellwords
         myspeller.ShowDialog()
     End Sub
-    Private Sub ToolStripMenuItem121_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem121_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem121.Click
         Dim myboard As New whiteboard
         myboard.ShowDialog()
 
     End Sub
-    Private Sub ToolStripMenuItem122_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem122_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem122.Click
         Dim mycolorbite As New ColorBite
         mycolorbite.ShowDialog()
     End Sub
-    Private Sub ToolStripMenuItem123_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem123_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem123.Click
         Dim mycolorbook As New ColorBook
         mycolorbook.ShowDialog()
     End Sub
-    Private Sub ToolStripMenuItem124_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem124_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem124.Click
         Dim mypaintbook As New PaintBook
         mypaintbook.ShowDialog()
     End Sub
-    Private Sub ToolStripMenuItem125_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem125_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem125.Click
         Dim mycolorpaper As New ColorPaper
         mycolorpaper.ShowDialog()
     End Sub
-    Private Sub ToolStripMenuItem127_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem127_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem127.Click
         Dim myclock As New Clock
         myclock.ShowDialog()
     End Sub
-    Private Sub ToolStripMenuItem128_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem128_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem128.Click
         Dim mycalendar As New Calendar
         mycalendar.ShowDialog()
     End Sub
-    Private Sub ToolStripMenuItem130_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem130_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem130.Click
         Dim mymemory As New MemorySkill
         mymemory.ShowDialog()
     End Sub
-    Private Sub ToolStripMenuItem131_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem131_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem131.Click
         Dim mypuzzle As New Puzzles
         mypuzzle.ShowDialog()
     End Sub
-    Private Sub ToolStripMenuItem132_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem132_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem132.Click
         Dim myscramble As New ScrambleNumbers
         myscramble.ShowDialog()
     End Sub
-    Private Sub TextTwistToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextTwistToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextTwistToolStripMenuItem.Click
         Dim mytext As New TextTwist
         mytext.ShowDialog()
     End Sub
-    Private Sub ToolStripMenuItem134_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem134_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem134.Click
         Dim videolist As New MyVideoList
         videolist.ShowDialog()
     End Sub
-    Private Sub ToolStripMenuItem135_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem135_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem135.Click
         Dim audiolist As New MyAudioList
         audiolist.ShowDialog()
     End Sub
-    Private Sub ToolStripMenuItem136_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem136_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem136.Click
         Dim myworldaround As New WorldAround
         myworldaround.ShowDialog()
     End Sub
-    Private Sub ToolStripMenuItem137_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem137_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem137.Click
         Dim myrhymes As New Rhymes
         myrhymes.ShowDialog()
     End Sub
-    Private Sub ToolStripMenuItem138_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem138_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem138.Click
         Dim mysound As New Mysounds
         mysound.ShowDialog()
     End Sub
-    Private Sub ToolStripMenuItem140_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem140_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem140.Click
         Dim myphotoalbum As New photoalbum
         myphotoalbum.ShowDialog()
     End Sub

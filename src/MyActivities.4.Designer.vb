@@ -307,6 +307,22 @@ Partial Class MyActivities
         Me.ToolStripMenuItem146 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem148 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem149 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.TextTwistToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mDictionary = New System.Windows.Forms.ToolStripMenuItem()
+        Me.LanguageTranslateToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CalculatorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.LengthConversionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.TemperatureConversionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.WorldClockToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CalendarToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mAddressBook = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mBirthdayList = New System.Windows.Forms.ToolStripMenuItem()
+        Me.MediaManagementToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.OnlineRadioToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ASCIITableToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HardwareInfoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.WallPaperToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.EmptyRecycleBinToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.WordToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CreToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.VendingToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -2165,7 +2181,7 @@ Partial Class MyActivities
         '
         'ToolStripMenuItem109
         '
-        Me.ToolStripMenuItem109.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem110, Me.ToolStripMenuItem111, Me.ToolStripMenuItem112, Me.ToolStripMenuItem113, Me.ToolStripMenuItem114})
+        Me.ToolStripMenuItem109.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem110, Me.ToolStripMenuItem111, Me.ToolStripMenuItem112, Me.ToolStripMenuItem113, Me.ToolStripMenuItem114, Me.CalculatorToolStripMenuItem, Me.LengthConversionToolStripMenuItem, Me.TemperatureConversionToolStripMenuItem})
         Me.ToolStripMenuItem109.Name = "ToolStripMenuItem109"
         Me.ToolStripMenuItem109.Size = New System.Drawing.Size(52, 20)
         Me.ToolStripMenuItem109.Text = "Maths"
@@ -2221,7 +2237,7 @@ Partial Class MyActivities
         '
         'ToolStripMenuItem118
         '
-        Me.ToolStripMenuItem118.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem119})
+        Me.ToolStripMenuItem118.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem119, Me.mDictionary, Me.LanguageTranslateToolStripMenuItem})
         Me.ToolStripMenuItem118.Name = "ToolStripMenuItem118"
         Me.ToolStripMenuItem118.Size = New System.Drawing.Size(79, 20)
         Me.ToolStripMenuItem118.Text = "Vocubulary"
@@ -2277,7 +2293,7 @@ Partial Class MyActivities
         '
         'ToolStripMenuItem126
         '
-        Me.ToolStripMenuItem126.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem127, Me.ToolStripMenuItem128})
+        Me.ToolStripMenuItem126.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem127, Me.ToolStripMenuItem128, Me.WorldClockToolStripMenuItem, Me.CalendarToolStripMenuItem2})
         Me.ToolStripMenuItem126.Name = "ToolStripMenuItem126"
         Me.ToolStripMenuItem126.Size = New System.Drawing.Size(46, 20)
         Me.ToolStripMenuItem126.Text = "Time"
@@ -2296,7 +2312,7 @@ Partial Class MyActivities
         '
         'ToolStripMenuItem129
         '
-        Me.ToolStripMenuItem129.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem130, Me.ToolStripMenuItem131, Me.ToolStripMenuItem132})
+        Me.ToolStripMenuItem129.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem130, Me.ToolStripMenuItem131, Me.ToolStripMenuItem132, Me.TextTwistToolStripMenuItem})
         Me.ToolStripMenuItem129.Name = "ToolStripMenuItem129"
         Me.ToolStripMenuItem129.Size = New System.Drawing.Size(71, 20)
         Me.ToolStripMenuItem129.Text = "Analytical"
@@ -2321,7 +2337,7 @@ Partial Class MyActivities
         '
         'ToolStripMenuItem133
         '
-        Me.ToolStripMenuItem133.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem134, Me.ToolStripMenuItem135, Me.ToolStripMenuItem136, Me.ToolStripMenuItem137, Me.ToolStripMenuItem138, Me.ToolStripMenuItem140, Me.ToolStripMenuItem141, Me.ToolStripMenuItem142})
+        Me.ToolStripMenuItem133.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem134, Me.ToolStripMenuItem135, Me.ToolStripMenuItem136, Me.ToolStripMenuItem137, Me.ToolStripMenuItem138, Me.ToolStripMenuItem140, Me.ToolStripMenuItem141, Me.ToolStripMenuItem142, Me.mAddressBook, Me.mBirthdayList, Me.MediaManagementToolStripMenuItem, Me.OnlineRadioToolStripMenuItem})
         Me.ToolStripMenuItem133.Name = "ToolStripMenuItem133"
         Me.ToolStripMenuItem133.Size = New System.Drawing.Size(71, 20)
         Me.ToolStripMenuItem133.Text = "My World"
@@ -2401,10 +2417,90 @@ Partial Class MyActivities
         '
         'ToolStripMenuItem148
         '
-        Me.ToolStripMenuItem148.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem149, Me.WordToolStripMenuItem})
+        Me.ToolStripMenuItem148.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem149, Me.WordToolStripMenuItem, Me.ASCIITableToolStripMenuItem, Me.HardwareInfoToolStripMenuItem, Me.WallPaperToolStripMenuItem, Me.EmptyRecycleBinToolStripMenuItem})
         Me.ToolStripMenuItem148.Name = "ToolStripMenuItem148"
         Me.ToolStripMenuItem148.Size = New System.Drawing.Size(78, 20)
         Me.ToolStripMenuItem148.Text = "Computers"
+        '
+        'TextTwistToolStripMenuItem
+        '
+        Me.TextTwistToolStripMenuItem.Name = "TextTwistToolStripMenuItem"
+        Me.TextTwistToolStripMenuItem.Text = "Text Twist"
+        '
+        'mDictionary
+        '
+        Me.mDictionary.Name = "mDictionary"
+        Me.mDictionary.Text = "Dictionary"
+        '
+        'LanguageTranslateToolStripMenuItem
+        '
+        Me.LanguageTranslateToolStripMenuItem.Name = "LanguageTranslateToolStripMenuItem"
+        Me.LanguageTranslateToolStripMenuItem.Text = "Language Translate"
+        '
+        'CalculatorToolStripMenuItem
+        '
+        Me.CalculatorToolStripMenuItem.Name = "CalculatorToolStripMenuItem"
+        Me.CalculatorToolStripMenuItem.Text = "Calculator"
+        '
+        'LengthConversionToolStripMenuItem
+        '
+        Me.LengthConversionToolStripMenuItem.Name = "LengthConversionToolStripMenuItem"
+        Me.LengthConversionToolStripMenuItem.Text = "Length Conversion"
+        '
+        'TemperatureConversionToolStripMenuItem
+        '
+        Me.TemperatureConversionToolStripMenuItem.Name = "TemperatureConversionToolStripMenuItem"
+        Me.TemperatureConversionToolStripMenuItem.Text = "Temperature Conversion"
+        '
+        'WorldClockToolStripMenuItem
+        '
+        Me.WorldClockToolStripMenuItem.Name = "WorldClockToolStripMenuItem"
+        Me.WorldClockToolStripMenuItem.Text = "World Clock"
+        '
+        'CalendarToolStripMenuItem2
+        '
+        Me.CalendarToolStripMenuItem2.Name = "CalendarToolStripMenuItem2"
+        Me.CalendarToolStripMenuItem2.Text = "Draw Calendar"
+        '
+        'mAddressBook
+        '
+        Me.mAddressBook.Name = "mAddressBook"
+        Me.mAddressBook.Text = "Address Book"
+        '
+        'mBirthdayList
+        '
+        Me.mBirthdayList.Name = "mBirthdayList"
+        Me.mBirthdayList.Text = "My Friend's Birthday List"
+        '
+        'MediaManagementToolStripMenuItem
+        '
+        Me.MediaManagementToolStripMenuItem.Name = "MediaManagementToolStripMenuItem"
+        Me.MediaManagementToolStripMenuItem.Text = "Media Management"
+        '
+        'OnlineRadioToolStripMenuItem
+        '
+        Me.OnlineRadioToolStripMenuItem.Name = "OnlineRadioToolStripMenuItem"
+        Me.OnlineRadioToolStripMenuItem.Text = "Online Radio"
+        '
+        'ASCIITableToolStripMenuItem
+        '
+        Me.ASCIITableToolStripMenuItem.Name = "ASCIITableToolStripMenuItem"
+        Me.ASCIITableToolStripMenuItem.Text = "ASCII Table"
+        '
+        'HardwareInfoToolStripMenuItem
+        '
+        Me.HardwareInfoToolStripMenuItem.Name = "HardwareInfoToolStripMenuItem"
+        Me.HardwareInfoToolStripMenuItem.Text = "Hardware Info"
+        '
+        'WallPaperToolStripMenuItem
+        '
+        Me.WallPaperToolStripMenuItem.Name = "WallPaperToolStripMenuItem"
+        Me.WallPaperToolStripMenuItem.Text = "Wall Paper"
+        '
+        'EmptyRecycleBinToolStripMenuItem
+        '
+        Me.EmptyRecycleBinToolStripMenuItem.Name = "EmptyRecycleBinToolStripMenuItem"
+        Me.EmptyRecycleBinToolStripMenuItem.Text = "Empty Recycle Bin"
         '
         'ToolStripMenuItem149
         '

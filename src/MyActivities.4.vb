@@ -99,7 +99,7 @@ Partial Public Class MyActivities
         cn.ShowDialog()
     End Sub
 
-    Private Sub TicTakToeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TicTakToeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TicTakToeToolStripMenuItem.Click, ToolStripMenuItem144.Click
         Dim tep As New tictactoe
         tep.ShowDialog()
     End Sub

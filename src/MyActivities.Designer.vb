@@ -164,4 +164,20 @@ Partial Class MyActivities
     Friend WithEvents ToolStripMenuItem142 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem143 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem144 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TextTwistToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mDictionary As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LanguageTranslateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CalculatorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LengthConversionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TemperatureConversionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WorldClockToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CalendarToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mAddressBook As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mBirthdayList As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MediaManagementToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OnlineRadioToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ASCIITableToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HardwareInfoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WallPaperToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EmptyRecycleBinToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 End Class
