@@ -118,7 +118,7 @@ Public Class Myinternet
 
     End Sub
 
-    Private Sub AxMMControl1_Done(ByVal sender As System.Object, ByVal e As AxMCI.DmciEvents_DoneEvent)
+    Private Sub AxMMControl1_Done(ByVal sender As System.Object, ByVal e As AxMCI.DmciEvents_DoneEvent) Handles AxMMControl1.Done
         ' Notify code 1 reports successful completion, so the menu text goes back to its idle
         ' state when a song ends.
         If e.notifyCode = 1 Then

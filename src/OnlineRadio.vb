@@ -42,6 +42,10 @@ Partial Public Class OnlineRadio
     Dim myFormDragging As Boolean = False
     Dim myPointClicked As Point
 
+    Private Sub OnlineRadio_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        myFormDragging = True
+        myPointClicked = New Point(e.X, e.Y)
+    End Sub
     Private Sub OnlineRadio_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
 
         myFormDragging = False

@@ -283,7 +283,7 @@ Partial Public Class Translate
         End If
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 
@@ -312,7 +312,7 @@ Partial Public Class Translate
     ''' Edges snap when the form comes within 10 pixels of them. The measurements use the primary
     ''' screen's working-area width and height as the far edges, with 0 as the near edges.
     ''' </summary>
-    Private Sub Form1_LocationChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_LocationChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.LocationChanged
 
         myXSize = Me.Left + Me.Width
         deskXSize = Screen.PrimaryScreen.WorkingArea.Width
