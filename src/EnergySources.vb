@@ -252,11 +252,12 @@ Public Class EnergySources
     ''' <summary>
     ''' Each page fills both halves of the screen. Adding a page needs another block here and a
     ''' higher limit in NextBTN_Click. Image.FromFile throws if the picture file is missing.
+    ''' Picture paths use "/": Mono's GDI+ opens the file itself, where "\" is no separator.
     ''' </summary>
     Private Sub LoadData()
         If NumVal = 1 Then
             Label1.Text = "Hydro Energy"
-            PictureBox1.Image = Image.FromFile(Application.StartupPath & "\Greenkids\Hydro1.png")
+            PictureBox1.Image = Image.FromFile(Application.StartupPath & "/Greenkids/Hydro1.png")
             TextBox1.Text = "Hydro energy is simply energy that is taken from water and converted to electricity.The most common method of using energy from water"
             TextBox1.Text &= "  is a hydroelectric dam, where water coming down through an area causes turbines to rotate and the energy is captured to run a generator."
 
@@ -265,7 +266,7 @@ Public Class EnergySources
             'where water coming down through an area causes turbines to rotate and the energy is captured to run a generator.
 
             Label2.Text = "Solar Energy"
-            PictureBox2.Image = Image.FromFile(Application.StartupPath & "\Greenkids\Solar1.jpg")
+            PictureBox2.Image = Image.FromFile(Application.StartupPath & "/Greenkids/Solar1.jpg")
             TextBox2.Text = "Solar energy is, simply put, energy that is collected from sunlight."
             TextBox2.Text &= "Solar energy can be used for many things, including generating electricity, heating buildings, and even heating food."
 
@@ -277,7 +278,7 @@ Public Class EnergySources
         If NumVal = 2 Then
 
             Label1.Text = "Wind Power"
-            PictureBox1.Image = Image.FromFile(Application.StartupPath & "\Greenkids\windpower1.jpg")
+            PictureBox1.Image = Image.FromFile(Application.StartupPath & "/Greenkids/windpower1.jpg")
             TextBox1.Text = "The definition of wind energy is simple ... it is energy created by wind. For instance, some areas have begun using wind turbines that are like giant pinwheels."
             TextBox1.Text &= " The wind turns the 'pinwheel' or blades at the top, which create and store energy in special battery-type devices as they spin. This energy is used to power homes and businesses."
 
@@ -287,7 +288,7 @@ Public Class EnergySources
             'This energy is used to power homes and businesses.
 
             Label2.Text = "Geo Thermal Energy"
-            PictureBox2.Image = Image.FromFile(Application.StartupPath & "\Greenkids\Geothermal2.jpg")
+            PictureBox2.Image = Image.FromFile(Application.StartupPath & "/Greenkids/Geothermal2.jpg")
             TextBox2.Text = "Geothermal energy is generated from the earth's heat that is found in high temperature water below the earth's surface."
             TextBox2.Text &= "Wells are drilled through sedimentary or fractured rock, allowing hot steam or water to flow upwards to ground level."
 
@@ -298,12 +299,12 @@ Public Class EnergySources
 
         If NumVal = 3 Then
             Label1.Text = "Wave Power"
-            PictureBox1.Image = Image.FromFile(Application.StartupPath & "\Greenkids\WavePower1.JPG")
+            PictureBox1.Image = Image.FromFile(Application.StartupPath & "/Greenkids/WavePower1.JPG")
             TextBox1.Text = "Wave power is energy that is produced using the power of waves coming from the surface of the ocean. This energy can be transformed into electricity."
             'Wave power is energy that is produced using the power of waves coming from the surface of the ocean. 
             'This energy can be transformed into electricity.
             Label2.Text = "Bio Gas"
-            PictureBox2.Image = Image.FromFile(Application.StartupPath & "\Greenkids\Biogas1.jpg")
+            PictureBox2.Image = Image.FromFile(Application.StartupPath & "/Greenkids/Biogas1.jpg")
             TextBox2.Text = "Grazing cattle ingest large amounts of plant food that produces thousands of bacteria in their digestive systems."
             TextBox2.Text &= "The animal waste can be placed in an airless tank where biogas will accumulate and then be used in lieu of natural gas produced from fossil fuel. "
             'Grazing cattle ingest large amounts of plant food that produces thousands of bacteria in their digestive systems. 
@@ -312,12 +313,12 @@ Public Class EnergySources
 
         If NumVal = 4 Then
             Label1.Text = "Natural Gas"
-            PictureBox1.Image = Image.FromFile(Application.StartupPath & "\Greenkids\NaturalGas1.jpg")
+            PictureBox1.Image = Image.FromFile(Application.StartupPath & "/Greenkids/NaturalGas1.jpg")
             TextBox1.Text = "Natural gas is a very valuable and useful fossil fuel, and has been used throughout the world as an efficient and cost-effective form of renewable energy for hundreds of years."
             'Natural gas is a very valuable and useful fossil fuel, and has been used throughout the world as an efficient and cost-effective form of renewable energy for hundreds of years.
 
             Label2.Text = "Animal Power"
-            PictureBox2.Image = Image.FromFile(Application.StartupPath & "\Greenkids\Animalpower1.jpg")
+            PictureBox2.Image = Image.FromFile(Application.StartupPath & "/Greenkids/Animalpower1.jpg")
             TextBox2.Text = "A working animal is an animal, usually domesticated, that is kept by humans and trained to perform tasks. "
             'A working animal is an animal, usually domesticated, that is kept by humans and trained to perform tasks. 
         End If

@@ -116,93 +116,94 @@ Public Class Mysounds
     ''' Loads the picture, the sound file name and the spoken label for SoundType and SoundNo. Every
     ''' path must exist under the startup folder, because Bitmap.FromFile throws on a missing file.
     ''' Only FileName is set here; nothing plays until an "open".
+    ''' Picture paths use "/": Mono's GDI+ opens the file itself, where "\" is no separator.
     ''' </summary>
     Private Sub GetNextSound()
         If SoundType = SoundOptions.Animals Then
             Select Case SoundNo
                 Case 1
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Animals\Elephant.jpg")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Animals/Elephant.jpg")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Animals\Elephant.mp3"
                     Button1.Text = "Elephant"
                 Case 2
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Animals\Horse.jpg")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Animals/Horse.jpg")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Animals\Horse.mp3"
                     Button1.Text = "Horse"
                 Case 3
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Animals\Monkey.jpg")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Animals/Monkey.jpg")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Animals\Monkey.mp3"
                     Button1.Text = "Monkey"
                 Case 4
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Animals\Cat.jpg")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Animals/Cat.jpg")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Animals\Cat.mp3"
                     Button1.Text = "Cat"
                 Case 5
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Animals\Cow.jpg")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Animals/Cow.jpg")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Animals\Cow.mp3"
                     Button1.Text = "Cow"
                 Case 6
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Animals\Dog.jpg")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Animals/Dog.jpg")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Animals\Dog.mp3"
                     Button1.Text = "Dog"
                 Case 7
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Animals\Goat.jpg")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Animals/Goat.jpg")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Animals\Goat.mp3"
                     Button1.Text = "Goat"
                 Case 8
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Animals\Lion.jpg")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Animals/Lion.jpg")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Animals\Lion.mp3"
                     Button1.Text = "Lion"
                 Case 9
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Animals\Pig.jpg")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Animals/Pig.jpg")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Animals\Pig.mp3"
                     Button1.Text = "Pig"
                 Case 10
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Animals\Frog.jpg")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Animals/Frog.jpg")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Animals\Frog.mp3"
                     Button1.Text = "Frog"
 
                 Case 11
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Animals\Leopard.jpg")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Animals/Leopard.jpg")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Animals\Leopard.mp3"
                     Button1.Text = "Leopard"
                 Case 12
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Animals\Seal.jpg")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Animals/Seal.jpg")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Animals\Seal.mp3"
                     Button1.Text = "Seal"
                 Case 13
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Animals\Bear.jpg")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Animals/Bear.jpg")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Animals\Bear.mp3"
                     Button1.Text = "Bear"
                 Case 14
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Animals\Tiger.jpg")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Animals/Tiger.jpg")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Animals\Tiger.mp3"
                     Button1.Text = "Tiger"
                 Case 15
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Animals\Chimpanzee.jpg")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Animals/Chimpanzee.jpg")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Animals\Chimpanzee.mp3"
                     Button1.Text = "Chimpanzee"
                 Case 16
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Animals\Cougar.jpg")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Animals/Cougar.jpg")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Animals\Cougar.mp3"
                     Button1.Text = "Cougar"
                 Case 17
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Animals\Whale.jpg")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Animals/Whale.jpg")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Animals\Whale.mp3"
                     Button1.Text = "Whale"
                 Case 18
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Animals\Wolf.jpg")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Animals/Wolf.jpg")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Animals\Wolf.mp3"
                     Button1.Text = "Wolf"
                 Case 19
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Animals\Donkey.jpg")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Animals/Donkey.jpg")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Animals\Donkey.mp3"
                     Button1.Text = "Donkey"
                 Case 20
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Animals\Lamb.jpg")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Animals/Lamb.jpg")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Animals\Lamb.mp3"
                     Button1.Text = "Lamb"
                 Case 21
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Animals\Sheep.jpg")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Animals/Sheep.jpg")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Animals\Sheep.mp3"
                     Button1.Text = "Sheep"
             End Select
@@ -211,77 +212,77 @@ Public Class Mysounds
         If SoundType = SoundOptions.Birds Then
             Select Case SoundNo
                 Case 1
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Birds\Chicken.jpg")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Birds/Chicken.jpg")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Birds\Chicken.mp3"
                     Button1.Text = "Chicken"
                 Case 2
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Birds\Goose.jpg")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Birds/Goose.jpg")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Birds\Goose.mp3"
                     Button1.Text = "Goose"
                 Case 3
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Birds\Duck.jpg")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Birds/Duck.jpg")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Birds\Duck.mp3"
                     Button1.Text = "Duck"
                 Case 4
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Birds\Peacock.jpg")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Birds/Peacock.jpg")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Birds\Peacock.mp3"
                     Button1.Text = "Peacock"
                 Case 5
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Birds\Owl.jpg")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Birds/Owl.jpg")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Birds\Owl.mp3"
                     Button1.Text = "Owl"
                 Case 6
                     ' The picture and sound names differ here. Each has to match its own file on
                     ' disk.
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Birds\Seagul.jpg")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Birds/Seagul.jpg")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Birds\SeaGull.mp3"
                     Button1.Text = "Seagull"
                 Case 7
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Birds\crow.jpg")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Birds/crow.jpg")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Birds\crow.mp3"
                     Button1.Text = "Crow"
                 Case 8
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Birds\Bat.jpg")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Birds/Bat.jpg")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Birds\Bat.mp3"
                     Button1.Text = "Bat"
                 Case 9
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Birds\Canary.jpg")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Birds/Canary.jpg")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Birds\Canary.mp3"
                     Button1.Text = "Canary"
                 Case 10
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Birds\Cuckoo.jpg")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Birds/Cuckoo.jpg")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Birds\Cuckoo.mp3"
                     Button1.Text = "Cuckoo"
                 Case 11
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Birds\GoldFinch.jpg")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Birds/GoldFinch.jpg")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Birds\GoldFinch.mp3"
                     Button1.Text = "GoldFinch"
                 Case 12
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Birds\Loon.jpg")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Birds/Loon.jpg")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Birds\Loon.mp3"
                     Button1.Text = "Loon"
                 Case 13
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Birds\Myna.jpg")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Birds/Myna.jpg")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Birds\Myna.mp3"
                     Button1.Text = "Myna"
                 Case 14
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Birds\Nightingale.jpg")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Birds/Nightingale.jpg")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Birds\NightinGale.mp3"
                     Button1.Text = "NightinGale"
                 Case 15
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Birds\Parrot.jpg")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Birds/Parrot.jpg")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Birds\Parrot.mp3"
                     Button1.Text = "Parrot"
                 Case 16
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Birds\Swallow.jpg")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Birds/Swallow.jpg")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Birds\Swallow.mp3"
                     Button1.Text = "Swallow"
                 Case 17
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Birds\Thrush.jpg")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Birds/Thrush.jpg")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Birds\Thrush.mp3"
                     Button1.Text = "Thrush"
                 Case 18
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Birds\Turkey.jpg")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Birds/Turkey.jpg")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Birds\Turkey.mp3"
                     Button1.Text = "Turkey"
             End Select
@@ -290,27 +291,27 @@ Public Class Mysounds
         If SoundType = SoundOptions.Nature Then
             Select Case SoundNo
                 Case 1
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Nature\sea.jpg")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Nature/sea.jpg")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Nature\sea.mp3"
                     Button1.Text = "Ocean"
                 Case 2
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Nature\river.jpg")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Nature/river.jpg")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Nature\river.mp3"
                     Button1.Text = "River"
                 Case 3
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Nature\Forest.jpg")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Nature/Forest.jpg")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Nature\Forest.mp3"
                     Button1.Text = "Forest"
                 Case 4
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Nature\rain.jpg")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Nature/rain.jpg")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Nature\Rain.mp3"
                     Button1.Text = "Rain"
                 Case 5
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Nature\Thunder.jpg")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Nature/Thunder.jpg")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Nature\Thunder.mp3"
                     Button1.Text = "Thunder"
                 Case 6
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Nature\Wind.jpg")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Nature/Wind.jpg")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Nature\Wind.mp3"
                     Button1.Text = "Wind"
             End Select
@@ -320,23 +321,23 @@ Public Class Mysounds
         If SoundType = SoundOptions.Transport Then
             Select Case SoundNo
                 Case 1
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Vehicles\Car.png")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Vehicles/Car.png")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Vehicles\Car.mp3"
                     Button1.Text = "Car"
                 Case 2
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Vehicles\Helicopter.jpg")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Vehicles/Helicopter.jpg")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Vehicles\Helicopter.mp3"
                     Button1.Text = "Helicopter"
                 Case 3
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Vehicles\JetPlanes.jpg")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Vehicles/JetPlanes.jpg")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Vehicles\JetPlanes.mp3"
                     Button1.Text = "Jet Plane"
                 Case 4
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Vehicles\PoliceCar.jpg")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Vehicles/PoliceCar.jpg")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Vehicles\PoliceCar.mp3"
                     Button1.Text = "Police"
                 Case 5
-                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "\Sounds\Vehicles\Train.jpg")
+                    MainPic.Image = Bitmap.FromFile(Application.StartupPath & "/Sounds/Vehicles/Train.jpg")
                     AxMMControl1.FileName = Application.StartupPath & "\Sounds\Vehicles\Train.mp3"
                     Button1.Text = "Train"
             End Select

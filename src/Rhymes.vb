@@ -33,6 +33,7 @@ Public Class Rhymes
     ''' <summary>
     ''' Stops the current song, shows rhyme RhymeNo, and starts its song. Case numbers follow the
     ''' ComboBox1 item order.
+    ''' Picture paths use "/": Mono's GDI+ opens the file itself, where "\" is no separator.
     ''' </summary>
     Private Sub MusiControl()
         ' The old file is closed before FileName changes, so the "open" below loads the new file.
@@ -43,43 +44,43 @@ Public Class Rhymes
         Try
             Select Case RhymeNo
                 Case 1
-                    MainPic.Image = System.Drawing.Bitmap.FromFile(Application.StartupPath & "\Rhymes\Jack and Jill.GIF")
+                    MainPic.Image = System.Drawing.Bitmap.FromFile(Application.StartupPath & "/Rhymes/Jack and Jill.GIF")
                     AxMMControl1.FileName = Application.StartupPath & "\Rhymes\Jack and Jill.mp3"
                 Case 2
-                    MainPic.Image = System.Drawing.Bitmap.FromFile(Application.StartupPath & "\Rhymes\The Alphabet Song.GIF")
+                    MainPic.Image = System.Drawing.Bitmap.FromFile(Application.StartupPath & "/Rhymes/The Alphabet Song.GIF")
                     AxMMControl1.FileName = Application.StartupPath & "\Rhymes\Alphabet Song.mp3"
                 Case 3
-                    MainPic.Image = System.Drawing.Bitmap.FromFile(Application.StartupPath & "\Rhymes\ABCD.GIF")
+                    MainPic.Image = System.Drawing.Bitmap.FromFile(Application.StartupPath & "/Rhymes/ABCD.GIF")
                     AxMMControl1.FileName = Application.StartupPath & "\Rhymes\A B C D.mp3"
                 Case 4
-                    MainPic.Image = System.Drawing.Bitmap.FromFile(Application.StartupPath & "\Rhymes\Baa, Baa, Black Sheep.GIF")
+                    MainPic.Image = System.Drawing.Bitmap.FromFile(Application.StartupPath & "/Rhymes/Baa, Baa, Black Sheep.GIF")
                     AxMMControl1.FileName = Application.StartupPath & "\Rhymes\Baa, Baa, Black Sheep.mp3"
                 Case 5
-                    MainPic.Image = System.Drawing.Bitmap.FromFile(Application.StartupPath & "\Rhymes\The wheels on the bus.GIF")
+                    MainPic.Image = System.Drawing.Bitmap.FromFile(Application.StartupPath & "/Rhymes/The wheels on the bus.GIF")
                     AxMMControl1.FileName = Application.StartupPath & "\Rhymes\The Wheels On The Bus.mp3"
                 Case 6
-                    MainPic.Image = System.Drawing.Bitmap.FromFile(Application.StartupPath & "\Rhymes\Grorgie Poraie.GIF")
+                    MainPic.Image = System.Drawing.Bitmap.FromFile(Application.StartupPath & "/Rhymes/Grorgie Poraie.GIF")
                     AxMMControl1.FileName = Application.StartupPath & "\Rhymes\Georgie Porgie.mp3"
                 Case 7
-                    MainPic.Image = System.Drawing.Bitmap.FromFile(Application.StartupPath & "\Rhymes\Lazy Marie.GIF")
+                    MainPic.Image = System.Drawing.Bitmap.FromFile(Application.StartupPath & "/Rhymes/Lazy Marie.GIF")
                     AxMMControl1.FileName = Application.StartupPath & "\Rhymes\Lazy Mary.mp3"
                 Case 8
-                    MainPic.Image = System.Drawing.Bitmap.FromFile(Application.StartupPath & "\Rhymes\Old MacDonald.GIF")
+                    MainPic.Image = System.Drawing.Bitmap.FromFile(Application.StartupPath & "/Rhymes/Old MacDonald.GIF")
                     AxMMControl1.FileName = Application.StartupPath & "\Rhymes\Old MacDonald.mp3"
                 Case 9
-                    MainPic.Image = System.Drawing.Bitmap.FromFile(Application.StartupPath & "\Rhymes\pop goes the weasel.GIF")
+                    MainPic.Image = System.Drawing.Bitmap.FromFile(Application.StartupPath & "/Rhymes/pop goes the weasel.GIF")
                     AxMMControl1.FileName = Application.StartupPath & "\Rhymes\Pop! Goes The Weasel!.mp3"
                 Case 10
-                    MainPic.Image = System.Drawing.Bitmap.FromFile(Application.StartupPath & "\Rhymes\row row row your boat.GIF")
+                    MainPic.Image = System.Drawing.Bitmap.FromFile(Application.StartupPath & "/Rhymes/row row row your boat.GIF")
                     AxMMControl1.FileName = Application.StartupPath & "\Rhymes\Row, Row, Row Your Boat.mp3"
                 Case 11
-                    MainPic.Image = System.Drawing.Bitmap.FromFile(Application.StartupPath & "\Rhymes\Rub a dub dub.GIF")
+                    MainPic.Image = System.Drawing.Bitmap.FromFile(Application.StartupPath & "/Rhymes/Rub a dub dub.GIF")
                     AxMMControl1.FileName = Application.StartupPath & "\Rhymes\Rub-A-Dub-Dub.mp3"
                 Case 12
-                    MainPic.Image = System.Drawing.Bitmap.FromFile(Application.StartupPath & "\Rhymes\The more we do together.GIF")
+                    MainPic.Image = System.Drawing.Bitmap.FromFile(Application.StartupPath & "/Rhymes/The more we do together.GIF")
                     AxMMControl1.FileName = Application.StartupPath & "\Rhymes\The More We Get Together.mp3"
                 Case 13
-                    MainPic.Image = System.Drawing.Bitmap.FromFile(Application.StartupPath & "\Rhymes\This Old Man.GIF")
+                    MainPic.Image = System.Drawing.Bitmap.FromFile(Application.StartupPath & "/Rhymes/This Old Man.GIF")
                     AxMMControl1.FileName = Application.StartupPath & "\Rhymes\This Old Man.mp3"
             End Select
         Catch excp As Exception

@@ -226,55 +226,56 @@ Public Class SaveWater
     ''' <summary>
     ''' Fills both panels for the page in NumVal. Images load from the Greenkids folder under the
     ''' startup path.
+    ''' Picture paths use "/": Mono's GDI+ opens the file itself, where "\" is no separator.
     ''' </summary>
     Private Sub LoadData()
         If NumVal = 1 Then
             Label1.Text = "Water Cycle"
-            Me.PictureBox1.Image = System.Drawing.Bitmap.FromFile(Application.StartupPath + "\Greenkids\watercycle.png")
+            Me.PictureBox1.Image = System.Drawing.Bitmap.FromFile(Application.StartupPath + "/Greenkids/watercycle.png")
             TextBox1.Text = "Rains falls from clouds in the sky. It flows to the sea in streams and rivers. Heat from Sun changes some of the liquid water into"
             TextBox1.Text += " gas called water vapour. The water vapour rises and makes more clouds. Then the cycle start again."
 
             Label2.Text = "Drinking Water"
-            Me.PictureBox2.Image = System.Drawing.Bitmap.FromFile(Application.StartupPath + "\Greenkids\waterpipeline.jpg")
+            Me.PictureBox2.Image = System.Drawing.Bitmap.FromFile(Application.StartupPath + "/Greenkids/waterpipeline.jpg")
             TextBox2.Text = "Fresh Water is pumped to our homes, school and offices through large underground pipes. we use water tap to get fresher drinking water."
         End If
         If NumVal = 2 Then
             Label1.Text = "Water Saving Tips"
-            Me.PictureBox1.Image = System.Drawing.Bitmap.FromFile(Application.StartupPath + "\Greenkids\water1.png")
+            Me.PictureBox1.Image = System.Drawing.Bitmap.FromFile(Application.StartupPath + "/Greenkids/water1.png")
             TextBox1.Text = "Close water taps tightly to stop water leakage. Water also wasted if taps do not work properly. A dripping tap might seem unimportant but it"
             TextBox1.Text += " waste a lot of water."
 
             Label2.Text = "Water Saving Tips"
-            Me.PictureBox2.Image = System.Drawing.Bitmap.FromFile(Application.StartupPath + "\Greenkids\water2.jpg")
+            Me.PictureBox2.Image = System.Drawing.Bitmap.FromFile(Application.StartupPath + "/Greenkids/water2.jpg")
             TextBox2.Text = "Just leave tap once while brushing the teeth. You will be amazed to see how much water is wasted.Turn off water tap while brushing teeth. "
         End If
         If NumVal = 3 Then
             Label1.Text = "Water recycling"
-            Me.PictureBox1.Image = System.Drawing.Bitmap.FromFile(Application.StartupPath + "\Greenkids\water3.JPG")
+            Me.PictureBox1.Image = System.Drawing.Bitmap.FromFile(Application.StartupPath + "/Greenkids/water3.JPG")
             TextBox1.Text = "We can reuse water on plants in the garden. Wastewater is greywater from kitchen sinks, dishwashers, bathroom sinks, tubs and showers,"
             TextBox1.Text += " can be reused."
 
             Label2.Text = "Rain Water cycling"
-            Me.PictureBox2.Image = System.Drawing.Bitmap.FromFile(Application.StartupPath + "\Greenkids\water4.jpg")
+            Me.PictureBox2.Image = System.Drawing.Bitmap.FromFile(Application.StartupPath + "/Greenkids/water4.jpg")
             TextBox2.Text = "Rain water can be collected by various ways and can be used to plant the water. It can be used to wash the cars and other machines."
         End If
         If NumVal = 4 Then
             Label1.Text = "Use of Water"
-            Me.PictureBox1.Image = System.Drawing.Bitmap.FromFile(Application.StartupPath + "\Greenkids\water9.png")
+            Me.PictureBox1.Image = System.Drawing.Bitmap.FromFile(Application.StartupPath + "/Greenkids/water9.png")
             TextBox1.Text = "We can reuse water on plants in the garden. Wastewater is greywater from kitchen sinks, dishwashers, bathroom sinks, tubs and showers,"
             TextBox1.Text += " can be reused."
 
             Label2.Text = "Use of Water"
-            Me.PictureBox2.Image = System.Drawing.Bitmap.FromFile(Application.StartupPath + "\Greenkids\water10.png")
+            Me.PictureBox2.Image = System.Drawing.Bitmap.FromFile(Application.StartupPath + "/Greenkids/water10.png")
             TextBox2.Text = "Rain water can be collected by various ways and can be used to plant the water. It can be used to wash the cars and other machines."
         End If
         If NumVal = 5 Then
             Label1.Text = "Water Pollution"
-            Me.PictureBox1.Image = System.Drawing.Bitmap.FromFile(Application.StartupPath + "\Greenkids\water5.JPG")
+            Me.PictureBox1.Image = System.Drawing.Bitmap.FromFile(Application.StartupPath + "/Greenkids/water5.JPG")
             TextBox1.Text = "All dirty and Sanitary water from houses, offices and factories directly goes into rivers and lakes, makes water dirty and Polluted."
 
             Label2.Text = "Water Pollution"
-            Me.PictureBox2.Image = System.Drawing.Bitmap.FromFile(Application.StartupPath + "\Greenkids\water7.png")
+            Me.PictureBox2.Image = System.Drawing.Bitmap.FromFile(Application.StartupPath + "/Greenkids/water7.png")
             TextBox2.Text = "Water used for washing clothes in the rivers and chemicals from factories makes polluted and it will afeect life of water animals"
         End If
     End Sub
