@@ -11,16 +11,22 @@ Public Class MediaManagement
         Dim SingleDrives As String = ""
         Dim IdOfDrives() As String = Directory.GetLogicalDrives()
         For Each SingleDrives In IdOfDrives
+            ' Linux's root "/" is written "/." so that its folders read "/./home": Mono takes
+            ' "//home" for a network path.
+            If SingleDrives = "/" Then SingleDrives = "/."
             ComboBox1.Items.Add(SingleDrives)
             ComboBox2.Items.Add(SingleDrives)
             ComboBox3.Items.Add(SingleDrives)
 
         Next
-        ' All three trees start at c:\ whatever drives were listed; choosing a drive in a combo
-        ' box replaces the tree's root.
-        Dim RootNode1 As New TreeNode("c:\")
-        Dim RootNode2 As New TreeNode("c:\")
-        Dim RootNode3 As New TreeNode("c:\")
+        ' All three trees start at the first drive listed, their paths joined with the system's
+        ' separator; choosing a drive in a combo box replaces the tree's root.
+        TreeFiles1.PathSeparator = Path.DirectorySeparatorChar
+        TreeFiles2.PathSeparator = Path.DirectorySeparatorChar
+        TreeFiles3.PathSeparator = Path.DirectorySeparatorChar
+        Dim RootNode1 As New TreeNode(CStr(ComboBox1.Items(0)))
+        Dim RootNode2 As New TreeNode(CStr(ComboBox2.Items(0)))
+        Dim RootNode3 As New TreeNode(CStr(ComboBox3.Items(0)))
         TreeFiles1.Nodes.Add(RootNode1)
         fill(RootNode1)
         TreeFiles1.Nodes(0).Expand()
@@ -237,9 +243,9 @@ Public Class MediaManagement
 
                 Dim sRev, Filename As String
                 sRev = StrReverse(fullpath)
-                ' Takes the text after the last backslash. For "C:\Music\song.mp3" (length 17) the
+                ' Takes the text after the last separator. For "C:\Music\song.mp3" (length 17) the
                 ' reversed string has "\" at index 8, so Substring(17 - 8 = 9) gives "song.mp3".
-                Filename = fullpath.Substring(Len(fullpath) - sRev.IndexOf("\"))
+                Filename = fullpath.Substring(Len(fullpath) - sRev.IndexOf(Path.DirectorySeparatorChar))
                 ListBox1.Items.Add(Filename)
             Next
 
@@ -318,7 +324,7 @@ Public Class MediaManagement
 
                 Dim sRev, Filename As String
                 sRev = StrReverse(fullpath)
-                Filename = fullpath.Substring(Len(fullpath) - sRev.IndexOf("\"))
+                Filename = fullpath.Substring(Len(fullpath) - sRev.IndexOf(Path.DirectorySeparatorChar))
                 ListBox2.Items.Add(Filename)
             Next
 

@@ -29,9 +29,9 @@ Public Class MyAudioList
         If FileNumbers > 0 Then  'if there are any file then add file names to list 
             For i As Integer = 0 To FileNumbers - 1
                 TempCharName = fnames(i) 'copy the file name with path to tempchar name
-                ' If there is no "\", j is -1 and the whole string is kept, e.g. "C:\App\My
-                ' Audio\song.wav" gives "song.wav".
-                Dim j As Integer = TempCharName.LastIndexOf("\") 'Separate the name from path
+                ' "C:\App\My Audio\song.wav" (Mono: "...\My Audio/song.wav") gives "song.wav"; with no
+                ' separator, j is -1 and the whole string is kept.
+                Dim j As Integer = TempCharName.LastIndexOf(IO.Path.DirectorySeparatorChar) 'Separate the name from path
                 TempCharName = TempCharName.Substring(j + 1)      'get the file name from path
                 ListBox1.Items.Add(TempCharName) 'and add the name to list box
             Next i
@@ -60,7 +60,7 @@ Public Class MyAudioList
         Dim AudFile As String = AddFormObj.NewFileName 'to get new files new name into local variable
         Dim AudName As String = AddFormObj.NewPicName
         Try
-            TempFileName = Application.StartupPath & "\My audio\" & AudName
+            TempFileName = Application.StartupPath & "\My Audio\" & AudName
             ' Copy does not overwrite, so a name already in the folder throws and lands in the
             ' catch below.
             IO.File.Copy(AudFile, TempFileName) 'this is to copy files

@@ -32,9 +32,9 @@ Public Class MyVideoList
         If FileNumbers > 0 Then
             For C As Integer = 0 To FileNumbers - 1
                 TempCharName = fnames(C)
-                ' Keeps only the file name, e.g. "...\My Video\a.avi" becomes "a.avi"; with no
-                ' backslash, -1 + 1 = 0 keeps the whole string.
-                Strlocate = TempCharName.LastIndexOf("\")
+                ' Keeps only the file name, e.g. "...\My Video\a.avi" (Mono: "...\My Video/a.avi")
+                ' becomes "a.avi"; with no separator, -1 + 1 = 0 keeps the whole string.
+                Strlocate = TempCharName.LastIndexOf(Path.DirectorySeparatorChar)
                 TempCharName = TempCharName.Substring(Strlocate + 1)
                 ListBox1.Items.Add(TempCharName)
             Next
