@@ -197,6 +197,7 @@ Partial Public Class CalcAge
 
         Catch ex As Exception
             Me.Cursor = Cursors.Default
+            CursorStream.Close()
         End Try
 
 

@@ -146,6 +146,7 @@ Public Class Calendar
             myReaderCursor.Close()
         Catch ex As Exception
             Me.Cursor = Cursors.Default
+            msCursor.Close()
         End Try
     End Sub
     Private Sub DayChkBox_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DayChkBox.CheckedChanged

@@ -245,6 +245,7 @@ Public Class Clock
 
         Catch exp As Exception
             Me.Cursor = Cursors.Default
+            TmpFSCursor.Close()
         End Try
 
     End Sub

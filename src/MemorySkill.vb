@@ -506,6 +506,7 @@ Public Class MemorySkill
             StrIncursors.Close()
         Catch ex As Exception
             Me.Cursor = Cursors.Default
+            FileStrcursors.Close()
         End Try
 
     End Sub

@@ -311,6 +311,7 @@ need:
             curssr.Close()
         Catch ex As Exception
             Me.Cursor = Cursors.Default
+            CursorCookieId.Close()
         End Try
     End Sub
 

@@ -411,6 +411,7 @@ Public Class tictactoe
             MyStreamReader1.Close() 'closing  read in   stream
         Catch ex As Exception
             Me.Cursor = Cursors.Default
+            MyStream1.Close()
         End Try
     End Sub
 #End Region
