@@ -6,10 +6,10 @@ Public Class Clock
     ''' These bitmaps load when the form is constructed, so a missing file in the startup folder
     ''' stops the form from being created.
     ''' </summary>
-    Public MinuteP As New System.Drawing.Bitmap(Application.StartupPath & "\minute.bmp")
-    Public SecondP As New System.Drawing.Bitmap(Application.StartupPath & "\second.bmp")
-    Public HourP As New System.Drawing.Bitmap(Application.StartupPath & "\hour.bmp")
-    Public CenterP As New System.Drawing.Bitmap(Application.StartupPath & "\center.bmp")
+    Public MinuteP As New System.Drawing.Bitmap(Path.Combine(Application.StartupPath, "minute.bmp"))
+    Public SecondP As New System.Drawing.Bitmap(Path.Combine(Application.StartupPath, "second.bmp"))
+    Public HourP As New System.Drawing.Bitmap(Path.Combine(Application.StartupPath, "hour.bmp"))
+    Public CenterP As New System.Drawing.Bitmap(Path.Combine(Application.StartupPath, "center.bmp"))
     ''' <summary>
     ''' Off-screen frame, sized to match ClockI (376x376). Every drawing step rotates about its
     ''' centre, (188, 188).
@@ -80,14 +80,14 @@ Public Class Clock
             ' MinInc reaches 60 only on the tick before it wraps, so 6:55 is followed by
             ' "7:00:00". MinInc then becomes 5 and HourInc becomes 7.
             If MinInc = 60 Then
-                DispBTN.Text = HourInc + 1 & ":" & "00" & ":00"
+                DispBTN.Text = HourInc Mod 12 + 1 & ":" & "00" & ":00"
             Else
                 DispBTN.Text = HourInc & ":" & MinInc & ":00"
             End If
             MinInc = MinInc + 5
             If MinInc > 60 Then
                 MinInc = 5
-                HourInc = HourInc + 1
+                HourInc = HourInc Mod 12 + 1
             End If
         End If
 
