@@ -74,6 +74,8 @@ Partial Public Class CalcAge
             End If
             intYear = dtDate.Year
             intMonth = dtDate.Month
+            ' A birth day of the month still ahead leaves the current month unfinished.
+            If dtDate.Day < dd.Value Then intMonth = intMonth - 1
             'check to see if the birthday has passed in the current year,
             'and if not then decrement the current year by 1
             If intMonth < mm.Value Then
