@@ -70,6 +70,8 @@ Public Class MemorySkill
         AddHandler Pic31.Click, AddressOf Pic_Click
         AddHandler Pic32.Click, AddressOf Pic_Click
         'ADD PICTUREBOXES IN THE GROUPBOX
+        ' Removed first so that each Add puts its box at the end of Controls on every runtime.
+        PicBox.Controls.Clear()
         PicBox.Controls.Add(Pic32)
         PicBox.Controls.Add(Pic31)
         PicBox.Controls.Add(Pic30)
@@ -126,7 +128,7 @@ Public Class MemorySkill
         Next i
         'SET CURRENT PATH TO PICTURES FOLDER OF APPLICATION DIRECTORY
         CurrentPath = Application.StartupPath & "\Pictures"
-        fnames = Directory.GetFiles(Application.StartupPath & "\Pictures") 'GET THE PICTURE FILES IN THIS FOLDER
+        fnames = Directory.GetFiles(Path.Combine(Application.StartupPath, "Pictures")) 'GET THE PICTURE FILES IN THIS FOLDER
         FileNumbers = fnames.Length ' Count the pictures
         FillPictures() 'FILL UP THE PICTURE ARRAY WITH PICTURES 
 
