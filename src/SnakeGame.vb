@@ -51,7 +51,6 @@ Public Class SnakeGame
 
     Private Sub Snake_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Icon = New Icon(StartupPath & "\System Files\logo.ico")
-        Me.Icon = System.Drawing.Icon.FromHandle(New IntPtr(ExtractIcon(0, Application.ExecutablePath, 0)))
         Me.BackColor = BackCol
         Me.ClientSize = New Size(SPEL_WIDTH, SPEL_HEIGHT)
         ' Init runs first because it sets TempMSagent from the saved cookie.
