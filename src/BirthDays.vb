@@ -254,6 +254,7 @@ MP_Skip:
             sr_cursor.Close()
         Catch ex As System.Exception
             Me.Cursor = Cursors.Default
+            fs_cursor.Close()
         End Try
 
     End Sub

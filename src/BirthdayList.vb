@@ -199,6 +199,7 @@ Public Class BirthdayList
             STaBaTSAb.Close()
         Catch ex As Exception
             Cursor = Cursors.Default
+            FSaBaTSAb.Close()
         End Try
 
     End Sub
@@ -207,7 +208,7 @@ Public Class BirthdayList
 
     End Sub
 
-    Private Sub MnuHelp_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub MnuHelp_Click(sender As System.Object, e As System.EventArgs) Handles MnuHelp.Click
         Help.ShowHelp(Me, Application.StartupPath & "\evtelorhelp.chm")
 
     End Sub

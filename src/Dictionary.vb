@@ -47,7 +47,7 @@ Public Class Dictionary
             TextBox2.Text = CType(XML_data.Meaning(ListBox1.SelectedIndex), String)
             CtlAgent.speakAgent(TextBox2.Text)
             System.Threading.Thread.Sleep(1000)
-            PictureBox1.Image = Image.FromFile(FullPicname)
+            PictureBox1.Image = Image.FromFile(FullPicname.Replace("\"c, IO.Path.DirectorySeparatorChar))
         Catch ex As Exception
         End Try
     End Sub
@@ -240,6 +240,7 @@ Public Class Dictionary
             r2.Close()
         Catch ex As Exception
             Me.Cursor = Cursors.Default
+            Fs2.Close()
         End Try
     End Sub
 

@@ -221,6 +221,7 @@ Public Class MyAddressBook
             SR2.Close()
         Catch ex As Exception
             Me.Cursor = System.Windows.Forms.Cursors.Default
+            FS2.Close()
         End Try
     End Sub
 

@@ -190,6 +190,7 @@ Public Class VisualDictionary
             rr.Close()
         Catch ex As Exception
             Me.Cursor = Cursors.Default
+            Filep.Close()
         End Try
         
     End Sub
