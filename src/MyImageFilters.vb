@@ -114,9 +114,9 @@ Public Class MyImageFilters
 
                 Runtime.InteropServices.Marshal.WriteByte(ptr, 2, CByte(pixel))
 
-                ptr = ptr.ToInt32 + 3 '3 bytes per pixel (RGB buffer)
+                ptr = ptr.ToInt64 + 3 '3 bytes per pixel (RGB buffer)
             Next
-            ptr = ptr.ToInt32 + nOffset
+            ptr = ptr.ToInt64 + nOffset
 
         Next
 
@@ -162,9 +162,9 @@ Public Class MyImageFilters
                 If pixel < 0 Then pixel = 0
 
                 Runtime.InteropServices.Marshal.WriteByte(ptr, 0, CByte(pixel))
-                ptr = ptr.ToInt32 + 1
+                ptr = ptr.ToInt64 + 1
             Next
-            ptr = ptr.ToInt32 + nOffset
+            ptr = ptr.ToInt64 + nOffset
         Next
 
         b.UnlockBits(bmData)
@@ -194,9 +194,9 @@ Public Class MyImageFilters
 
                 Runtime.InteropServices.Marshal.WriteByte(ptr, 0, CByte(255 - Runtime.InteropServices.Marshal.ReadByte(ptr, 0)))
 
-                ptr = ptr.ToInt32 + 1
+                ptr = ptr.ToInt64 + 1
             Next
-            ptr = ptr.ToInt32 + nOffset
+            ptr = ptr.ToInt64 + nOffset
 
         Next
         b.UnlockBits(bmData)
@@ -238,9 +238,9 @@ Public Class MyImageFilters
                 Runtime.InteropServices.Marshal.WriteByte(ptr, 1, gray) 'Green
                 Runtime.InteropServices.Marshal.WriteByte(ptr, 2, gray) 'Red
 
-                ptr = ptr.ToInt32 + 3
+                ptr = ptr.ToInt64 + 3
             Next
-            ptr = ptr.ToInt32 + nOffset
+            ptr = ptr.ToInt64 + nOffset
         Next
 
         b.UnlockBits(bmData)
@@ -289,9 +289,9 @@ Public Class MyImageFilters
                 Runtime.InteropServices.Marshal.WriteByte(ptr, 1, CByte(Green))
                 Runtime.InteropServices.Marshal.WriteByte(ptr, 2, CByte(Red))
 
-                ptr = ptr.ToInt32 + 3
+                ptr = ptr.ToInt64 + 3
             Next
-            ptr = ptr.ToInt32 + nOffset
+            ptr = ptr.ToInt64 + nOffset
         Next
 
         b.UnlockBits(bmData)
@@ -343,10 +343,10 @@ Public Class MyImageFilters
                 Runtime.InteropServices.Marshal.WriteByte(ptr, 0, gammaBlue(Runtime.InteropServices.Marshal.ReadByte(ptr, 0)))
                 Runtime.InteropServices.Marshal.WriteByte(ptr, 1, gammaGreen(Runtime.InteropServices.Marshal.ReadByte(ptr, 1)))
                 Runtime.InteropServices.Marshal.WriteByte(ptr, 2, gammaRed(Runtime.InteropServices.Marshal.ReadByte(ptr, 2)))
-                ptr = ptr.ToInt32 + 3
+                ptr = ptr.ToInt64 + 3
             Next
 
-            ptr = ptr.ToInt32 + nOffset
+            ptr = ptr.ToInt64 + nOffset
 
         Next
 
@@ -1170,6 +1170,45 @@ Public Class MyImageFilters
 
     End Function
 
+#End Region
+
+#Region "Fill"
+    ''' <summary>
+    ''' Flood fill, as GDI's ExtFloodFill with FLOODFILLSURFACE: the area of pt's colour that
+    ''' touches pt (up, down, left or right) takes fillColor.
+    ''' </summary>
+    ''' <param name="b">bitmap to fill in place</param>
+    ''' <param name="pt">pixel inside the area</param>
+    ''' <param name="fillColor">new colour of the area</param>
+    ''' <returns>filled bitmap</returns>
+    Public Shared Function FloodFill(ByRef b As Bitmap, ByVal pt As Point, ByVal fillColor As Color) As Bitmap
+        If pt.X < 0 Or pt.Y < 0 Or pt.X >= b.Width Or pt.Y >= b.Height Then Return b
+
+        ' In 32bppArgb a pixel is one Integer and a row has no padding, as in OffsetFilter.
+        Dim bmData As Imaging.BitmapData = b.LockBits(New Rectangle(0, 0, b.Width, b.Height), Imaging.ImageLockMode.ReadWrite, Imaging.PixelFormat.Format32bppArgb)
+        Dim p(b.Width * b.Height - 1) As Integer
+        Marshal.Copy(bmData.Scan0, p, 0, p.Length)
+
+        Dim target As Integer = p(pt.Y * b.Width + pt.X)
+        Dim fill As Integer = fillColor.ToArgb()
+        Dim todo As New Stack(Of Integer)
+        If target <> fill Then todo.Push(pt.Y * b.Width + pt.X)
+        While todo.Count > 0
+            Dim i As Integer = todo.Pop()
+            If p(i) = target Then
+                p(i) = fill
+                If i Mod b.Width > 0 Then todo.Push(i - 1)
+                If i Mod b.Width < b.Width - 1 Then todo.Push(i + 1)
+                If i >= b.Width Then todo.Push(i - b.Width)
+                If i + b.Width < p.Length Then todo.Push(i + b.Width)
+            End If
+        End While
+
+        Marshal.Copy(p, 0, bmData.Scan0, p.Length)
+        b.UnlockBits(bmData)
+
+        Return b
+    End Function
 #End Region
 
 End Class
