@@ -49,6 +49,17 @@ Public Class ColorBook
     End Enum
 
     ''' <summary>
+    ''' The mouse handlers are attached here, after InitializeComponent has created Mainpic; adding
+    ''' Handles clauses as well would run each one twice.
+    ''' </summary>
+    Public Sub New()
+        InitializeComponent()
+        AddHandler Mainpic.MouseUp, AddressOf Mainpic_MouseUp
+        AddHandler Mainpic.MouseMove, AddressOf Mainpic_MouseMove
+        AddHandler Mainpic.MouseDown, AddressOf Mainpic_MouseDown
+    End Sub
+
+    ''' <summary>
     ''' Sleep blocks the UI thread so the character can finish its farewell before UnloadAgent
     ''' removes it.
     ''' </summary>
@@ -76,9 +87,10 @@ Public Class ColorBook
         FileIdx = 0
         ' The order of the files returned here decides picture numbering; FileIdx is an index into
         ' this array.
-        fnames = Directory.GetFiles(Application.StartupPath + "\ColorBook")
-        FileNumbers = fnames.Length - 1
-        For ltr As Integer = 1 To FileNumbers - 1
+        ' A forward slash: the names are handed to libgdiplus, which takes no backslash paths.
+        fnames = Directory.GetFiles(Application.StartupPath + "/ColorBook")
+        FileNumbers = fnames.Length
+        For ltr As Integer = 1 To FileNumbers
             ToolStripComboBox2.Items.Add(ltr)
         Next
         ' When 5 is among the items, this raises TextChanged, whose handler sets FileIdx to 4 and
@@ -102,6 +114,59 @@ Public Class ColorBook
         ' This replaces the blank MyImage and ImageGraphics with the picture at FileIdx.
         GetNextPic()
     End Sub
+
+    ''' <summary>
+    ''' A press starts a stroke at the pointer. FillFigures fills the area under it in MyImage with
+    ''' Myfillcolor at once.
+    ''' </summary>
+    Private Sub Mainpic_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
+        DrawFlag = True
+        MyOriginPoint = e.Location
+        MyOldPoint = e.Location
+        If SelectDrawing = DrawShapes.FillFigures Then
+            MyImageFilters.FloodFill(MyImage, e.Location, Myfillcolor)
+            Mainpic.Refresh()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Freehand draws from the last point with MyForeColor, and Spray scatters dots of Myfillcolor
+    ''' around the pointer, both into MyImage. Image shows FillPic in the dragged rectangle on the
+    ''' screen only. The pen and brush are built here, because the ones made in Load predate the
+    ''' colours and width.
+    ''' </summary>
+    Private Sub Mainpic_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs)
+        If Not DrawFlag Then Exit Sub
+        MyCurrentPoint = e.Location
+        If SelectDrawing = DrawShapes.Freehand Then
+            MyPen = New Pen(MyForeColor, MyDrawingWidth)
+            ImageGraphics.DrawLine(MyPen, MyOldPoint, MyCurrentPoint)
+        ElseIf SelectDrawing = DrawShapes.Spray Then
+            SprayBrush = New SolidBrush(Myfillcolor)
+            For i As Integer = 1 To 20
+                Dim angle As Double = Rnd() * 2 * Math.PI, radius As Double = Rnd() * MyDrawingWidth * 3
+                ImageGraphics.FillRectangle(SprayBrush, CInt(e.X + radius * Math.Cos(angle)), CInt(e.Y + radius * Math.Sin(angle)), 1, 1)
+            Next
+        End If
+        Mainpic.Refresh()
+        If SelectDrawing = DrawShapes.Image Then g.DrawImage(FillPic, DragRect())
+        MyOldPoint = MyCurrentPoint
+    End Sub
+
+    ''' <summary>
+    ''' Image stamps FillPic into the dragged rectangle of MyImage on release.
+    ''' </summary>
+    Private Sub Mainpic_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs)
+        If Not DrawFlag Then Exit Sub
+        DrawFlag = False
+        MyCurrentPoint = e.Location
+        If SelectDrawing = DrawShapes.Image Then ImageGraphics.DrawImage(FillPic, DragRect())
+        Mainpic.Refresh()
+    End Sub
+
+    Private Function DragRect() As Rectangle
+        Return Rectangle.FromLTRB(Math.Min(MyOriginPoint.X, MyCurrentPoint.X), Math.Min(MyOriginPoint.Y, MyCurrentPoint.Y), Math.Max(MyOriginPoint.X, MyCurrentPoint.X), Math.Max(MyOriginPoint.Y, MyCurrentPoint.Y))
+    End Function
 
     ''' <summary>
     ''' Shows picture fnames(FileIdx), scaled to 540 x 532, and gives ImageGraphics a new target.
@@ -406,14 +471,14 @@ Public Class ColorBook
 
     Private Sub ToolStripButton12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton12.Click
         ' The upper bound of Random.Next is exclusive. With FileNumbers = 10, the result is 0 to
-        ' 7.
-        FileIdx = rand.Next(0, FileNumbers - 2)
+        ' 9.
+        FileIdx = rand.Next(0, FileNumbers)
         GetNextPic()
 
     End Sub
 
     Private Sub AnyPictureToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AnyPictureToolStripMenuItem.Click
-        FileIdx = rand.Next(0, FileNumbers - 2)
+        FileIdx = rand.Next(0, FileNumbers)
         GetNextPic()
     End Sub
 
@@ -477,7 +542,8 @@ Public Class ColorBook
         Dim DotPosition As Integer
         Dim ImgFormat As System.Drawing.Imaging.ImageFormat = System.Drawing.Imaging.ImageFormat.Bmp
         Dim TempFile As String
-        SaveFileDialog1.InitialDirectory = Application.StartupPath + "\paintbox"
+        ' A forward slash: the chosen name goes to libgdiplus, which takes no backslash paths.
+        SaveFileDialog1.InitialDirectory = Application.StartupPath + "/PaintBox"
         If SaveFileDialog1.ShowDialog() <> DialogResult.Cancel Then
             TempFile = SaveFileDialog1.FileName
             DotPosition = TempFile.LastIndexOf(".")
@@ -553,7 +619,7 @@ Public Class ColorBook
     End Sub
 
     Private Sub ToolStripComboBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripComboBox2.Click
-        FileIdx = ToolStripComboBox2.SelectedItem
+        FileIdx = ToolStripComboBox2.SelectedItem - 1
         GetNextPic()
     End Sub
 

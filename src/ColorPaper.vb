@@ -112,6 +112,71 @@ Public Class ColorPaper
         MyPen = New Pen(MyBrush, MyDrawingWidth)
 
     End Sub
+    ''' <summary>
+    ''' A press starts a stroke at the pointer. FillFigures fills the area under it at once, in
+    ''' managed code: the GDI32 ExtFloodFill declared above can't be had off Windows.
+    ''' </summary>
+    Private Sub MainPic_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
+        DrawFlag = True
+        MyOriginPoint = e.Location
+        MyOldPoint = e.Location
+        MyCurrentPoint = e.Location
+        If SelectDrawing = DrawShapes.FillFigures Then
+            MyImageFilters.FloodFill(MyImage, e.Location, Myfillcolor)
+            MainPic.Refresh()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Freehand draws into MyImage from the last point. Line, Rectangle, Circle and Image are only
+    ''' shown on the screen surface g while dragging; MouseUp draws them into MyImage.
+    ''' </summary>
+    Private Sub MainPic_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs)
+        If Not DrawFlag Then Exit Sub
+        MyCurrentPoint = e.Location
+        If SelectDrawing = DrawShapes.Freehand Then
+            MyPen = New Pen(MyForeColor, MyDrawingWidth)
+            ImageGraphics.DrawLine(MyPen, MyOldPoint, MyCurrentPoint)
+            MainPic.Refresh()
+        ElseIf SelectDrawing <> DrawShapes.FillFigures Then
+            MainPic.Refresh()
+            DrawShape(g)
+        End If
+        MyOldPoint = MyCurrentPoint
+    End Sub
+
+    Private Sub MainPic_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs)
+        If Not DrawFlag Then Exit Sub
+        DrawFlag = False
+        MyCurrentPoint = e.Location
+        If SelectDrawing <> DrawShapes.Freehand And SelectDrawing <> DrawShapes.FillFigures Then
+            DrawShape(ImageGraphics)
+        End If
+        MainPic.Refresh()
+    End Sub
+
+    ''' <summary>
+    ''' Draws the Line, Rectangle, Circle or Image from MyOriginPoint to MyCurrentPoint. The pen and
+    ''' brush are built here, because the ones made in Load predate the colours and width.
+    ''' </summary>
+    Private Sub DrawShape(ByVal gr As Graphics)
+        Dim r As Rectangle = Rectangle.FromLTRB(Math.Min(MyOriginPoint.X, MyCurrentPoint.X), Math.Min(MyOriginPoint.Y, MyCurrentPoint.Y), Math.Max(MyOriginPoint.X, MyCurrentPoint.X), Math.Max(MyOriginPoint.Y, MyCurrentPoint.Y))
+        MyPen = New Pen(MyForeColor, MyDrawingWidth)
+        MyBrush = New SolidBrush(Myfillcolor)
+        Select Case SelectDrawing
+            Case DrawShapes.Line
+                gr.DrawLine(MyPen, MyOriginPoint, MyCurrentPoint)
+            Case DrawShapes.Rectangle
+                gr.FillRectangle(MyBrush, r)
+                gr.DrawRectangle(MyPen, r)
+            Case DrawShapes.Circle
+                gr.FillEllipse(MyBrush, r)
+                gr.DrawEllipse(MyPen, r)
+            Case DrawShapes.Image
+                gr.DrawImage(FillPic, r)
+        End Select
+    End Sub
+
     Private Sub cpBTNred_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cpBTNred.Click
         ' set myforecolor to red
         MyForeColor = Color.Red
@@ -358,7 +423,8 @@ Public Class ColorPaper
         Dim MyFileName As String ' hold the file name
         Dim result As DialogResult
         'start in the paintbox folder
-        SaveFileDialog1.InitialDirectory = Application.StartupPath & "\paintbox"
+        ' A forward slash: the chosen name goes to libgdiplus, which takes no backslash paths.
+        SaveFileDialog1.InitialDirectory = Application.StartupPath & "/PaintBox"
 
         'show it 
         result = SaveFileDialog1.ShowDialog

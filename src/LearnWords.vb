@@ -468,7 +468,7 @@ Public Class LearnWords
     ''' dialog.
     ''' </summary>
     Private Sub mAddPics_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mAddPics.Click
-        Dim DlgPictures As New AddPicFiles
+        Dim DlgPictures As New AddPictures
         If DlgPictures.ShowDialog = DialogResult.Cancel Then Exit Sub
         Dim NewPictureName As String = DlgPictures.NewFileName
         Dim CFilename As String = DlgPictures.NewPicName

@@ -511,10 +511,10 @@ Public Class MemorySkill
     End Sub
 
     Private Sub mAddPic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim TempStr As AddFiles
+        Dim TempStr As AddPictures
         Dim AnsNum As DialogResult
         Dim NewPicName, NewFileName As String
-        TempStr = New AddFiles
+        TempStr = New AddPictures
         AnsNum = TempStr.ShowDialog()
         If AnsNum = Windows.Forms.DialogResult.Cancel Then  'IF CANCELD
             ' With no pictures the game cannot be filled, so cancelling here closes the form.

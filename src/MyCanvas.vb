@@ -113,6 +113,59 @@ Partial Public Class MyCanvas
 
     End Sub
 
+    ''' <summary>
+    ''' A press starts a stroke at the pointer. FillFigures fills the area under it in MyImage with
+    ''' Myfillcolor at once.
+    ''' </summary>
+    Private Sub Mainpic_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
+        DrawFlag = True
+        MyOriginPoint = e.Location
+        MyOldPoint = e.Location
+        If SelectDrawing = DrawShapes.FillFigures Then
+            MyImageFilters.FloodFill(MyImage, e.Location, Myfillcolor)
+            Mainpic.Refresh()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Freehand draws from the last point with MyForeColor, and Spray scatters dots of Myfillcolor
+    ''' around the pointer, both into MyImage. Image shows FillPic in the dragged rectangle on the
+    ''' screen only. The pen and brush are built here, because the ones made in Load predate the
+    ''' colours and width.
+    ''' </summary>
+    Private Sub Mainpic_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs)
+        If Not DrawFlag Then Exit Sub
+        MyCurrentPoint = e.Location
+        If SelectDrawing = DrawShapes.Freehand Then
+            MyPen = New Pen(MyForeColor, MyDrawingWidth)
+            ImageGraphics.DrawLine(MyPen, MyOldPoint, MyCurrentPoint)
+        ElseIf SelectDrawing = DrawShapes.Spray Then
+            SprayBrush = New SolidBrush(Myfillcolor)
+            For i As Integer = 1 To 20
+                Dim angle As Double = Rnd() * 2 * Math.PI, radius As Double = Rnd() * MyDrawingWidth * 3
+                ImageGraphics.FillRectangle(SprayBrush, CInt(e.X + radius * Math.Cos(angle)), CInt(e.Y + radius * Math.Sin(angle)), 1, 1)
+            Next
+        End If
+        Mainpic.Refresh()
+        If SelectDrawing = DrawShapes.Image Then g.DrawImage(FillPic, DragRect())
+        MyOldPoint = MyCurrentPoint
+    End Sub
+
+    ''' <summary>
+    ''' Image stamps FillPic into the dragged rectangle of MyImage on release.
+    ''' </summary>
+    Private Sub Mainpic_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs)
+        If Not DrawFlag Then Exit Sub
+        DrawFlag = False
+        MyCurrentPoint = e.Location
+        If SelectDrawing = DrawShapes.Image Then ImageGraphics.DrawImage(FillPic, DragRect())
+        Mainpic.Refresh()
+    End Sub
+
+    Private Function DragRect() As Rectangle
+        Return Rectangle.FromLTRB(Math.Min(MyOriginPoint.X, MyCurrentPoint.X), Math.Min(MyOriginPoint.Y, MyCurrentPoint.Y), Math.Max(MyOriginPoint.X, MyCurrentPoint.X), Math.Max(MyOriginPoint.Y, MyCurrentPoint.Y))
+    End Function
+
     Private Sub Init()
 
         ' OpenOrCreate makes an empty file if none exists, so ReadLine then returns Nothing and
@@ -315,7 +368,8 @@ Partial Public Class MyCanvas
         Dim index As Integer
 
         ' The dialog opens in the paintbox folder under the program's start folder.
-        SaveFileDialog1.InitialDirectory = Application.StartupPath + "\paintbox"
+        ' A forward slash: the chosen name goes to libgdiplus, which takes no backslash paths.
+        SaveFileDialog1.InitialDirectory = Application.StartupPath + "/PaintBox"
 
         If SaveFileDialog1.ShowDialog <> Windows.Forms.DialogResult.Cancel Then
             FileName = SaveFileDialog1.FileName
@@ -344,14 +398,15 @@ Partial Public Class MyCanvas
         'the kit
         SelectTools = DrawTools.Painting
 
-        ButtonKit1.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Canvas\icons\icon1.ico")
-        ButtonKit2.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Canvas\icons\icon4.ico")
-        ButtonKit3.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Canvas\icons\icon2.png")
-        ButtonKit4.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Canvas\icons\icon3.ico")
-        ButtonKit5.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Canvas\icons\icon5.png")
-        ButtonKit6.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Canvas\icons\icon6.png")
-        ButtonKit7.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Canvas\icons\icon7.png")
-        ButtonKit8.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Canvas\icons\icon8.png")
+        ' Forward slashes: libgdiplus, which loads the pictures, takes no backslash paths.
+        ButtonKit1.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "/Canvas/icons/icon1.ico")
+        ButtonKit2.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "/Canvas/icons/icon4.ico")
+        ButtonKit3.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "/Canvas/icons/icon2.png")
+        ButtonKit4.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "/Canvas/icons/icon3.ico")
+        ButtonKit5.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "/Canvas/icons/icon5.png")
+        ButtonKit6.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "/Canvas/icons/icon6.png")
+        ButtonKit7.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "/Canvas/icons/icon7.png")
+        ButtonKit8.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "/Canvas/icons/icon8.png")
 
         ButtonKit1.visible = True
         ButtonKit2.visible = True
@@ -381,22 +436,22 @@ Partial Public Class MyCanvas
         'Background now
         SelectTools = DrawTools.Background
 
-        ButtonKit1.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Canvas\Backgrounds\bg1.bmp")
-        ButtonKit2.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Canvas\Backgrounds\bg2.bmp")
-        ButtonKit3.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Canvas\Backgrounds\bg3.bmp")
-        ButtonKit4.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Canvas\Backgrounds\bg4.bmp")
-        ButtonKit5.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Canvas\Backgrounds\bg5.bmp")
-        ButtonKit6.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Canvas\Backgrounds\bg6.bmp")
-        ButtonKit7.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Canvas\Backgrounds\bg7.bmp")
-        ButtonKit8.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Canvas\Backgrounds\bg8.bmp")
-        ButtonKit9.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Canvas\Backgrounds\bg9.bmp")
-        ButtonKit10.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Canvas\Backgrounds\bg10.bmp")
-        ButtonKit11.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Canvas\Backgrounds\bg11.bmp")
-        ButtonKit12.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Canvas\Backgrounds\bg12.bmp")
-        ButtonKit13.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Canvas\Backgrounds\bg13.bmp")
-        ButtonKit14.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Canvas\Backgrounds\bg14.bmp")
-        ButtonKit15.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Canvas\Backgrounds\bg15.bmp")
-        ButtonKit16.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Canvas\Backgrounds\bg16.bmp")
+        ButtonKit1.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "/Canvas/Backgrounds/bg1.bmp")
+        ButtonKit2.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "/Canvas/Backgrounds/bg2.bmp")
+        ButtonKit3.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "/Canvas/Backgrounds/bg3.bmp")
+        ButtonKit4.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "/Canvas/Backgrounds/bg4.bmp")
+        ButtonKit5.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "/Canvas/Backgrounds/bg5.bmp")
+        ButtonKit6.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "/Canvas/Backgrounds/bg6.bmp")
+        ButtonKit7.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "/Canvas/Backgrounds/bg7.bmp")
+        ButtonKit8.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "/Canvas/Backgrounds/bg8.bmp")
+        ButtonKit9.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "/Canvas/Backgrounds/bg9.bmp")
+        ButtonKit10.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "/Canvas/Backgrounds/bg10.bmp")
+        ButtonKit11.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "/Canvas/Backgrounds/bg11.bmp")
+        ButtonKit12.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "/Canvas/Backgrounds/bg12.bmp")
+        ButtonKit13.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "/Canvas/Backgrounds/bg13.bmp")
+        ButtonKit14.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "/Canvas/Backgrounds/bg14.bmp")
+        ButtonKit15.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "/Canvas/Backgrounds/bg15.bmp")
+        ButtonKit16.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "/Canvas/Backgrounds/bg16.bmp")
 
         ButtonKit1.visible = True
         ButtonKit2.visible = True
@@ -424,18 +479,18 @@ Partial Public Class MyCanvas
         'Shapes now
         SelectTools = DrawTools.Shapes
 
-        ButtonKit1.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Canvas\shapes\line.bmp")
-        ButtonKit2.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Canvas\shapes\triangle.png")
-        ButtonKit3.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Canvas\shapes\circle.png")
-        ButtonKit4.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Canvas\shapes\diamond.png")
-        ButtonKit5.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Canvas\shapes\Pentagon.png")
-        ButtonKit6.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Canvas\shapes\oval.png")
-        ButtonKit7.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Canvas\shapes\rectangle.png")
-        ButtonKit8.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Canvas\shapes\square.png")
+        ButtonKit1.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "/Canvas/shapes/line.bmp")
+        ButtonKit2.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "/Canvas/shapes/triangle.png")
+        ButtonKit3.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "/Canvas/shapes/circle.png")
+        ButtonKit4.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "/Canvas/shapes/diamond.png")
+        ButtonKit5.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "/Canvas/shapes/Pentagon.png")
+        ButtonKit6.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "/Canvas/shapes/oval.png")
+        ButtonKit7.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "/Canvas/shapes/rectangle.png")
+        ButtonKit8.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "/Canvas/shapes/square.png")
 
-        ButtonKit9.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Canvas\shapes\Hexagon.bmp")
-        ButtonKit10.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Canvas\shapes\Octgon.bmp")
-        ButtonKit11.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Canvas\shapes\Parallel.bmp")
+        ButtonKit9.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "/Canvas/shapes/Hexagon.bmp")
+        ButtonKit10.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "/Canvas/shapes/Octgon.bmp")
+        ButtonKit11.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "/Canvas/shapes/Parallel.bmp")
 
         ButtonKit1.visible = True
         ButtonKit2.visible = True
@@ -523,7 +578,6 @@ Partial Public Class MyCanvas
     Private Sub ButtonKit4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonKit4.Click
         'Image
         If SelectTools = DrawTools.Painting Then
-            SelectDrawing = DrawShapes.Image
             ' On Cancel, FillPic keeps whatever it held before, which may be the last background
             ' picked. A file that is not a valid image makes FromFile throw.
             If OpenFileDialog1.ShowDialog <> Windows.Forms.DialogResult.Cancel Then

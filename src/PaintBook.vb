@@ -83,7 +83,8 @@ Public Class PaintBook
 
         ' GetFiles returns every file in the folder in no guaranteed order. A file that is not an
         ' image is only rejected later, when GetNextPic fails to load it.
-        fnames = Directory.GetFiles(Application.StartupPath & "\PaintBox")
+        ' A forward slash: the names are handed to libgdiplus, which takes no backslash paths.
+        fnames = Directory.GetFiles(Application.StartupPath & "/PaintBox")
         'Counting files in the Paint Box folder and adding to go to picture
         FileNumbers = fnames.Length
         ' Combo entries are the 1-based picture numbers 1..FileNumbers.
@@ -118,6 +119,59 @@ Public Class PaintBook
         GetNextPic()
 
     End Sub
+
+    ''' <summary>
+    ''' A press starts a stroke at the pointer. FillFigures fills the area under it in MyImage with
+    ''' Myfillcolor at once.
+    ''' </summary>
+    Private Sub Mainpic_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
+        DrawFlag = True
+        MyOriginPoint = e.Location
+        MyOldPoint = e.Location
+        If SelectDrawing = DrawShapes.FillFigures Then
+            MyImageFilters.FloodFill(MyImage, e.Location, Myfillcolor)
+            Mainpic.Refresh()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Freehand draws from the last point with MyForeColor, and Spray scatters dots of Myfillcolor
+    ''' around the pointer, both into MyImage. Image shows FillPic in the dragged rectangle on the
+    ''' screen only. The pen and brush are built here, because the ones made in Load predate the
+    ''' colours and width.
+    ''' </summary>
+    Private Sub Mainpic_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs)
+        If Not DrawFlag Then Exit Sub
+        MyCurrentPoint = e.Location
+        If SelectDrawing = DrawShapes.Freehand Then
+            MyPen = New Pen(MyForeColor, MyDrawingWidth)
+            ImageGraphics.DrawLine(MyPen, MyOldPoint, MyCurrentPoint)
+        ElseIf SelectDrawing = DrawShapes.Spray Then
+            SprayBrush = New SolidBrush(Myfillcolor)
+            For i As Integer = 1 To 20
+                Dim angle As Double = Rnd() * 2 * Math.PI, radius As Double = Rnd() * MyDrawingWidth * 3
+                ImageGraphics.FillRectangle(SprayBrush, CInt(e.X + radius * Math.Cos(angle)), CInt(e.Y + radius * Math.Sin(angle)), 1, 1)
+            Next
+        End If
+        Mainpic.Refresh()
+        If SelectDrawing = DrawShapes.Image Then g.DrawImage(FillPic, DragRect())
+        MyOldPoint = MyCurrentPoint
+    End Sub
+
+    ''' <summary>
+    ''' Image stamps FillPic into the dragged rectangle of MyImage on release.
+    ''' </summary>
+    Private Sub Mainpic_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs)
+        If Not DrawFlag Then Exit Sub
+        DrawFlag = False
+        MyCurrentPoint = e.Location
+        If SelectDrawing = DrawShapes.Image Then ImageGraphics.DrawImage(FillPic, DragRect())
+        Mainpic.Refresh()
+    End Sub
+
+    Private Function DragRect() As Rectangle
+        Return Rectangle.FromLTRB(Math.Min(MyOriginPoint.X, MyCurrentPoint.X), Math.Min(MyOriginPoint.Y, MyCurrentPoint.Y), Math.Max(MyOriginPoint.X, MyCurrentPoint.X), Math.Max(MyOriginPoint.Y, MyCurrentPoint.Y))
+    End Function
 
     Private Sub GetNextPic()
         ' With no files in PaintBox there is nothing to colour, so the form says goodbye and
@@ -506,7 +560,8 @@ Public Class PaintBook
         Dim ImgFormat As ImageFormat = Imaging.ImageFormat.Bmp
         Dim FileName As String
         Dim i As Integer
-        SaveFileDialog1.InitialDirectory = Application.StartupPath & "\paintbox"
+        ' A forward slash: the chosen name goes to libgdiplus, which takes no backslash paths.
+        SaveFileDialog1.InitialDirectory = Application.StartupPath & "/PaintBox"
         If SaveFileDialog1.ShowDialog <> Windows.Forms.DialogResult.Cancel Then
             FileName = SaveFileDialog1.FileName
             ' Any extension is replaced by .bmp to match the save format. For example,
@@ -556,7 +611,7 @@ Public Class PaintBook
             End Try
             ' The list is re-read so the navigation buttons can reach the new file. Its index
             ' depends on GetFiles order.
-            fnames = Directory.GetFiles(Application.StartupPath & "\PaintBox")
+            fnames = Directory.GetFiles(Application.StartupPath & "/PaintBox")
             FileNumbers = fnames.Length
         End If
     End Sub

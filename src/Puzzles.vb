@@ -53,7 +53,8 @@ Partial Public Class Puzzles
         PicClip.Cols = 2
         ' Every file in the folder is listed, not only images; unreadable ones are caught when
         ' they are loaded.
-        fnames = Directory.GetFiles(Application.StartupPath & "\Puzzles")
+        ' A forward slash: the names are handed to libgdiplus, which takes no backslash paths.
+        fnames = Directory.GetFiles(Application.StartupPath & "/Puzzles")
 
         g = PicBox.CreateGraphics()
         MyImage = New Bitmap(380, 472)
@@ -220,6 +221,51 @@ Partial Public Class Puzzles
     End Sub
 
 
+    ''' <summary>
+    ''' Draws the cells into MyImage in the order of Pictures, cell i at place i of the Rows x Cols
+    ''' grid, left to right then top to bottom. PicRect keeps each place for the mouse handlers.
+    ''' </summary>
+    Private Sub PicClipDisplay()
+        Dim w As Integer = MyImage.Width \ PicClip.Cols
+        Dim h As Integer = MyImage.Height \ PicClip.Rows
+        ImageGraphics.Clear(Color.White)
+        For i As Integer = 0 To NumControls - 1
+            PicRect(i) = New Rectangle((i Mod PicClip.Cols) * w, (i \ PicClip.Cols) * h, w, h)
+            ImageGraphics.DrawImage(Pictures(i), PicRect(i))
+        Next
+        PicBox.Refresh()
+    End Sub
+
+    ''' <summary>
+    ''' Picks up the cell under the pointer; PicBox_MouseMove shows it while it is dragged.
+    ''' </summary>
+    Private Sub PicBox_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
+        For i As Integer = 0 To NumControls - 1
+            If PicRect(i).Contains(e.Location) Then
+                MouseDownIdx = i
+                MouseDownPic = Pictures(i)
+                DragFlag = True
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Dropping the cell on another one swaps the two.
+    ''' </summary>
+    Private Sub PicBox_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs)
+        If Not DragFlag Then Exit Sub
+        DragFlag = False
+        For i As Integer = 0 To NumControls - 1
+            If PicRect(i).Contains(e.Location) Then
+                MouseUpIdx = i
+                MouseUpPic = Pictures(i)
+                Pictures(MouseUpIdx) = MouseDownPic
+                Pictures(MouseDownIdx) = MouseUpPic
+            End If
+        Next
+        PicClipDisplay()
+    End Sub
+
     Private Sub PicBox_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PicBox.MouseMove
         ' Draw the current bitmap
         If DragFlag Then
@@ -231,7 +277,7 @@ Partial Public Class Puzzles
 
     Private Sub mAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mAdd.Click
         'Add new pictures clips to the original DB
-        Dim AddForm As New AddPicFiles
+        Dim AddForm As New AddPictures
         If AddForm.ShowDialog() <> Windows.Forms.DialogResult.Cancel Then
             ' Read the file name
             Dim FileName As String
@@ -255,7 +301,7 @@ Partial Public Class Puzzles
                 Return
             End Try
             ' Reread the folder so Next and Prev can pick the new file.
-            fnames = Directory.GetFiles(Application.StartupPath & "\Puzzles")
+            fnames = Directory.GetFiles(Application.StartupPath & "/Puzzles")
             FileNumbers = fnames.Length
         ElseIf FileNumbers = 0 Then
             CtlAgent.speakAgent("Bye Bye Copy the pictures and come back soon")

@@ -313,7 +313,7 @@ Public Class WorldAround
         Dim TempFile As String
 
 
-        Dim ctl As New AddPicFiles
+        Dim ctl As New AddPictures
 
         If ctl.ShowDialog <> Windows.Forms.DialogResult.Cancel Then
 
@@ -392,7 +392,8 @@ Public Class WorldAround
             g = MainPic.CreateGraphics()
 
             'Load the current file from list box
-            TempImage = New Bitmap(Bitmap.FromFile(Application.StartupPath + "\Worldaround\" + PicName))
+            ' Forward slashes: libgdiplus, which loads the pictures, takes no backslash paths.
+            TempImage = New Bitmap(Bitmap.FromFile(Application.StartupPath + "/Worldaround/" + PicName))
 
             'Copy the file to our bitmap that's 416 x 368
             MyImage = New Bitmap(TempImage, 416, 368)
@@ -410,8 +411,8 @@ Public Class WorldAround
             Button1.Text = PicName.Substring(0, Pos)
 
             ' This raises SelectedIndexChanged only when the index actually changes. With
-            ' SpeakFlag set, that speaks the first item and loads its thumbnail.
-            ListBox1.SelectedIndex = 0
+            ' SpeakFlag set, that speaks the shown item and loads its thumbnail.
+            ListBox1.SelectedIndex = FileIdx
 
         End If
     End Sub
@@ -441,7 +442,7 @@ Public Class WorldAround
             g = MainPic.CreateGraphics()
 
             'Load the current file from list box
-            TempImage = New Bitmap(Bitmap.FromFile(Application.StartupPath + "\Worldaround\" + PicName))
+            TempImage = New Bitmap(Bitmap.FromFile(Application.StartupPath + "/Worldaround/" + PicName))
 
             'Copy the file to our bitmap that's 416 x 368
             MyImage = New Bitmap(TempImage, 416, 368)
@@ -456,7 +457,7 @@ Public Class WorldAround
             Pos = PicName.IndexOf(".")
             Button1.Text = PicName.Substring(0, Pos)
 
-            ListBox1.SelectedIndex = 0
+            ListBox1.SelectedIndex = FileIdx
 
         End If
 
@@ -488,7 +489,7 @@ Public Class WorldAround
             g = MainPic.CreateGraphics()
 
             'Load the current file from list box
-            TempImage = New Bitmap(Bitmap.FromFile(Application.StartupPath + "\Worldaround\" + PicName))
+            TempImage = New Bitmap(Bitmap.FromFile(Application.StartupPath + "/Worldaround/" + PicName))
 
             'Copy the file to our bitmap that's 416 x 368
             MyImage = New Bitmap(TempImage, 416, 368)
@@ -532,7 +533,8 @@ Public Class WorldAround
         Dim fileName As String
         Dim i As Integer
 
-        SaveFileDialog1.InitialDirectory = Application.StartupPath + "\Worldaround"
+        ' A forward slash: the chosen name goes to libgdiplus, which takes no backslash paths.
+        SaveFileDialog1.InitialDirectory = Application.StartupPath + "/Worldaround"
 
 
         If SaveFileDialog1.ShowDialog <> Windows.Forms.DialogResult.Cancel Then
@@ -639,7 +641,7 @@ Public Class WorldAround
             FindPicFile(CurrOption, SelectedItem)
             Button2.Enabled = True
 
-            PictureBox1.Image = Bitmap.FromFile(Application.StartupPath + "\Worldaround\" + PicName)
+            PictureBox1.Image = Bitmap.FromFile(Application.StartupPath + "/Worldaround/" + PicName)
 
         End If
 
@@ -697,7 +699,7 @@ Public Class WorldAround
             TempStr = ListBox1.Items.Item(0)
             FindPicFile(CurrOption, TempStr)
 
-            PictureBox1.Image = Bitmap.FromFile(Application.StartupPath + "\Worldaround\" + PicName)
+            PictureBox1.Image = Bitmap.FromFile(Application.StartupPath + "/Worldaround/" + PicName)
             Button1.Enabled = True
             MainPic.Enabled = True
             Button3.Enabled = True
@@ -787,9 +789,42 @@ Public Class WorldAround
         DownFlag = True
 
         ' FillPic holds the picture that is drawn over MainPic.
-        FillPic = Bitmap.FromFile(Application.StartupPath + "\Worldaround\" + PicName)
+        FillPic = Bitmap.FromFile(Application.StartupPath + "/Worldaround/" + PicName)
 
     End Sub
+
+    ''' <summary>
+    ''' Once Draw has loaded FillPic (DownFlag set), a drag stamps it into the dragged rectangle:
+    ''' shown on the screen while dragging, drawn into MyImage on release.
+    ''' </summary>
+    Private Sub MainPic_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
+        If Not DownFlag Then Exit Sub
+        DrawFlag = True
+        MyOriginPoint = e.Location
+        MyCurrentPoint = e.Location
+    End Sub
+
+    Private Sub MainPic_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs)
+        If Not DrawFlag Then Exit Sub
+        MyCurrentPoint = e.Location
+        MainPic.Refresh()
+        g.DrawImage(FillPic, DragRect())
+    End Sub
+
+    Private Sub MainPic_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs)
+        If Not DrawFlag Then Exit Sub
+        DrawFlag = False
+        MyCurrentPoint = e.Location
+        ' MainPic stretches MyImage over its client area, so the rectangle is scaled to the picture.
+        Dim r As Rectangle = DragRect()
+        Dim sx As Double = MyImage.Width / MainPic.ClientSize.Width, sy As Double = MyImage.Height / MainPic.ClientSize.Height
+        ImageGraphics.DrawImage(FillPic, New Rectangle(CInt(r.X * sx), CInt(r.Y * sy), CInt(r.Width * sx), CInt(r.Height * sy)))
+        MainPic.Refresh()
+    End Sub
+
+    Private Function DragRect() As Rectangle
+        Return Rectangle.FromLTRB(Math.Min(MyOriginPoint.X, MyCurrentPoint.X), Math.Min(MyOriginPoint.Y, MyCurrentPoint.Y), Math.Max(MyOriginPoint.X, MyCurrentPoint.X), Math.Max(MyOriginPoint.Y, MyCurrentPoint.Y))
+    End Function
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
 
@@ -804,7 +839,7 @@ Public Class WorldAround
 
         g = MainPic.CreateGraphics()
 
-        TempImage = New Bitmap(Bitmap.FromFile(Application.StartupPath + "\Worldaround\" + OriginalPic))
+        TempImage = New Bitmap(Bitmap.FromFile(Application.StartupPath + "/Worldaround/" + OriginalPic))
 
         ' Rescaled to 416 x 368 to match MainPic, as when the picture is first loaded.
         MyImage = New Bitmap(TempImage, 416, 368)
@@ -953,7 +988,7 @@ Public Class WorldAround
         SpeakFlag = False
 
         CurrOption = "partsofbody"
-        PopulateListBox("partofbody")
+        PopulateListBox("partsofbody")
 
         GetNextPic()
         SpeakFlag = True

@@ -39,7 +39,8 @@ Public Class photoalbum
         Me.Icon = New Icon(Application.StartupPath & "\System Files\logo.ico")
         ' Every file in the Album folder is listed, not only pictures. Files that are not images
         ' are reported when they are opened.
-        fnames = System.IO.Directory.GetFiles(Application.StartupPath & "\Album")
+        ' A forward slash: the names are handed to libgdiplus, which takes no backslash paths.
+        fnames = System.IO.Directory.GetFiles(Application.StartupPath & "/Album")
         FileNumbers = fnames.Length
         ' Init must run before the agent loads, because it reads the agent name from the cookie
         ' file.
@@ -184,7 +185,7 @@ Public Class photoalbum
     Private Sub mAddPic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mAddPic.Click
         Dim NewFileName, FilePath As String
 
-        Dim MyPicForm As AddPicFiles = New AddPicFiles
+        Dim MyPicForm As AddPictures = New AddPictures
         ' Any result other than Cancel is taken as acceptance of the chosen picture.
         If MyPicForm.ShowDialog() <> DialogResult.Cancel Then
             NewFileName = MyPicForm.NewFileName
@@ -214,7 +215,7 @@ Public Class photoalbum
 
             ' The folder is listed again so the new file joins the sequence. FileIdx is left
             ' unchanged, and the picture shown is the source file rather than the album copy.
-            fnames = System.IO.Directory.GetFiles(Application.StartupPath & "\Album")
+            fnames = System.IO.Directory.GetFiles(Application.StartupPath & "/Album")
             FileNumbers = fnames.Length
             MainPic.Image = Image.FromFile(NewFileName)
             mEffects.Enabled = True
@@ -433,20 +434,20 @@ Public Class photoalbum
     Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
         Dim NewFileName As String
         Dim MyPlayForm As GetSoundFiles = New GetSoundFiles
-        If mPlay.Text = "Play Music - Off" Then
+        If mPlay.Text = "Play Music - On" Then
             If MyPlayForm.ShowDialog() <> DialogResult.Cancel Then
                 NewFileName = MyPlayForm.NewFileName
                 If NewFileName <> Nothing Then
                     AxMMControl1.FileName = NewFileName
                     AxMMControl1.Command = "Open"
                     AxMMControl1.Command = "Play"
-                    mPlay.Text = "Play Music - On"
+                    mPlay.Text = "Play Music - Off"
                 End If
             End If
         Else
             AxMMControl1.Command = "stop"
             AxMMControl1.Command = "Close"
-            mPlay.Text = "Play Music - Off"
+            mPlay.Text = "Play Music - On"
         End If
     End Sub
 

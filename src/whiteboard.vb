@@ -73,6 +73,28 @@ Public Class whiteboard
         ' Width 3 matches the pen width combo's initial text of 3.
         MyDrawingWidth = 3
     End Sub
+    ''' <summary>
+    ''' The board draws freehand only: each move draws from the last point into MyImage with
+    ''' MyForeColor at MyDrawingWidth.
+    ''' </summary>
+    Private Sub Mainpic_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
+        DrawFlag = True
+        MyOriginPoint = e.Location
+        MyOldPoint = e.Location
+    End Sub
+
+    Private Sub Mainpic_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs)
+        If Not DrawFlag Then Exit Sub
+        MyCurrentPoint = e.Location
+        ImageGraphics.DrawLine(New Pen(MyForeColor, MyDrawingWidth), MyOldPoint, MyCurrentPoint)
+        Mainpic.Refresh()
+        MyOldPoint = MyCurrentPoint
+    End Sub
+
+    Private Sub Mainpic_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs)
+        DrawFlag = False
+    End Sub
+
     Private Sub GetNewCursor()
         Dim MyCursor As New MyCursors
         CtlAgent.speakAgent("Let me get you cursors")
