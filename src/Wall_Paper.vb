@@ -31,7 +31,8 @@ Public Class Wall_Paper
         End If
     End Sub
     Private Sub set_wall()
-        Dim path As String = System.Windows.Forms.Application.StartupPath & "\myNewWallpaper.bmp"
+        ' A forward slash: the picture is saved through libgdiplus, which takes no backslash paths.
+        Dim path As String = System.Windows.Forms.Application.StartupPath & "/myNewWallpaper.bmp"
         MsgBox(path)
 
         If pb_image.Image Is Nothing Then Exit Sub
@@ -41,8 +42,11 @@ Public Class Wall_Paper
         pb_image.Image.Save(path, System.Drawing.Imaging.ImageFormat.Bmp)
 
         ' Change the wallpaper. 
-
-        SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, path, SPIF_UPDATEINIFILE)
+        ' user32 can't be had off Windows: there the call fails and the saved picture stays.
+        Try
+            SystemParametersInfo(SPI_SETDESKWALLPAPER, 0, path, SPIF_UPDATEINIFILE)
+        Catch ex As TypeLoadException
+        End Try
     End Sub
 
 
