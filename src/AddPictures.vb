@@ -29,8 +29,8 @@ Public Class AddPictures
         If OpenFileDialog1.ShowDialog <> System.Windows.Forms.DialogResult.Cancel Then
             Filename = OpenFileDialog1.FileName
             PicName = Filename
-            ' With no backslash this is -1, so the whole name is kept.
-            Dim i As Integer = PicName.LastIndexOf("\")
+            ' With no backslash or slash (Linux's separator) this is -1, so the whole name is kept.
+            Dim i As Integer = PicName.LastIndexOfAny("\/".ToCharArray())
             PicName = PicName.Substring(i + 1)
             TextBox1.Text = PicName
             ' Drops the last four characters, the dot and three-letter extension the filter

@@ -177,6 +177,7 @@ Public Class CatchAlphabets
         Catch ex As Exception
             'If can't load good cursor for reason such as file doesn't exit (user delete accidentally) then load default cursor
             Me.Cursor = Cursors.Default
+            FSForCursor.Close()
         End Try
     End Sub
 

@@ -136,6 +136,7 @@ Public Class IdentifyAlphabets
             myReader1.Close()
         Catch ex As Exception
             Me.Cursor = Cursors.Default
+            myCursorCookieFile.Close()
         End Try
     End Sub
 

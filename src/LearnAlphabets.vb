@@ -180,6 +180,7 @@ Public Class LearnAlphabets
             sr1.Close()
         Catch ex As Exception
             Me.Cursor = Cursors.Default
+            fs1.Close()
         End Try
 
     End Sub

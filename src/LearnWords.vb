@@ -50,7 +50,9 @@ Public Class LearnWords
         AddHandler Pic15.Click, AddressOf Pic_Click
         ' Pictures are placed by their index in PicBox.Controls, both in the loop below and in
         ' FillPictures. These Add calls fix that index order, so changing them changes which slot
-        ' each picture takes.
+        ' each picture takes. Mono leaves a re-added control in place, so the pictures are taken
+        ' out first and each Add puts one at the end.
+        PicBox.Controls.Clear() : PicBox.Controls.Add(LetterBTN)
         PicBox.Controls.Add(Pic01)
         PicBox.Controls.Add(Pic02)
         PicBox.Controls.Add(Pic03)
@@ -82,7 +84,8 @@ Public Class LearnWords
             PicBox.Controls.Item(I).BringToFront()
         Next
         ' The first listing uses "a*.*" to match LetterBTN, whose designer text is "A".
-        CurrentPath = Application.StartupPath & "\Pictures"
+        ' Path.Combine gives a path that Mono's GDI+ (Image.FromFile) can open.
+        CurrentPath = Path.Combine(Application.StartupPath, "Pictures")
         fnames = System.IO.Directory.GetFiles(CurrentPath, "a*.*")
         FillPictures()
     End Sub
@@ -198,8 +201,8 @@ Public Class LearnWords
                     Picname(I) = fnames(I)
                     ' The spoken word is the file name without its folder and without its last
                     ' four characters. For example, "Pictures\apple.jpg" gives "apple". This works
-                    ' for three-letter extensions.
-                    Pos = Picname(I).LastIndexOf("\")
+                    ' for three-letter extensions. On Linux the folder ends at "/".
+                    Pos = Picname(I).LastIndexOfAny("\/".ToCharArray())
                     Picname(I) = Picname(I).Substring(Pos + 1)
                     Picname(I) = Picname(I).Substring(0, Picname(I).Length - 4)
                 Catch ex As Exception
@@ -493,7 +496,7 @@ Public Class LearnWords
         End Try
         ' The grid refreshes for the letter now shown on LetterBTN. A new picture under another
         ' letter appears only when that letter is chosen.
-        fnames = System.IO.Directory.GetFiles(CurrentPath, LetterBTN.Text & "*.*")
+        fnames = System.IO.Directory.GetFiles(CurrentPath, LCase(LetterBTN.Text) & "*.*")
         FillPictures()
     End Sub
 
@@ -531,6 +534,7 @@ Public Class LearnWords
             CursorFileRd.Close()
         Catch ex As Exception
             Me.Cursor = Cursors.Default
+            CursorFile.Close()
         End Try
     End Sub
 

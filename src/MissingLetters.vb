@@ -160,6 +160,7 @@ Public Class MissingLetters
 
         Catch ex As Exception
             Me.Cursor = Cursors.Default
+            mStream.Close()
         End Try
     End Sub
 

@@ -370,6 +370,7 @@ Public Class Myword
             CursorReader.Close()
         Catch ex As Exception
             Me.Cursor = Cursors.Default
+            CursorCookie.Close()
         End Try
     End Sub
 

@@ -29,7 +29,7 @@ Public Class Spellwords
         CtlAgent.speakAgent("Lets learn words")
         Threading.Thread.Sleep(3000)
         FileIdx = 0
-        fnames = IO.Directory.GetFiles(Application.StartupPath & "\Spelling")
+        fnames = IO.Directory.GetFiles(IO.Path.Combine(Application.StartupPath, "Spelling"))
         FileNumbers = fnames.Length
         ' Numbers the combo from 1, matching the number shown on BTNPicno.
         For i = 1 To FileNumbers
@@ -71,6 +71,7 @@ Public Class Spellwords
             SR2.Close()
         Catch ex As Exception
             Cursor = Cursors.Default
+            FS2.Close()
         End Try
 
     End Sub
@@ -133,8 +134,9 @@ Public Class Spellwords
                 BTNPicno.Text = CStr(FileIdx + 1)
                 PictureBox1.Image = Image.FromFile(fnames(FileIdx))
                 PicName = fnames(FileIdx)
-                ' If there is no backslash, LastIndexOf returns -1 and the whole string is kept.
-                Dim n As Integer = PicName.LastIndexOf("\")
+                ' If there is no backslash or slash (Linux's separator), LastIndexOfAny returns -1 and
+                ' the whole string is kept.
+                Dim n As Integer = PicName.LastIndexOfAny("\/".ToCharArray())
                 PicName = PicName.Substring(n + 1)
                 ' Drops the last four characters, which fits a dot plus a three-letter extension.
                 ' For example, ...\Spelling\cat.jpg gives "cat".
@@ -253,7 +255,7 @@ Public Class Spellwords
                 Return
             End Try
             ' Reads the folder again so the copied picture can be reached by navigation.
-            fnames = IO.Directory.GetFiles(Application.StartupPath & "\Spelling")
+            fnames = IO.Directory.GetFiles(IO.Path.Combine(Application.StartupPath, "Spelling"))
             FileNumbers = fnames.Length
         End If
     End Sub

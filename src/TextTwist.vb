@@ -606,6 +606,7 @@ Loop1:
             CursorLocSR.Close()
         Catch Ex As Exception
             Me.Cursor = System.Windows.Forms.Cursors.Default
+            CursorLocFS.Close()
         End Try
     End Sub
 
