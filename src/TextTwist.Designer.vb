@@ -331,7 +331,7 @@ Partial Class TextTwist
         Me.lbl_Notes.TabIndex = 23
         Me.lbl_Notes.Text = "Notes"
         Me.lbl_Notes.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.lbl_Notes.Visible = False
+        Me.lbl_Notes.Visible = True
         '
         'btn_Proceed
         '
