@@ -18,8 +18,12 @@ Partial Public Class frmCalculator
         Dim fontpath As String
         fontpath = My.Application.Info.DirectoryPath & "\Font\LEDFont.ttf"
         ' The font is registered by file path so the Font below can find it by its family name
-        ' "LEDFont".
-        result = AddFontResource(fontpath)
+        ' "LEDFont". gdi32 exists only on Windows; elsewhere the call fails, the font is not
+        ' registered and the display keeps a default font.
+        Try
+            result = AddFontResource(fontpath)
+        Catch ex As TypeLoadException
+        End Try
         ' The size is 18 pixels, not points.
         getFont = New System.Drawing.Font("LEDFont", 18, _
         System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Pixel)
@@ -32,7 +36,10 @@ Partial Public Class frmCalculator
         Dim fontpath As String
         fontpath = My.Application.Info.DirectoryPath & "\Font\LEDFont.ttf"
         ' The path must match the one registered on Load for the font resource to be removed.
-        RemoveFontResource(fontpath)
+        Try
+            RemoveFontResource(fontpath)
+        Catch ex As TypeLoadException
+        End Try
     End Sub
 
 

@@ -276,8 +276,12 @@ Partial Public Class frmCalculator
 
     Private Sub btnDecimal_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnDecimal.MouseDown
         If Not bError Then
-            ' Only one point is allowed per number, and a second press beeps.
-            If OutputWindow.Text.Contains(".") = False Then
+            ' Only one point is allowed per number, and a second press beeps. Like a digit, the
+            ' point starts a new number when none is being entered.
+            If Not bEntered Then
+                bEntered = True
+                OutputWindow.Text = "0."
+            ElseIf OutputWindow.Text.Contains(".") = False Then
                 OutputWindow.Text += "."
             Else
                 Beep()
@@ -671,7 +675,9 @@ Partial Public Class frmCalculator
     End Sub
 
     Private Sub btnAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAbout.Click
-
+        With My.Application.Info
+            MessageBox.Show(.Title & " " & .Version.ToString() & vbCrLf & .Copyright & vbCrLf & .Description, "About " & .ProductName)
+        End With
     End Sub
 
     Private Sub btnDivide_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnDivide.MouseDown

@@ -278,7 +278,7 @@ Partial Public Class frmCalculator
 		' Sign change applies only in decimal mode and only to an entered number; the negated
 		' value also replaces the first operand.
 		If bError = False And iCurrentRadix = 3 And bEntered = True Then
-			Dim iNewNum As Integer
+			Dim iNewNum As Double
 			iNewNum = CDbl(OutputWindow.Text) * - 1
 			OutputWindow.Text = CStr(iNewNum)
 			dFirstNum = CDbl(OutputWindow.Text)
@@ -606,6 +606,7 @@ Partial Public Class frmCalculator
 					bError = True
 				Else
 					OutputWindow.Text = CStr(dTotal)
+					ConvertOutputWindowText(DECNUM, iCurrentRadix)
 					dFirstNum = dTotal
 				End If
 			Case 6  'Exponent
@@ -728,7 +729,9 @@ Partial Public Class frmCalculator
 		Dim iHundreds As Integer
 		Dim iOnes As Integer
 		Dim iTens As Integer
-		' An empty string throws here, so the display must hold at least one character.
+		' A trailing space lets every "Length > 1" test below mean "a letter is left", so a lone
+		' last letter such as the I of VI is read too; the space itself matches no letter.
+		sRomanStr = sRomanStr & " "
 		Dim sChar As String = sRomanStr.Substring(0, 1)
 		
 		'Thousands
@@ -858,6 +861,37 @@ Partial Public Class frmCalculator
 		End If
 		
 		Return StrReverse(sHex)
+	End Function
+	
+	Public Function GetHexDigit(ByVal iDigit As Integer) As String
+		Return Hex(iDigit)
+	End Function
+	
+	''' <summary>
+	''' The rounded integer part in octal; as in GetDecHexStr, zero and negative values give "0".
+	''' </summary>
+	Public Function GetDecOctStr(ByVal dDecimal As Double) As String
+		Return Oct(Math.Max(CLng(dDecimal), 0))
+	End Function
+	
+	''' <summary>
+	''' The rounded integer part in binary; 42 gives "101010", and zero and negative values "0".
+	''' </summary>
+	Public Function GetDecBinStr(ByVal dDecimal As Double) As String
+		Return Convert.ToString(Math.Max(CLng(dDecimal), 0), 2)
+	End Function
+	
+	''' <summary>
+	''' Reads binary digits from the left up to the first other character, as Val reads octal text;
+	''' "101010" gives 42.
+	''' </summary>
+	Public Function GetBinDecNum(ByVal sBinStr As String) As Double
+		Dim dTotal As Double = 0
+		For Each cDigit As Char In sBinStr
+			If cDigit <> "0" And cDigit <> "1" Then Exit For
+			dTotal = dTotal * 2 + Val(cDigit)
+		Next
+		Return dTotal
 	End Function
 	
 End Class
