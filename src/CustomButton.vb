@@ -28,7 +28,10 @@ Public Class CustomButton
     Public ReadOnly Property Gradient As New GradientSettings
 
     Public Sub DoMouseDown(ByVal e As MouseEventArgs)
-        If Enabled Then OnMouseDown(e)
+        If Not Enabled Then Return
+        OnMouseDown(e)
+        ' Paints the pressed look now: the keyboard handler holds the UI thread until DoMouseUp.
+        Update()
     End Sub
 
     Public Sub DoMouseUp(ByVal e As MouseEventArgs)
