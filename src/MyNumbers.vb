@@ -277,7 +277,7 @@ Public Class MyNumbers
         End If
     End Sub
 
-    Private Sub AxMMControl1_Done(ByVal sender As System.Object, ByVal e As AxMCI.DmciEvents_DoneEvent)
+    Private Sub AxMMControl1_Done(ByVal sender As System.Object, ByVal e As AxMCI.DmciEvents_DoneEvent) Handles AxMMControl1.Done
         If e.notifyCode = 1 Then
             mPlay.Text = "Play Music - On"
         End If

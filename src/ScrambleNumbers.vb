@@ -62,8 +62,9 @@ Public Class ScrambleNumbers
             End If
         End If
 
+        ' A tile at the end of a row has no right-hand neighbour, and one at the start no left.
         New_index = btn_Index + 1
-        If New_index <= 16 Then
+        If New_index <= 16 And btn_Index Mod 4 <> 0 Then
             If New_index = Blank_Index Then
                 OldBTN.BackColor = Color.LawnGreen
                 OldBTN.Text = NewBTN.Text
@@ -75,7 +76,7 @@ Public Class ScrambleNumbers
         End If
 
         New_index = btn_Index - 1
-        If New_index >= 1 Then
+        If New_index >= 1 And btn_Index Mod 4 <> 1 Then
             If New_index = Blank_Index Then
                 OldBTN.BackColor = Color.LawnGreen
                 OldBTN.Text = NewBTN.Text
@@ -118,6 +119,9 @@ Public Class ScrambleNumbers
         AddHandler BTN16.Click, AddressOf Button_Click
 
         'Arrange number buttons
+        ' Emptied first so that each Add below appends, as re-adding a child does in .NET (Mono
+        ' leaves a re-added child where it was).
+        ScrmBox.Controls.Clear()
         ScrmBox.Controls.Add(BTN01)
         ' The layout loop places Controls(x) in cell x + 1, so this order decides which button
         ' lands in which cell.
