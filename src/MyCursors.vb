@@ -26,7 +26,8 @@ Public Class MyCursors
             ext = strImage.Substring(i + 1)
             ext = UCase(ext)
             If ext = "CUR" Or ext = "ICO" Then
-                i = strImage.LastIndexOf("\")
+                ' Mono names the file "...\MyCursors/x.cur", so either separator ends the folder.
+                i = strImage.LastIndexOfAny("\/".ToCharArray())
                 strFile = strImage.Substring(i + 1)
                 Me.ListBox1.Items.Add(strFile)
             End If
@@ -64,6 +65,9 @@ Public Class MyCursors
 
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
         ' Builds the path from the listed name; a selection change to no item leaves Text empty.
-        PictureBox1.Image = Bitmap.FromFile(Application.StartupPath + "\Mycursors\" + Me.ListBox1.Text)
+        ' Image.FromFile can't read a .cur, so the cursor draws itself into the preview.
+        PictureBox1.Image = New Bitmap(32, 32)
+        Dim preview As New Cursor(Application.StartupPath + "\MyCursors\" + Me.ListBox1.Text)
+        preview.Draw(Graphics.FromImage(PictureBox1.Image), New Rectangle(0, 0, 32, 32))
     End Sub
 End Class
