@@ -66,4 +66,26 @@ Public Module Ui
             Return Application.StartupPath
         End Get
     End Property
+
+    ''' <summary>
+    ''' Runs the action and answers the first dialog of type T it shows (a ShowDialog inside a
+    ''' handler) with answer, which fills the dialog in and clicks one of its buttons.
+    ''' </summary>
+    Public Sub Answer(Of T As Form)(ByVal action As Action, ByVal answer As Action(Of T))
+        Dim answerer As New Timer With {.Interval = 50}
+        AddHandler answerer.Tick, Sub()
+                                      Dim dialog = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
+                                      If dialog IsNot Nothing Then
+                                          answerer.Stop()
+                                          answer(dialog)
+                                      End If
+                                  End Sub
+        answerer.Start()
+        Try
+            action()
+        Finally
+            answerer.Stop()
+            answerer.Dispose()
+        End Try
+    End Sub
 End Module
