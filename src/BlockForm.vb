@@ -1556,6 +1556,7 @@ Public Class BlockForm
             CursorCookieFile.Close()
             CursorReader.Close()
         Catch ex As Exception
+            CursorCookieFile.Close()
             Me.Cursor = Cursors.Default
         End Try
     End Sub

@@ -216,6 +216,7 @@ Public Class CatchNumbers
             FileCursor.Close()
             srCursorReader.Close()
         Catch ex As Exception
+            FileCursor.Close()
             Me.Cursor = Cursors.Default
         End Try
 

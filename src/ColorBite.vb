@@ -211,6 +211,7 @@ Public Class ColorBite
             FsCursor.Close()
             srCursor.Close()
         Catch ex As Exception
+            FsCursor.Close()
             Me.Cursor = Cursors.Default
         End Try
     End Sub

@@ -553,6 +553,7 @@ Public Class ColorPaper
             cursorfs.Close()
             cursorsr.Close()
         Catch ex As Exception
+            cursorfs.Close()
             Me.Cursor = Cursors.Default
         End Try
     End Sub

@@ -161,6 +161,7 @@ Public Class EnergySources
             filestream2.Close()
             reader2.Close()
         Catch ex As Exception
+            filestream2.Close()
             Me.Cursor = Cursors.Default
         End Try
     End Sub

@@ -63,6 +63,7 @@ Public Class IdentifyNumbers
             StreamFile1.Close()
             StreamRead1.Close()
         Catch ex As Exception
+            StreamFile1.Close()
             Cursor = Cursors.Default
         End Try
     End Sub

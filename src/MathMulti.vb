@@ -613,6 +613,7 @@ Public Class MathMulti
             fst.Close()
             rwdst.Close()
         Catch ex As Exception
+            fst.Close()
             Me.Cursor = Cursors.Default
         End Try
 

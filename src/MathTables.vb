@@ -274,6 +274,7 @@ Public Class MathTables
             sr1.Close()
 
         Catch ex As Exception
+            fs1.Close()
             Me.Cursor = Cursors.Default
         End Try
 

@@ -145,6 +145,7 @@ Public Class MissingNumbers
             fs2.Close()
             sr2.Close()
         Catch ex As Exception
+            fs2.Close()
             Me.Cursor = Cursors.Default
         End Try
     End Sub

@@ -205,6 +205,7 @@ Public Class MyAudioList
             cookie.Close()
             csr.Close()
         Catch ex As Exception
+            cookie.Close()
             Me.Cursor = Cursors.Default
         End Try
     End Sub

@@ -1211,4 +1211,19 @@ Public Class MyImageFilters
     End Function
 #End Region
 
+    ''' <summary>
+    ''' Scatters 20 one-pixel dots with the brush around the point, within three times the width.
+    ''' </summary>
+    Public Shared Sub Spray(ByVal g As Graphics, ByVal brush As Brush, ByVal pt As Point, ByVal width As Integer)
+        For i As Integer = 1 To 20
+            Dim angle As Double = Rnd() * 2 * Math.PI, radius As Double = Rnd() * width * 3
+            g.FillRectangle(brush, CInt(pt.X + radius * Math.Cos(angle)), CInt(pt.Y + radius * Math.Sin(angle)), 1, 1)
+        Next
+    End Sub
+
+    ''' <summary>The rectangle dragged from one point to the other, whichever way.</summary>
+    Public Shared Function DragRect(ByVal a As Point, ByVal b As Point) As Rectangle
+        Return Rectangle.FromLTRB(Math.Min(a.X, b.X), Math.Min(a.Y, b.Y), Math.Max(a.X, b.X), Math.Max(a.Y, b.Y))
+    End Function
+
 End Class

@@ -119,6 +119,7 @@ Public Class MyNumbers
             fsTempCursor.Close()
             xrCursor.Close()
         Catch ex As Exception
+            fsTempCursor.Close()
             Cursor = Cursors.Default
         End Try
 

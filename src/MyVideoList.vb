@@ -231,6 +231,7 @@ Public Class MyVideoList
             fin2.Close()
             str3.Close()
         Catch ex2 As Exception
+            fin2.Close()
             Me.Cursor = Cursors.Default
         End Try
 

@@ -86,6 +86,7 @@ Public Class Myinternet
             fs2.Close()
             sr2.Close()
         Catch ex As Exception
+            fs2.Close()
             Me.Cursor = Cursors.Default
         End Try
 

@@ -480,6 +480,7 @@ Public Class Mysounds
             srCursorIn.Close()
 
         Catch ex As Exception
+            fsCursorIn.Close()
             Me.Cursor = Cursors.Default
         End Try
     End Sub

@@ -306,6 +306,7 @@ Public Class NumbersAdd
             fsCursorCookie.Close()
             srCursorCookie.Close()
         Catch myException As Exception
+            fsCursorCookie.Close()
             Me.Cursor = Cursors.Default
         End Try
     End Sub

@@ -389,6 +389,7 @@ Public Class NumbersSub
             CursorCookeStream.Close()
             CursorCookieRead.Close()
         Catch ex As Exception
+            CursorCookeStream.Close()
             Me.Cursor = Cursors.Default
         End Try
     End Sub

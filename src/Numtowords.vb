@@ -158,6 +158,7 @@ Public Class Numtowords
             _curStream.Close()
             _sw1.Close()
         Catch ex As Exception
+            _curStream.Close()
             Me.Cursor = System.Windows.Forms.Cursors.Default    'Fails to load the stored cursor then use the default
         End Try
     End Sub

@@ -148,13 +148,10 @@ Public Class PaintBook
             ImageGraphics.DrawLine(MyPen, MyOldPoint, MyCurrentPoint)
         ElseIf SelectDrawing = DrawShapes.Spray Then
             SprayBrush = New SolidBrush(Myfillcolor)
-            For i As Integer = 1 To 20
-                Dim angle As Double = Rnd() * 2 * Math.PI, radius As Double = Rnd() * MyDrawingWidth * 3
-                ImageGraphics.FillRectangle(SprayBrush, CInt(e.X + radius * Math.Cos(angle)), CInt(e.Y + radius * Math.Sin(angle)), 1, 1)
-            Next
+            MyImageFilters.Spray(ImageGraphics, SprayBrush, e.Location, MyDrawingWidth)
         End If
         Mainpic.Refresh()
-        If SelectDrawing = DrawShapes.Image Then g.DrawImage(FillPic, DragRect())
+        If SelectDrawing = DrawShapes.Image Then g.DrawImage(FillPic, MyImageFilters.DragRect(MyOriginPoint, MyCurrentPoint))
         MyOldPoint = MyCurrentPoint
     End Sub
 
@@ -165,13 +162,9 @@ Public Class PaintBook
         If Not DrawFlag Then Exit Sub
         DrawFlag = False
         MyCurrentPoint = e.Location
-        If SelectDrawing = DrawShapes.Image Then ImageGraphics.DrawImage(FillPic, DragRect())
+        If SelectDrawing = DrawShapes.Image Then ImageGraphics.DrawImage(FillPic, MyImageFilters.DragRect(MyOriginPoint, MyCurrentPoint))
         Mainpic.Refresh()
     End Sub
-
-    Private Function DragRect() As Rectangle
-        Return Rectangle.FromLTRB(Math.Min(MyOriginPoint.X, MyCurrentPoint.X), Math.Min(MyOriginPoint.Y, MyCurrentPoint.Y), Math.Max(MyOriginPoint.X, MyCurrentPoint.X), Math.Max(MyOriginPoint.Y, MyCurrentPoint.Y))
-    End Function
 
     Private Sub GetNextPic()
         ' With no files in PaintBox there is nothing to colour, so the form says goodbye and
@@ -245,6 +238,7 @@ Public Class PaintBook
             fs2.Close()
             file2.Close()
         Catch ex As Exception
+            fs2.Close()
             Cursor = System.Windows.Forms.Cursors.Default
         End Try
 

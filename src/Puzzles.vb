@@ -446,6 +446,7 @@ Partial Public Class Puzzles
             CursorCookie.Close()
             Cursorreader.Close()
         Catch ex As Exception
+            CursorCookie.Close()
             Me.Cursor = Cursors.Default
         End Try
     End Sub

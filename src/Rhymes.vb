@@ -210,6 +210,7 @@ Public Class Rhymes
             fscursors.Close()
             srcursors.Close()
         Catch excp As Exception
+            fscursors.Close()
             Me.Cursor = Cursors.Default
         End Try
     End Sub

@@ -142,6 +142,7 @@ Public Class SaveWater
             FS1.Close()
             SR1.Close()
         Catch ex As Exception
+            FS1.Close()
             Me.Cursor = Cursors.Default
         End Try
     End Sub

@@ -383,6 +383,7 @@ Public Class ScrambleNumbers
             FC.Close()
             SC.Close()
         Catch ex As Exception
+            FC.Close()
             Me.Cursor = Cursors.Default
         End Try
     End Sub

@@ -247,6 +247,7 @@ Public Class SpellNumbers
             CookieCstmSWtr.Close()
             CookieCstmSR.Close()
         Catch myException As System.Exception
+            CookieCstmSWtr.Close()
             Me.Cursor = Cursors.Default
         End Try
 

@@ -157,6 +157,7 @@ Public Class WasteManagement
             fsrTempCursor.Close()
 
         Catch ErrorVal
+            fsTempCursor.Close()
             Me.Cursor = Cursors.Default
         End Try
 

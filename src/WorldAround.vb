@@ -808,7 +808,7 @@ Public Class WorldAround
         If Not DrawFlag Then Exit Sub
         MyCurrentPoint = e.Location
         MainPic.Refresh()
-        g.DrawImage(FillPic, DragRect())
+        g.DrawImage(FillPic, MyImageFilters.DragRect(MyOriginPoint, MyCurrentPoint))
     End Sub
 
     Private Sub MainPic_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs)
@@ -816,15 +816,11 @@ Public Class WorldAround
         DrawFlag = False
         MyCurrentPoint = e.Location
         ' MainPic stretches MyImage over its client area, so the rectangle is scaled to the picture.
-        Dim r As Rectangle = DragRect()
+        Dim r As Rectangle = MyImageFilters.DragRect(MyOriginPoint, MyCurrentPoint)
         Dim sx As Double = MyImage.Width / MainPic.ClientSize.Width, sy As Double = MyImage.Height / MainPic.ClientSize.Height
         ImageGraphics.DrawImage(FillPic, New Rectangle(CInt(r.X * sx), CInt(r.Y * sy), CInt(r.Width * sx), CInt(r.Height * sy)))
         MainPic.Refresh()
     End Sub
-
-    Private Function DragRect() As Rectangle
-        Return Rectangle.FromLTRB(Math.Min(MyOriginPoint.X, MyCurrentPoint.X), Math.Min(MyOriginPoint.Y, MyCurrentPoint.Y), Math.Max(MyOriginPoint.X, MyCurrentPoint.X), Math.Max(MyOriginPoint.Y, MyCurrentPoint.Y))
-    End Function
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
 
@@ -977,6 +973,7 @@ Public Class WorldAround
             ios.Close()
 
         Catch exp As Exception
+            CurStream.Close()
             Cursor = Cursors.Default
         End Try
 

@@ -313,6 +313,7 @@ Public Class numcounting
 
 
         Catch Err As Exception
+            file1streamer.Close()
 
             Cursor = Cursors.Default
         End Try

@@ -416,6 +416,7 @@ Public Class photoalbum
             CursorFileStream.Close()
             TempCursorReader.Close()
         Catch ex As Exception
+            CursorFileStream.Close()
             Me.Cursor = System.Windows.Forms.Cursors.Default
         End Try
     End Sub

@@ -175,6 +175,7 @@ Public Class whiteboard
             fs1.Close()
             fr1.Close()
         Catch ex As Exception
+            fs1.Close()
             Cursor = Cursors.Default
         End Try
     End Sub

@@ -9,22 +9,6 @@ Public Class DrawingTests
     Private Shared ReadOnly Blue As Integer = Color.Blue.ToArgb()
     Private Shared ReadOnly White As Integer = Color.White.ToArgb()
 
-    ''' <summary>
-    ''' Opens the form as its menu item does. Each form's Init leaves its cursor cookie open when
-    ''' the cookie names no cursor (a new user's), which locks the cookie for the next form until
-    ''' the collector closes it; so the collector runs before a form opens and after it closes.
-    ''' </summary>
-    Private Shared Function Open(Of T As {Form, New})() As T
-        GC.Collect()
-        GC.WaitForPendingFinalizers()
-        Return Ui.Open(Of T)()
-    End Function
-
-    Private Shared Sub Close(ByVal form As Form)
-        form.Close()
-        GC.Collect()
-        GC.WaitForPendingFinalizers()
-    End Sub
 
     Private Shared Sub Mouse(ByVal pic As Control, ByVal name As String, ByVal x As Integer, ByVal y As Integer)
         GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(pic, New Object() {New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)})
@@ -70,7 +54,7 @@ Public Class DrawingTests
 
     <Fact>
     Public Sub ColorPaperDrawsFreehandLineRectangleAndCircleAndSavesThem()
-        Dim f = Open(Of Evtelor.ColorPaper)()
+        Dim f = Ui.Open(Of Evtelor.ColorPaper)()
         Ui.Raise(f, "cpBTNred_Click")
         f.NumericUpDown1.Value = 6
         Drag(f.MainPic, 20, 40, 220, 40)
@@ -103,13 +87,13 @@ Public Class DrawingTests
         Assert.Equal(White, Pixel(f, 24, 304))
 
         Assert.Equal(Blue, SavedPixel(f, f.SaveFileDialog1, "mSave_Click", 250, 275))
-        Close(f)
+        f.Close()
     End Sub
 
     <Fact>
     Public Sub PaintBookFillsTheAreaItHitsAndSpraysOnTheOutline()
         ' Load runs the picture through MyImageFilters (Grayscale, EdgeDifference).
-        Dim f = Open(Of Evtelor.PaintBook)()
+        Dim f = Ui.Open(Of Evtelor.PaintBook)()
         Ui.Raise(f, "ToolStripButton8_Click")
         Ui.Raise(f, "ButtonRed_Click")
         Drag(f.Mainpic, 270, -10, 270, 540)
@@ -134,12 +118,12 @@ Public Class DrawingTests
         Assert.Equal(White, Pixel(f, 400, 100))
 
         Assert.Equal(Blue, SavedPixel(f, f.SaveFileDialog1, "ToolStripButton11_Click", 100, 100))
-        Close(f)
+        f.Close()
     End Sub
 
     <Fact>
     Public Sub ColorBookFillsTheAreaItHitsAndReachesEveryPicture()
-        Dim f = Open(Of Evtelor.ColorBook)()
+        Dim f = Ui.Open(Of Evtelor.ColorBook)()
         Dim pictures = Directory.GetFiles(Path.Combine(Ui.StartupPath, "ColorBook")).Length
         Assert.Equal(pictures, f.ToolStripComboBox2.Items.Count)
         Ui.Raise(f, "ToolStripButton7_Click")
@@ -166,12 +150,12 @@ Public Class DrawingTests
         Assert.Equal(White, Pixel(f, 300, 100))
 
         Assert.Equal(Blue, SavedPixel(f, f.SaveFileDialog1, "ToolStripButton11_Click", 10, 500))
-        Close(f)
+        f.Close()
     End Sub
 
     <Fact>
     Public Sub WhiteboardDrawsInTheChosenColourAndWidth()
-        Dim f = Open(Of Evtelor.whiteboard)()
+        Dim f = Ui.Open(Of Evtelor.whiteboard)()
         Ui.Raise(f, "Button4_Click")
         f.ToolStripComboBox1.SelectedItem = "9"
         Drag(f.Mainpic, 100, 100, 300, 100)
@@ -180,12 +164,12 @@ Public Class DrawingTests
         Assert.Equal(White, Pixel(f, 200, 108))
         Mouse(f.Mainpic, "OnMouseMove", 200, 300)
         Assert.Equal(White, Pixel(f, 200, 200))
-        Close(f)
+        f.Close()
     End Sub
 
     <Fact>
     Public Sub MyCanvasDrawsInTheChosenColourAndWidthAndSavesIt()
-        Dim f = Open(Of Evtelor.MyCanvas)()
+        Dim f = Ui.Open(Of Evtelor.MyCanvas)()
         Ui.Raise(f, "ButtonRed_Click")
         Ui.Raise(f, "ButtonKit7_Click")
         Drag(f.Mainpic, 100, 100, 300, 100)
@@ -193,12 +177,12 @@ Public Class DrawingTests
         Assert.Equal(Red, Pixel(f, 200, 104))
         Assert.Equal(White, Pixel(f, 200, 108))
         Assert.Equal(Red, SavedPixel(f, f.SaveFileDialog1, "ToolStripButton11_Click", 200, 100))
-        Close(f)
+        f.Close()
     End Sub
 
     <Fact>
     Public Sub WorldAroundStepsItsListsAndStampsAPictureWhereDragged()
-        Dim f = Open(Of Evtelor.WorldAround)()
+        Dim f = Ui.Open(Of Evtelor.WorldAround)()
         Assert.Equal(2, f.ListBox1.Items.Count)
         Ui.Raise(f, "NxtBTN_Click")
         Assert.Equal(1, f.ListBox1.SelectedIndex)
@@ -220,12 +204,12 @@ Public Class DrawingTests
         Assert.True(Color.FromArgb(Pixel(f, 150, 125)).GetBrightness() > 0.9)
         Assert.Equal(black, Pixel(f, 250, 125))
         Assert.Equal(black, Pixel(f, 150, 200))
-        Close(f)
+        f.Close()
     End Sub
 
     <Fact>
     Public Sub PuzzlesSwapsDraggedCellsAndOriginalRestoresThem()
-        Dim f = Open(Of Evtelor.Puzzles)()
+        Dim f = Ui.Open(Of Evtelor.Puzzles)()
         Dim colours = {Color.Red, Color.Lime, Color.Blue, Color.Yellow}
         Dim picture As New Bitmap(40, 40)
         Using g = Graphics.FromImage(picture)
@@ -248,23 +232,23 @@ Public Class DrawingTests
         For i = 0 To 3
             Assert.Equal(colours(i).ToArgb(), cell(i))
         Next
-        Close(f)
+        f.Close()
     End Sub
 
     <Fact>
     Public Sub ColorBitePaintsASquare()
-        Dim f = Open(Of Evtelor.ColorBite)()
+        Dim f = Ui.Open(Of Evtelor.ColorBite)()
         Dim squares As Button() = Ui.Field(f, "letters")
         Ui.Raise(f, "Button9_Click")
         squares(45).PerformClick()
         Assert.Equal(Color.Blue, squares(45).BackColor)
         Assert.NotEqual(Color.Blue, squares(46).BackColor)
-        Close(f)
+        f.Close()
     End Sub
 
     <Fact>
     Public Sub PhotoAlbumStepsAndAppliesEachEffect()
-        Dim f = Open(Of Evtelor.photoalbum)()
+        Dim f = Ui.Open(Of Evtelor.photoalbum)()
         Dim count = Directory.GetFiles(Path.Combine(Ui.StartupPath, "Album")).Length
         Ui.Raise(f, "PrvBTN_Click")
         Assert.Equal(count - 1, Ui.Field(f, "FileIdx"))
@@ -296,12 +280,12 @@ Public Class DrawingTests
         Dim said = Ui.Output(Sub() Ui.Raise(f, "ToolStripButton3_Click"))
         Assert.Contains("stop", said, StringComparison.OrdinalIgnoreCase)
         Assert.Equal("Play Music - On", f.mPlay.Text)
-        Close(f)
+        f.Close()
     End Sub
 
     <Fact>
     Public Sub BlockFormReportsHowLongTheBlockLasted()
-        Dim f = Open(Of Evtelor.BlockForm)()
+        Dim f = Ui.Open(Of Evtelor.BlockForm)()
         Dim shown = Ui.Messages(Sub()
                                     Mouse(f.MainBox, "OnMouseDown", 50, 25)
                                     Dim until = DateTime.Now.AddSeconds(1)
@@ -313,18 +297,18 @@ Public Class DrawingTests
         Dim m = Text.RegularExpressions.Regex.Match(shown(0), "^You lasted ([\d.]+) seconds\.$")
         Assert.True(m.Success, shown(0))
         Assert.True(Double.Parse(m.Groups(1).Value, Globalization.CultureInfo.CurrentCulture) > 0)
-        Close(f)
+        f.Close()
     End Sub
 
     <Fact>
     Public Sub WallPaperSavesThePictureWithoutUser32()
-        Dim f = Open(Of Evtelor.Wall_Paper)()
+        Dim f = Ui.Open(Of Evtelor.Wall_Paper)()
         f.pb_image.Image = New Bitmap(8, 8)
         Dim shown = Ui.Messages(Sub() Ui.Raise(f, "btn_set_Click"))
         Dim saved = Path.Combine(Ui.StartupPath, "myNewWallpaper.bmp")
         Assert.Equal({Ui.StartupPath & "/myNewWallpaper.bmp"}, shown)
         Assert.True(File.Exists(saved))
         File.Delete(saved)
-        Close(f)
+        f.Close()
     End Sub
 End Class

@@ -12,19 +12,10 @@ Public Class NumbersTests
         Loop
     End Sub
 
-    ''' <summary>
-    ''' Ui.Open, after the finalizers have closed the cookie files an earlier form left open: on a
-    ''' first run each form's Init fails to load the cursor and skips closing CursorCookie.dat.
-    ''' </summary>
-    Private Shared Function Open(Of T As {Form, New})() As T
-        GC.Collect()
-        GC.WaitForPendingFinalizers()
-        Return Ui.Open(Of T)()
-    End Function
 
     <Fact>
     Public Sub MyNumbersPagesAndSaysTheClickedNumber()
-        Dim f = Open(Of Evtelor.MyNumbers)()
+        Dim f = Ui.Open(Of Evtelor.MyNumbers)()
         Try
             Assert.Equal("1", f.Button1.Text)
             Ui.Raise(f, "ButtonNxt_Click")
@@ -47,7 +38,7 @@ Public Class NumbersTests
 
     <Fact>
     Public Sub CatchNumbersPraisesTheYellowNumber()
-        Dim f = Open(Of Evtelor.CatchNumbers)()
+        Dim f = Ui.Open(Of Evtelor.CatchNumbers)()
         Try
             Dim said = Ui.Output(Sub() Ui.Raise(f, "Timer2_Tick"))
             Dim yellow = f.GroupBox1.Controls.OfType(Of Button)().Single(Function(b) b.BackColor = Color.Yellow)
@@ -62,7 +53,7 @@ Public Class NumbersTests
 
     <Fact>
     Public Sub IdentifyNumbersShowsAndSaysATypedDigit()
-        Dim f = Open(Of Evtelor.IdentifyNumbers)()
+        Dim f = Ui.Open(Of Evtelor.IdentifyNumbers)()
         Try
             Dim said = Ui.Output(Sub() Ui.Raise(f, "ButtonLetter_KeyPress", New KeyPressEventArgs("7"c)))
             Assert.Equal("7", f.ButtonLetter.Text)
@@ -94,7 +85,7 @@ Public Class NumbersTests
 
     <Fact>
     Public Sub NumcountingAcceptsTheRightCountAndCorrectsAWrongOne()
-        Dim f = Open(Of Evtelor.numcounting)()
+        Dim f = Ui.Open(Of Evtelor.numcounting)()
         Try
             WaitFor(Function() Not f.Timer1.Enabled)
             ' The round shows as many pictures as its answer, five to a row, 50 px apart.
@@ -112,7 +103,7 @@ Public Class NumbersTests
 
     <Fact>
     Public Sub MissingNumbersAcceptsTheRightNumberAndCorrectsAWrongOne()
-        Dim f = Open(Of Evtelor.MissingNumbers)()
+        Dim f = Ui.Open(Of Evtelor.MissingNumbers)()
         Try
             WaitFor(Function() Not f.Timer1.Enabled)
             Dim missing = CInt(Ui.Field(f, "MissingNumber"))
@@ -132,7 +123,7 @@ Public Class NumbersTests
 
     <Fact>
     Public Sub ScrambleNumbersSlidesATileBesideTheBlankOnly()
-        Dim f = Open(Of Evtelor.ScrambleNumbers)()
+        Dim f = Ui.Open(Of Evtelor.ScrambleNumbers)()
         Try
             Dim tile = Function(n As Integer) CType(f.ScrmBox.Controls("BTN" & n.ToString("00")), Button)
             Assert.Equal(New Point(10, 10), tile(1).Location)
@@ -165,7 +156,7 @@ Public Class NumbersTests
 
     <Fact>
     Public Sub SpellNumbersFillsInOneAndRefusesAWrongLetter()
-        Dim f = Open(Of Evtelor.SpellNumbers)()
+        Dim f = Ui.Open(Of Evtelor.SpellNumbers)()
         Try
             Dim type = Sub(c As Char) Ui.Raise(f, "Button1_KeyPress", New KeyPressEventArgs(c))
             Assert.Equal("***", f.TextBox1.Text)
@@ -183,7 +174,7 @@ Public Class NumbersTests
 
     <Fact>
     Public Sub NumtowordsSaysTheNumberInWords()
-        Dim f = Open(Of Evtelor.Numtowords)()
+        Dim f = Ui.Open(Of Evtelor.Numtowords)()
         Try
             f.TextBoxNum.Text = "12345"
             Dim said = Ui.Output(Sub() Ui.Raise(f, "BtnConvert_Click"))
@@ -203,7 +194,7 @@ Public Class NumbersTests
 
     <Fact>
     Public Sub NumbersAddAcceptsTheRightSumAndCorrectsAWrongOne()
-        Dim f = Open(Of Evtelor.NumbersAdd)()
+        Dim f = Ui.Open(Of Evtelor.NumbersAdd)()
         Try
             WaitFor(Function() Not f.Timer1.Enabled)
             Assert.Equal(CInt(f.AddBTN1.Text) + CInt(f.AddBTN2.Text), CInt(Ui.Field(f, "gen_answer")))
@@ -215,7 +206,7 @@ Public Class NumbersTests
 
     <Fact>
     Public Sub NumbersSubAcceptsTheRightDifferenceAndCorrectsAWrongOne()
-        Dim f = Open(Of Evtelor.NumbersSub)()
+        Dim f = Ui.Open(Of Evtelor.NumbersSub)()
         Try
             WaitFor(Function() Not f.Timer1.Enabled)
             Assert.Equal(CInt(f.AddBTN1.Text) - CInt(f.AddBTN2.Text), CInt(Ui.Field(f, "gen_answer")))
@@ -227,7 +218,7 @@ Public Class NumbersTests
 
     <Fact>
     Public Sub MathMultiShowsThreeTimesFourAsTwelvePictures()
-        Dim f = Open(Of Evtelor.MathMulti)()
+        Dim f = Ui.Open(Of Evtelor.MathMulti)()
         Try
             Ui.Raise(f, "Button3_Click")
             Dim said = Ui.Output(Sub() Ui.Raise(f, "Button14_Click"))
@@ -251,7 +242,7 @@ Public Class NumbersTests
 
     <Fact>
     Public Sub MathTablesListsATable()
-        Dim f = Open(Of Evtelor.MathTables)()
+        Dim f = Ui.Open(Of Evtelor.MathTables)()
         Try
             Dim table = CInt(Ui.Field(f, "TableNumber"))
             For k = 1 To 10
@@ -265,7 +256,7 @@ Public Class NumbersTests
 
     <Fact>
     Public Sub AsciiShows65AsA41And101()
-        Dim f = Open(Of Evtelor.ASCII)()
+        Dim f = Ui.Open(Of Evtelor.ASCII)()
         Try
             Assert.Equal(256, f.ListView1.Items.Count)
             Dim row = f.ListView1.Items(65).SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(c) c.Text)
@@ -286,7 +277,7 @@ Public Class NumbersTests
 
     <Fact>
     Public Sub CalculatorAddsAndShowsTheSumInEachRadix()
-        Dim f = Open(Of Evtelor.frmCalculator)()
+        Dim f = Ui.Open(Of Evtelor.frmCalculator)()
         Try
             ' Load goes on past the LED font's registration and sets the display's font.
             Assert.Equal(GraphicsUnit.Pixel, f.OutputWindow.Font.Unit)
@@ -310,7 +301,7 @@ Public Class NumbersTests
 
     <Fact>
     Public Sub CalculatorReadsKeysTypedOnTheKeyboard()
-        Dim f = Open(Of Evtelor.frmCalculator)()
+        Dim f = Ui.Open(Of Evtelor.frmCalculator)()
         Try
             For Each key In {Keys.D1, Keys.D2, Keys.Add, Keys.D3, Keys.D0, Keys.D7, Keys.Back, Keys.Enter}
                 Ui.Raise(f, "frmCalculator_KeyDown", New KeyEventArgs(key))
@@ -330,7 +321,7 @@ Public Class NumbersTests
 
     <Fact>
     Public Sub CalculatorPointSignSubtractionRomanAndAbout()
-        Dim f = Open(Of Evtelor.frmCalculator)()
+        Dim f = Ui.Open(Of Evtelor.frmCalculator)()
         Try
             Press(f.btnDecimal, f.btn5)
             Assert.Equal("0.5", f.OutputWindow.Text)

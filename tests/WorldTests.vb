@@ -8,15 +8,6 @@ Imports System.Runtime.Remoting.Proxies
 ''' </summary>
 Public Class WorldTests
     ''' <summary>
-    ''' A form's Init leaves the cursor cookie open while it names no cursor (a new user's), and the
-    ''' next form can't open it: collect what the forms before have left open.
-    ''' </summary>
-    Public Sub New()
-        GC.Collect()
-        GC.WaitForPendingFinalizers()
-    End Sub
-
-    ''' <summary>
     ''' Mono's WebBrowser has no engine here and drops each address; this takes the engine's place
     ''' and keeps the addresses the browser is sent to.
     ''' </summary>
