@@ -310,7 +310,7 @@ Partial Public Class MyActivities
             End Try
             Try
                 Dim newcopy As String
-                newcopy = Application.StartupPath + "\MSagents\" + NewAgentpicName
+                newcopy = Application.StartupPath + "\MSAgents\" + NewAgentpicName
                 File.Copy(NewAgentName, newcopy)
             Catch ex As Exception
                 MessageBox.Show("Error in copying or agent already copies", "Add Agents")
@@ -566,7 +566,7 @@ Partial Public Class MyActivities
             End Try
             Try
                 Dim newcopy As String
-                newcopy = Application.StartupPath + "\MSagents\" + NewAgentpicName
+                newcopy = Application.StartupPath + "\MSAgents\" + NewAgentpicName
                 File.Copy(NewAgentName, newcopy)
             Catch ex As Exception
                 MessageBox.Show("Error in copying or agent already copies", "Add Agents")
@@ -752,7 +752,7 @@ Partial Public Class MyActivities
             End Try
             Try
                 Dim newcopy As String
-                newcopy = Application.StartupPath + "\MSagents\" + NewAgentpicName
+                newcopy = Application.StartupPath + "\MSAgents\" + NewAgentpicName
                 File.Copy(NewAgentName, newcopy)
             Catch ex As Exception
                 MessageBox.Show("Error in copying or agent already copies", "Add Agents")

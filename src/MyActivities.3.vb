@@ -149,7 +149,7 @@ Partial Public Class MyActivities
             ' become subfolders under MSagents. The folder must already exist beside the
             ' executable, because File.Copy does not create folders and a missing one ends in the
             ' Catch below.
-            myDirpath = Application.StartupPath & "\MSagents\" & newfilename
+            myDirpath = Application.StartupPath & "\MSAgents\" & newfilename
             ' File.Copy with two arguments never overwrites. If a file of the same name is already
             ' there, it throws IOException. So adding the same agent a second time ends in the
             ' message below, and the earlier copy is left as it was.
@@ -401,7 +401,7 @@ Partial Public Class MyActivities
 
         Try
 
-            myDirpath = Application.StartupPath & "\MSagents\" & newfilename
+            myDirpath = Application.StartupPath & "\MSAgents\" & newfilename
             ' Does not overwrite. An existing file of the same name ends in the Catch below.
             File.Copy(newfilepath, myDirpath)
         Catch ex As Exception
@@ -606,7 +606,7 @@ Partial Public Class MyActivities
 
         Try
 
-            myDirpath = Application.StartupPath & "\MSagents\" & newfilename
+            myDirpath = Application.StartupPath & "\MSAgents\" & newfilename
             ' Does not overwrite. An existing file of the same name ends in the Catch below.
             File.Copy(newfilepath, myDirpath)
         Catch ex As Exception

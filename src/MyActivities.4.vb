@@ -31,7 +31,7 @@ Partial Public Class MyActivities
             End Try
             Try
                 ' The copy is named after NewPicName, not the source file's own name.
-                newAgentFile = Application.StartupPath + "\MSagents\" & pic
+                newAgentFile = Application.StartupPath + "\MSAgents\" & pic
                 ' File.Copy without overwrite throws if the target already exists, so an
                 ' existing agent is reported rather than replaced.
                 File.Copy(newAgent, newAgentFile)
