@@ -4,12 +4,14 @@ Imports System.IO
 
 ''' <summary>
 ''' Adds one word with its meaning and picture to the Dictionary table of the visual dictionary.
-''' OK closes the dialog only when the row is saved.
+''' OK closes the dialog only when the row is saved. AddDicWord is the same dialog for the XML
+''' picture dictionary.
 ''' </summary>
 Public Class AddPicWord
     Dim ConnString As String = "Provider=Microsoft.Jet.Oledb.4.0;Data Source=" & ApplicationDeployment.CurrentDeployment.DataDirectory & "\Ostrich.mdb"
     Dim CONNECTION As New OleDbConnection(ConnString)
     Dim PicBytes As Byte()
+    Protected PicFile As String
 
     Private Sub AddPicWord_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Icon = New Icon(Application.StartupPath & "\System Files\logo.ico")
@@ -20,12 +22,13 @@ Public Class AddPicWord
         OpenFileDialog1.Title = "Select picture"
         If OpenFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.Cancel Then
             ' The file's own bytes are stored, so the picture keeps its format.
-            PicBytes = File.ReadAllBytes(OpenFileDialog1.FileName)
+            PicFile = OpenFileDialog1.FileName
+            PicBytes = File.ReadAllBytes(PicFile)
             PictureBox1.Image = Image.FromStream(New MemoryStream(PicBytes))
         End If
     End Sub
 
-    Private Sub ButtonOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOK.Click
+    Protected Overridable Sub ButtonOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOK.Click
         If TextBox1.Text = Nothing Or TextBox2.Text = Nothing Or PicBytes Is Nothing Then
             MessageBox.Show("Incomplete word values")
             Exit Sub
