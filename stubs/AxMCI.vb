@@ -14,13 +14,11 @@ Namespace Global.AxMCI
     Public Delegate Sub DmciEvents_DoneEventHandler(ByVal sender As Object, ByVal e As DmciEvents_DoneEvent)
 
     Public Class AxMMControl
-        Inherits Control
-        Implements ComponentModel.ISupportInitialize
+        Inherits AxStandIn.ActiveXControl
 
         Private WithEvents playTimer As New Timer
         Public Property FileName As String
         Public Property hWndDisplay As Long
-        Public Property OcxState As AxHost.State
         Public Property Mode As String = "not open"
         Public Event Done As DmciEvents_DoneEventHandler
 
@@ -52,12 +50,6 @@ Namespace Global.AxMCI
             playTimer.Stop()
             Mode = "stopped"
             RaiseEvent Done(Me, New DmciEvents_DoneEvent(1))
-        End Sub
-
-        Public Sub BeginInit() Implements ComponentModel.ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements ComponentModel.ISupportInitialize.EndInit
         End Sub
     End Class
 

@@ -4,10 +4,8 @@
 Namespace Global.AxPicClip
 
     Public Class AxPictureClip
-        Inherits Control
-        Implements ComponentModel.ISupportInitialize
+        Inherits AxStandIn.ActiveXControl
 
-        Public Property OcxState As AxHost.State
         Public Property Rows As Integer = 1
         Public Property Cols As Integer = 1
         Public Property Picture As Image
@@ -22,12 +20,6 @@ Namespace Global.AxPicClip
                 Return cell
             End Get
         End Property
-
-        Public Sub BeginInit() Implements ComponentModel.ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements ComponentModel.ISupportInitialize.EndInit
-        End Sub
     End Class
 
 End Namespace

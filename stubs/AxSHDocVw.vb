@@ -3,12 +3,10 @@
 Namespace Global.AxSHDocVw
 
     Public Class AxWebBrowser
-        Inherits Label
-        Implements ComponentModel.ISupportInitialize
+        Inherits AxStandIn.ActiveXControl
 
         Private ReadOnly history As New List(Of String)
         Private position As Integer = -1
-        Public Property OcxState As AxHost.State
 
         Public ReadOnly Property LocationURL As String
             Get
@@ -50,13 +48,12 @@ Namespace Global.AxSHDocVw
 
         Private Overloads Sub Show(ByVal what As String)
             Text = LocationURL
+            Invalidate()
             Console.WriteLine("Browser " & what & ": " & LocationURL)
         End Sub
 
-        Public Sub BeginInit() Implements ComponentModel.ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements ComponentModel.ISupportInitialize.EndInit
+        Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
+            TextRenderer.DrawText(e.Graphics, Text, Font, ClientRectangle, ForeColor, TextFormatFlags.WordBreak)
         End Sub
     End Class
 

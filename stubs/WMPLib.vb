@@ -63,11 +63,9 @@ End Namespace
 Namespace Global.AxWMPLib
 
     Public Class AxWindowsMediaPlayer
-        Inherits Control
-        Implements ComponentModel.ISupportInitialize
+        Inherits AxStandIn.ActiveXControl
 
         Private ReadOnly player As New WMPLib.WindowsMediaPlayer
-        Public Property OcxState As AxHost.State
 
         Public Property currentPlaylist As WMPLib.IWMPPlaylist
             Get
@@ -91,12 +89,6 @@ Namespace Global.AxWMPLib
         Public Function newMedia(ByVal url As String) As WMPLib.IWMPMedia
             Return player.newMedia(url)
         End Function
-
-        Public Sub BeginInit() Implements ComponentModel.ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements ComponentModel.ISupportInitialize.EndInit
-        End Sub
     End Class
 
 End Namespace
