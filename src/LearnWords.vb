@@ -467,7 +467,7 @@ Public Class LearnWords
     End Sub
 
     ''' <summary>
-    ''' Adds a picture chosen in AddPicFiles to the Pictures folder under the name taken from the
+    ''' Adds a picture chosen in AddPictures to the Pictures folder under the name taken from the
     ''' dialog.
     ''' </summary>
     Private Sub mAddPics_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mAddPics.Click
