@@ -23,19 +23,6 @@ Public Class NewFormsTests
     End Sub
 
     <Fact>
-    Public Sub NumtowordsWritesTheNumberInWords()
-        Dim f = Ui.Open(Of Evtelor.Numtowords)()
-        For Each c In {New String() {"007", "Seven"}, New String() {"12345", "Twelve Thousand Three Hundred Forty Five"}, New String() {"90010", "Ninety Thousand Ten"}}
-            f.TextBoxNum.Text = c(0)
-            Ui.Raise(f, "BtnConvert_Click")
-            Assert.Equal(c(1), f.TextBoxword.Text)
-        Next
-        f.TextBoxNum.Text = ""
-        Assert.Equal({"Enter number and click"}, Ui.Messages(Sub() Ui.Raise(f, "BtnConvert_Click")))
-        f.Close()
-    End Sub
-
-    <Fact>
     Public Sub LengthConversionUsesTheCalculatorsFactors()
         Dim f = Ui.Open(Of Evtelor.LengthConversion)()
         f.TextBoxFrom.Text = "10"

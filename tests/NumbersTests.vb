@@ -178,13 +178,13 @@ Public Class NumbersTests
         Try
             f.TextBoxNum.Text = "12345"
             Dim said = Ui.Output(Sub() Ui.Raise(f, "BtnConvert_Click"))
-            ' The words come from Module1.Numberconvert, which another part of the program holds.
-            Dim words = New Evtelor.Module1.Numberconvert().NUMMM("12345")
-            Assert.Equal(words, f.TextBoxword.Text)
-            Assert.Contains("speaks: " & words, said)
-            f.TextBoxNum.Text = "000"
-            Ui.Raise(f, "BtnConvert_Click")
-            Assert.Equal("Zero", f.TextBoxword.Text)
+            Assert.Equal("Twelve Thousand Three Hundred Forty Five", f.TextBoxword.Text)
+            Assert.Contains("speaks: Twelve Thousand Three Hundred Forty Five", said)
+            For Each c In {New String() {"000", "Zero"}, New String() {"007", "Seven"}, New String() {"90010", "Ninety Thousand Ten"}}
+                f.TextBoxNum.Text = c(0)
+                Ui.Raise(f, "BtnConvert_Click")
+                Assert.Equal(c(1), f.TextBoxword.Text)
+            Next
             f.TextBoxNum.Text = ""
             Assert.Equal("Enter number and click", Assert.Single(Ui.Messages(Sub() Ui.Raise(f, "BtnConvert_Click"))))
         Finally
