@@ -103,7 +103,7 @@ Public Class AlphabetsTests
                                         Dim dlg = Application.OpenForms.OfType(Of Evtelor.AddPictures)().FirstOrDefault()
                                         If dlg Is Nothing OrElse answered Then Return
                                         answered = True
-                                        AnswerFile(dlg.OpenFileDialog1, red, AddressOf dlg.ButtonPic.PerformClick)
+                                        Ui.Picking(red, AddressOf dlg.ButtonPic.PerformClick)
                                         dlg.TextBox2.Text = "bee"
                                         dlg.ButtonOK.PerformClick()
                                     End Sub
@@ -180,7 +180,7 @@ Public Class AlphabetsTests
         Dim picture = Path.Combine(Ui.StartupPath, "Pictures", "apple.jpg")
         Dim f = Ui.Open(Of Evtelor.AddPictures)()
         Assert.Equal({"Incomplete picture values"}, Ui.Messages(AddressOf f.ButtonOK.PerformClick))
-        AnswerFile(f.OpenFileDialog1, picture, AddressOf f.ButtonPic.PerformClick)
+        Ui.Picking(picture, AddressOf f.ButtonPic.PerformClick)
         Assert.Equal("apple.jpg", f.TextBox1.Text)
         Assert.Equal("apple", f.TextBox2.Text)
         f.TextBox2.Text = "red apple"
@@ -196,11 +196,11 @@ Public Class AlphabetsTests
         Directory.CreateDirectory(dir)
         File.WriteAllText(Path.Combine(dir, "story.txt"), "Once upon a time")
         Dim f = Ui.Open(Of Evtelor.Myword)()
-        AnswerFile(f.OpenFileDialog1, Path.Combine(dir, "story.txt"), Sub() Ui.Raise(f, "mnuOpen_Click"))
+        Ui.Picking(Path.Combine(dir, "story.txt"), Sub() Ui.Raise(f, "mnuOpen_Click"))
         Assert.Equal("Once upon a time", f.txtcontent.Text)
         f.txtcontent.AppendText(" there was a cat.")
         Assert.Contains("speaks: Once upon a time there was a cat.", Ui.Output(Sub() Ui.Raise(f, "bRead_Click")))
-        AnswerFile(f.SaveFileDialog1, Path.Combine(dir, "new.txt"), Sub() Ui.Raise(f, "mnuSave_Click"))
+        Ui.Picking(Path.Combine(dir, "new.txt"), Sub() Ui.Raise(f, "mnuSave_Click"))
         Assert.Equal("Once upon a time there was a cat.", File.ReadAllText(Path.Combine(dir, "new.txt")).TrimEnd())
         f.Close()
         Directory.Delete(dir, True)
@@ -217,23 +217,4 @@ Public Class AlphabetsTests
         Next
         Return shown
     End Function
-
-    ''' <summary>Runs the action and answers the file dialog it shows with the given path.</summary>
-    Private Shared Sub AnswerFile(ByVal dialog As FileDialog, ByVal file As String, ByVal action As Action)
-        Dim flags = BindingFlags.NonPublic Or BindingFlags.Instance
-        Dim answer As New Timer With {.Interval = 200}
-        AddHandler answer.Tick, Sub()
-                                    Dim form = CType(GetType(CommonDialog).GetField("form", flags).GetValue(dialog), Form)
-                                    If form Is Nothing OrElse Not form.Visible Then Return
-                                    answer.Stop()
-                                    CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(dialog), ComboBox).Text = file
-                                    CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(dialog), Button).PerformClick()
-                                End Sub
-        answer.Start()
-        Try
-            action()
-        Finally
-            answer.Dispose()
-        End Try
-    End Sub
 End Class

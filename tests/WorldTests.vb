@@ -42,28 +42,6 @@ Public Class WorldTests
         End Function
     End Class
 
-    ''' <summary>Runs the action, choosing the given file in each file dialog it opens.</summary>
-    Private Shared Sub Picking(ByVal file As String, ByVal action As Action)
-        Dim picker As New Timer With {.Interval = 50}
-        AddHandler picker.Tick, Sub()
-                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                        Dim owner = f.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance)
-                                        Dim dialog = If(owner Is Nothing, Nothing, TryCast(owner.GetValue(f), FileDialog))
-                                        If dialog Is Nothing Then Continue For
-                                        Dim part = Function(name As String) GetType(FileDialog).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog)
-                                        CType(part("fileNameComboBox"), ComboBox).Text = file
-                                        CType(part("openSaveButton"), Button).PerformClick()
-                                    Next
-                                End Sub
-        picker.Start()
-        Try
-            action()
-        Finally
-            picker.Stop()
-            picker.Dispose()
-        End Try
-    End Sub
-
     ''' <summary>
     ''' Opens a media list, checks its two items, plays one, then adds a new file through the add
     ''' dialog; adding it twice is refused.
@@ -79,12 +57,12 @@ Public Class WorldTests
             Dim played = Ui.Output(Sub() list.SelectedItem = items(1))
             Assert.Contains("MCI play: " & Ui.StartupPath & "\" & folder & "\" & items(1), played)
 
-            Dim shown = Ui.Messages(Sub() Picking(source, Sub() Ui.Raise(f, "mAddFile_Click")))
+            Dim shown = Ui.Messages(Sub() Ui.Picking(source, Sub() Ui.Raise(f, "mAddFile_Click")))
             Assert.Empty(shown)
             Assert.True(File.Exists(copied))
             Assert.Equal(newFile, list.Items(list.Items.Count - 1))
 
-            shown = Ui.Messages(Sub() Picking(source, Sub() Ui.Raise(f, "mAddFile_Click")))
+            shown = Ui.Messages(Sub() Ui.Picking(source, Sub() Ui.Raise(f, "mAddFile_Click")))
             Assert.Single(shown)
             Assert.StartsWith("Error in copying", shown(0))
             Assert.Equal(items.Length + 1, list.Items.Count)
