@@ -51,7 +51,12 @@ Public Module Ui
 
     ''' <summary>Calls a form's own (private) handler as its control's event would.</summary>
     Public Sub Raise(ByVal target As Object, ByVal handler As String, Optional ByVal e As EventArgs = Nothing)
-        Dim m = target.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance)
+        Dim m As MethodInfo = Nothing
+        Dim t = target.GetType()
+        Do While m Is Nothing
+            m = t.GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.DeclaredOnly)
+            t = t.BaseType
+        Loop
         m.Invoke(target, New Object() {target, If(e, EventArgs.Empty)})
         Application.DoEvents()
     End Sub

@@ -165,6 +165,11 @@ Public Class WorldTests
         f.RadioStations.SelectedIndex = 2
         Assert.Equal({f.RadioURLs.Items(2).ToString()}, visited)
 
+        ' The X server places a new window a moment after it is shown: let it settle first.
+        For i = 1 To 20
+            Application.DoEvents()
+            Threading.Thread.Sleep(50)
+        Next
         Dim pointer = f.PointToScreen(New Point(60, 40))
         Ui.Raise(f, "OnlineRadio_MouseDown", New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0))
         Ui.Raise(f, "OnlineRadio_MouseMove", New MouseEventArgs(MouseButtons.Left, 0, 60, 40, 0))
