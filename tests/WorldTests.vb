@@ -165,7 +165,9 @@ Public Class WorldTests
         f.RadioStations.SelectedIndex = 2
         Assert.Equal({f.RadioURLs.Items(2).ToString()}, visited)
 
-        ' The X server places a new window a moment after it is shown: let it settle first.
+        ' Away from the X pointer (the screen's centre), so that no real mouse move joins the drag;
+        ' the X server places the window a moment later: let it settle.
+        f.Location = New Point(0, 0)
         For i = 1 To 20
             Application.DoEvents()
             Threading.Thread.Sleep(50)
