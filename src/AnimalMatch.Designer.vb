@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class AnimalMatch
-    Inherits System.Windows.Forms.Form
+    Inherits AgentActivity
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -150,14 +150,8 @@ Partial Class AnimalMatch
     End Sub
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents SettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents mPlay As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents mMoveAgent As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents CursorsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents AnimationCharactersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents Button3 As System.Windows.Forms.Button
-    Friend WithEvents AxMMControl1 As AxMCI.AxMMControl
 End Class

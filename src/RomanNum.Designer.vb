@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class RomanNum
-    Inherits System.Windows.Forms.Form
+    Inherits AgentActivity
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -183,11 +183,6 @@ Partial Class RomanNum
     End Sub
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents SettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents mPlay As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents mMoveAgent As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents CursorsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents AnimationCharactersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents TextBoxNum As System.Windows.Forms.TextBox
@@ -195,5 +190,4 @@ Partial Class RomanNum
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents TextBoxRoman As System.Windows.Forms.TextBox
     Friend WithEvents BtnToNumber As System.Windows.Forms.Button
-    Friend WithEvents AxMMControl1 As AxMCI.AxMMControl
 End Class

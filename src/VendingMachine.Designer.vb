@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class VendingMachine
-    Inherits System.Windows.Forms.Form
+    Inherits AgentActivity
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -211,11 +211,6 @@ Partial Class VendingMachine
     End Sub
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents SettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents mPlay As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents mMoveAgent As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents CursorsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents AnimationCharactersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents ListBoxItems As System.Windows.Forms.ListBox
     Friend WithEvents Label2 As System.Windows.Forms.Label
@@ -226,5 +221,4 @@ Partial Class VendingMachine
     Friend WithEvents LabelMoney As System.Windows.Forms.Label
     Friend WithEvents BtnBuy As System.Windows.Forms.Button
     Friend WithEvents LabelResult As System.Windows.Forms.Label
-    Friend WithEvents AxMMControl1 As AxMCI.AxMMControl
 End Class

@@ -80,7 +80,7 @@ Public Class MenuTests
         main.Close()
         Assert.Empty(wrong)
         ' Every activity form of the program opens from some visible item.
-        Dim activities = GetType(Evtelor.MyActivities).Assembly.GetTypes().Where(Function(t) GetType(Form).IsAssignableFrom(t) AndAlso Not t.Name.StartsWith("Add") AndAlso
+        Dim activities = GetType(Evtelor.MyActivities).Assembly.GetTypes().Where(Function(t) GetType(Form).IsAssignableFrom(t) AndAlso Not t.IsAbstract AndAlso Not t.Name.StartsWith("Add") AndAlso
             Not {"MyActivities", "MainMenu", "WasteManagement", "ColorBites", "GetSoundFiles", "MoveAgent", "MSagents", "MyCursors"}.Contains(t.Name))
         Assert.Empty(activities.Where(Function(t) Not opened.Contains(t)).Select(Function(t) t.Name))
     End Sub
