@@ -39,11 +39,11 @@ Public Class BirthdayList
             DS = New DataSet
             DA.Fill(DS)
 
+            ListBox1.DisplayMember = "firstname"
+            ListBox1.ValueMember = "ID"
             ' Binding raises SelectedIndexChanged, which reads DS, so DS must already hold the new
             ' DataSet here.
             ListBox1.DataSource = DS.Tables(0)
-            ListBox1.DisplayMember = "firstname"
-            ListBox1.ValueMember = "ID"
 
 
         Catch Ex As Exception
@@ -208,7 +208,7 @@ Public Class BirthdayList
 
     End Sub
 
-    Private Sub MnuHelp_Click(sender As System.Object, e As System.EventArgs) Handles MnuHelp.Click
+    Private Sub MnuHelp_Click(sender As System.Object, e As System.EventArgs) Handles MnuHelp.Click, ToolStripButton6.Click
         Help.ShowHelp(Me, Application.StartupPath & "\evtelorhelp.chm")
 
     End Sub

@@ -613,7 +613,8 @@ Public Class ColorBook
     End Sub
 
     Private Sub ToolStripComboBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripComboBox2.Click
-        FileIdx = ToolStripComboBox2.SelectedItem - 1
+        ' With no number chosen, the first picture is shown.
+        FileIdx = Math.Max(ToolStripComboBox2.SelectedItem - 1, 0)
         GetNextPic()
     End Sub
 

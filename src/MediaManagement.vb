@@ -90,19 +90,19 @@ Public Class MediaManagement
 
 
         Dim allfiles() As String
-        allfiles = Directory.GetFiles(e.Node.FullPath, "*.jpg")
+        allfiles = Array.FindAll(Directory.GetFiles(e.Node.FullPath), Function(f) f.ToLower().EndsWith(".jpg"))
         objArray.AddRange(allfiles)
 
-        allfiles = Directory.GetFiles(e.Node.FullPath, "*.bmp")
+        allfiles = Array.FindAll(Directory.GetFiles(e.Node.FullPath), Function(f) f.ToLower().EndsWith(".bmp"))
         objArray.AddRange(allfiles)
 
-        allfiles = Directory.GetFiles(e.Node.FullPath, "*.png")
+        allfiles = Array.FindAll(Directory.GetFiles(e.Node.FullPath), Function(f) f.ToLower().EndsWith(".png"))
         objArray.AddRange(allfiles)
 
-        allfiles = Directory.GetFiles(e.Node.FullPath, "*.tif")
+        allfiles = Array.FindAll(Directory.GetFiles(e.Node.FullPath), Function(f) f.ToLower().EndsWith(".tif"))
         objArray.AddRange(allfiles)
 
-        allfiles = Directory.GetFiles(e.Node.FullPath, "*.gif")
+        allfiles = Array.FindAll(Directory.GetFiles(e.Node.FullPath), Function(f) f.ToLower().EndsWith(".gif"))
         objArray.AddRange(allfiles)
         ' Files are grouped by extension in the order searched (all jpg, then bmp, and so on), not
         ' sorted across types.

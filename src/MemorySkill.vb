@@ -318,18 +318,17 @@ Public Class MemorySkill
         If (FileNumbers > 0) Then
             FileIdx = 0
             For I = 0 To 15
-                ' Next excludes the upper bound, so only fnames(1) to fnames(FileNumbers - 2) are
-                ' drawn; with 2 files it always returns 1. The same file can be drawn for several
-                ' I.
-                i1 = rNumer.Next(1, FileNumbers - 1)
+                ' Next excludes the upper bound, so any of fnames(0) to fnames(FileNumbers - 1) is
+                ' drawn. The same file can be drawn for several I.
+                i1 = rNumer.Next(0, FileNumbers)
                 'prevent thumbs.db from being a picture entry
                 If (UCase(Path.GetFileName(fnames(i1))) <> "THUMBS.DB") Then
                     Picname(I) = fnames(i1)
                     Picname(I + 16) = fnames(i1)
                 Else
-                    ' fnames(0) is never drawn above, so it is used in place of a Thumbs.db entry.
-                    Picname(I) = fnames(0)
-                    Picname(I + 16) = fnames(0)
+                    ' The file after a Thumbs.db entry is used in its place.
+                    Picname(I) = fnames((i1 + 1) Mod FileNumbers)
+                    Picname(I + 16) = fnames((i1 + 1) Mod FileNumbers)
                 End If
             Next
             Reshuffle()

@@ -69,6 +69,7 @@ Partial Class MyCanvas
         Me.ColorDialog1 = New System.Windows.Forms.ColorDialog()
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
         Me.SaveFileDialog1 = New System.Windows.Forms.SaveFileDialog()
+        Me.AxMMControl1 = New AxMCI.AxMMControl()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.GroupBox3 = New System.Windows.Forms.GroupBox()
         Me.ButtonKit16 = New System.Windows.Forms.Button()
@@ -87,6 +88,7 @@ Partial Class MyCanvas
         Me.StatusStrip1.SuspendLayout()
         Me.ToolStrip1.SuspendLayout()
         CType(Me.Mainpic, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.AxMMControl1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupBox2.SuspendLayout()
         Me.GroupBox1.SuspendLayout()
         Me.GroupBox3.SuspendLayout()
@@ -599,12 +601,23 @@ Partial Class MyCanvas
         Me.ButtonKit5.TabIndex = 23
         Me.ButtonKit5.UseVisualStyleBackColor = True
         '
+        'AxMMControl1
+        '
+        Me.AxMMControl1.Enabled = True
+        Me.AxMMControl1.Location = New System.Drawing.Point(305, 296)
+        Me.AxMMControl1.Name = "AxMMControl1"
+        Me.AxMMControl1.OcxState = CType(resources.GetObject("AxMMControl1.OcxState"), System.Windows.Forms.AxHost.State)
+        Me.AxMMControl1.Size = New System.Drawing.Size(236, 32)
+        Me.AxMMControl1.TabIndex = 47
+        Me.AxMMControl1.Visible = False
+        '
         'MyCanvas
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.Lavender
         Me.ClientSize = New System.Drawing.Size(831, 698)
+        Me.Controls.Add(Me.AxMMControl1)
         Me.Controls.Add(Me.GroupBox3)
         Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.GroupBox2)
@@ -623,6 +636,7 @@ Partial Class MyCanvas
         Me.ToolStrip1.ResumeLayout(False)
         Me.ToolStrip1.PerformLayout()
         CType(Me.Mainpic, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.AxMMControl1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox2.ResumeLayout(False)
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox3.ResumeLayout(False)
@@ -679,4 +693,5 @@ Partial Class MyCanvas
     Friend WithEvents ButtonKit10 As System.Windows.Forms.Button
     Friend WithEvents ButtonKit9 As System.Windows.Forms.Button
     Friend WithEvents ButtonTool3 As System.Windows.Forms.Button
+    Friend WithEvents AxMMControl1 As AxMCI.AxMMControl
 End Class

@@ -355,6 +355,54 @@ Partial Public Class MyCanvas
         SavePic()
     End Sub
 
+    ''' <summary>
+    ''' The chosen picture is drawn into MyImage, so drawing goes on over it and SavePic writes it.
+    ''' On Cancel the sheet stays as it was.
+    ''' </summary>
+    Private Sub ToolStripButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton6.Click, OpenPictureToolStripMenuItem.Click
+        ' A forward slash: the chosen name goes to libgdiplus, which takes no backslash paths.
+        OpenFileDialog1.InitialDirectory = Application.StartupPath + "/PaintBox"
+        If OpenFileDialog1.ShowDialog <> Windows.Forms.DialogResult.Cancel Then
+            Using Canvas As Image = Image.FromFile(OpenFileDialog1.FileName)
+                ImageGraphics.DrawImage(Canvas, 0, 0, 540, 532)
+            End Using
+            Mainpic.Refresh()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The button and the Settings menu share one toggle: the menu item is checked while a song
+    ''' plays, and the next click stops it.
+    ''' </summary>
+    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click, MusicToolStripMenuItem.Click
+        Dim tempObj As New GetSoundFiles
+        Dim music_title As String
+
+        If Not MusicToolStripMenuItem.Checked Then
+            If tempObj.ShowDialog <> Windows.Forms.DialogResult.Cancel Then
+                music_title = tempObj.NewFileName
+                If music_title <> vbNullString Then
+                    AxMMControl1.FileName = music_title
+                    AxMMControl1.Command = "Open"
+                    AxMMControl1.Command = "Play"
+                    MusicToolStripMenuItem.Checked = True
+                End If
+            End If
+        Else
+            AxMMControl1.Command = "stop"
+            AxMMControl1.Command = "Close"
+            MusicToolStripMenuItem.Checked = False
+        End If
+    End Sub
+
+    Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click
+        Help.ShowHelp(Me, Application.StartupPath & "\evtelorhelp.chm")
+    End Sub
+
+    Private Sub ExitToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem1.Click
+        Me.Close()
+    End Sub
+
     Private Sub SavePic()
         Dim PhotoFormat As System.Drawing.Imaging.ImageFormat
         PhotoFormat = Imaging.ImageFormat.Bmp

@@ -58,14 +58,37 @@ Public Class PhoneBook
             DA = New OleDb.OleDbDataAdapter(CMD)
             DS = New DataSet
             DA.Fill(DS)
+            ListBox1.DisplayMember = "firstname"
+            ListBox1.ValueMember = "ID"
             ' The list is bound to this table without sorting, so SelectedIndex is also the row
             ' index in DS.Tables(0). The query's ORDER BY sets that order.
             ListBox1.DataSource = DS.Tables(0)
-            ListBox1.DisplayMember = "firstname"
-            ListBox1.ValueMember = "ID"
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' The button is checked while a song plays, and the next click stops it.
+    ''' </summary>
+    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
+        Dim GetSoundFiles As New GetSoundFiles
+
+        If Not ToolStripButton3.Checked Then
+            If GetSoundFiles.ShowDialog() <> Windows.Forms.DialogResult.Cancel Then
+                Dim NewFile As String = GetSoundFiles.NewFileName
+                If NewFile <> Nothing Then
+                    AxMMControl1.FileName = NewFile
+                    AxMMControl1.Command = "Open"
+                    AxMMControl1.Command = "Play"
+                    ToolStripButton3.Checked = True
+                End If
+            End If
+        Else
+            AxMMControl1.Command = "stop"
+            AxMMControl1.Command = "Close"
+            ToolStripButton3.Checked = False
+        End If
     End Sub
 
     Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click

@@ -37,8 +37,8 @@ Public Class RomanNum
         Dim Roman As String = TextBoxRoman.Text.Trim().ToUpper()
         Dim Number As Double
         If Roman <> "" Then Number = Calc.GetRomanDecNum(Roman)
-        ' A numeral is right only when its value is written back with the same letters.
-        If Roman = "" OrElse Calc.GetDecRomanStr(Number) <> Roman Then
+        ' A numeral is right only when its value is above 0 and is written back with the same letters.
+        If Roman = "" OrElse Number = 0 OrElse Calc.GetDecRomanStr(Number) <> Roman Then
             MessageBox.Show("Enter a Roman number such as XIV")
         Else
             TextBoxNum.Text = Number

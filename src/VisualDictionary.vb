@@ -35,11 +35,11 @@ Public Class VisualDictionary
             ' order that the list shows.
             DS = New DataSet
             DA.Fill(DS)
+            ListBox1.DisplayMember = "DicWord"
+            ListBox1.ValueMember = "ID"
             ' Binding can raise SelectedIndexChanged, which reads DS, so DS must be filled before
             ' this line.
             ListBox1.DataSource = DS.Tables(0)
-            ListBox1.DisplayMember = "DicWord"
-            ListBox1.ValueMember = "ID"
 
         Catch ex As Exception
             MsgBox(ex.Message)

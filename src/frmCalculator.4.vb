@@ -509,8 +509,8 @@ Partial Public Class frmCalculator
                 bError = True
             Else
                 OutputWindow.Text = dRes
-                ' The reciprocal is also kept as the first operand.
-                dFirstNum = OutputWindow.Text
+                ' With no operation pending, the reciprocal is also kept as the first operand.
+                If iCurrentFunction = 1 Then dFirstNum = OutputWindow.Text
             End If
         End If
     End Sub

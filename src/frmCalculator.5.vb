@@ -275,13 +275,13 @@ Partial Public Class frmCalculator
 	End Sub
 	
 	Private Sub btnPlusMinus_MouseDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles btnPlusMinus.MouseDown
-		' Sign change applies only in decimal mode and only to an entered number; the negated
-		' value also replaces the first operand.
+		' Sign change applies only in decimal mode and only to an entered number; with no
+		' operation pending, the negated value also replaces the first operand.
 		If bError = False And iCurrentRadix = 3 And bEntered = True Then
 			Dim iNewNum As Double
 			iNewNum = CDbl(OutputWindow.Text) * - 1
 			OutputWindow.Text = CStr(iNewNum)
-			dFirstNum = CDbl(OutputWindow.Text)
+			If iCurrentFunction = 1 Then dFirstNum = CDbl(OutputWindow.Text)
 		End If
 	End Sub
 	
@@ -843,7 +843,7 @@ Partial Public Class frmCalculator
 		Dim lQuotient As Long
 		Dim sHex As String = ""
 		
-		iDigit = CInt(dDecimal Mod 16)
+		iDigit = CInt(CLng(dDecimal) Mod 16)
 		lQuotient = CLng(dDecimal) \ 16
 		Do While lQuotient > 0
 			sHex = sHex & GetHexDigit(iDigit)

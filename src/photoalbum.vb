@@ -282,17 +282,21 @@ Public Class photoalbum
     End Sub
 
     Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
-        ' The displayed image is rotated in place. Rotations add up until the picture is reloaded.
+        ' A copy of the displayed image is rotated (libgdiplus fails to rotate a picture it has
+        ' drawn). Rotations add up until the picture is reloaded.
+        MainPic.Image = New Bitmap(MainPic.Image)
         MainPic.Image.RotateFlip(RotateFlipType.Rotate90FlipNone)
         MainPic.Refresh()
     End Sub
 
     Private Sub MenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem3.Click
+        MainPic.Image = New Bitmap(MainPic.Image)
         MainPic.Image.RotateFlip(RotateFlipType.Rotate180FlipNone)
         MainPic.Refresh()
     End Sub
 
     Private Sub MenuItem8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem8.Click
+        MainPic.Image = New Bitmap(MainPic.Image)
         MainPic.Image.RotateFlip(RotateFlipType.Rotate270FlipNone)
         MainPic.Refresh()
     End Sub

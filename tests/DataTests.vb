@@ -91,9 +91,9 @@ Public Class DataTests
             Assert.Equal({"Contact saved Into the DataBase"}, shown)
             book.Close()
 
+            ' Reopened, the book shows its first contact, the only one, and edits it as it is.
             book = Ui.Open(Of Evtelor.PhoneBook)()
             Assert.Equal("Edit Mode", book.ToolStripStatusLabel2.Text)
-            book.ListBox1.SelectedIndex = Names(book.ListBox1).IndexOf("Zubin")
             Assert.Equal("Mehta", book.txtLname.Text)
             Assert.Equal("zubin@example.org", book.txtmailid.Text)
             Assert.Equal("01/02/03", book.txtbd.Text)

@@ -126,6 +126,9 @@ Public Class DrawingTests
         Dim f = Ui.Open(Of Evtelor.ColorBook)()
         Dim pictures = Directory.GetFiles(Path.Combine(Ui.StartupPath, "ColorBook")).Length
         Assert.Equal(pictures, f.ToolStripComboBox2.Items.Count)
+        ' A click on the list before a number is chosen shows the first picture.
+        Ui.Raise(f, "ToolStripComboBox2_Click")
+        Assert.Equal("1", f.BTNPicNo.Text)
         Ui.Raise(f, "ToolStripButton7_Click")
         Assert.Equal(CStr(pictures), f.BTNPicNo.Text)
         Dim seen As New HashSet(Of String)
@@ -168,8 +171,18 @@ Public Class DrawingTests
     End Sub
 
     <Fact>
-    Public Sub MyCanvasDrawsInTheChosenColourAndWidthAndSavesIt()
+    Public Sub MyCanvasOpensACanvasDrawsOverItInTheChosenColourAndWidthAndSavesIt()
         Dim f = Ui.Open(Of Evtelor.MyCanvas)()
+        ' A canvas kept earlier, blue at its foot, is opened onto the sheet.
+        Dim kept = Path.Combine(Ui.StartupPath, "PaintBox", "kept.bmp")
+        Using canvas As New Bitmap(540, 532), paper = Graphics.FromImage(canvas)
+            paper.Clear(Color.White)
+            paper.FillRectangle(Brushes.Blue, 0, 400, 540, 132)
+            canvas.Save(kept, Imaging.ImageFormat.Bmp)
+        End Using
+        Ui.Picking(kept, Sub() Ui.Raise(f, "ToolStripButton6_Click"))
+        File.Delete(kept)
+        Assert.Equal(Blue, Pixel(f, 200, 450))
         Ui.Raise(f, "ButtonRed_Click")
         Ui.Raise(f, "ButtonKit7_Click")
         Drag(f.Mainpic, 100, 100, 300, 100)
@@ -177,6 +190,7 @@ Public Class DrawingTests
         Assert.Equal(Red, Pixel(f, 200, 104))
         Assert.Equal(White, Pixel(f, 200, 108))
         Assert.Equal(Red, SavedPixel(f, f.SaveFileDialog1, "ToolStripButton11_Click", 200, 100))
+        Assert.Equal(Blue, SavedPixel(f, f.SaveFileDialog1, "ToolStripButton11_Click", 200, 450))
         f.Close()
     End Sub
 
@@ -274,6 +288,22 @@ Public Class DrawingTests
         Next
         Ui.Raise(f, "mEdges_Click")
         Assert.Equal(New Size(472, 448), f.MainPic.Image.Size)
+
+        ' Each rotation turns the photo shown afresh by Original.
+        Dim photoFile = Path.Combine(Ui.StartupPath, "Album", "tall.bmp")
+        Using tall As New Bitmap(380, 472)
+            tall.Save(photoFile, Imaging.ImageFormat.Bmp)
+        End Using
+        CType(Ui.Field(f, "fnames"), String())(0) = photoFile
+        Dim sizes As New List(Of Size)
+        For Each rotation In {"MenuItem2_Click", "MenuItem3_Click", "MenuItem8_Click"}
+            Ui.Raise(f, "mOriginal_Click")
+            f.MainPic.Refresh()
+            Ui.Raise(f, rotation)
+            sizes.Add(f.MainPic.Image.Size)
+        Next
+        File.Delete(photoFile)
+        Assert.Equal({New Size(472, 380), New Size(380, 472), New Size(472, 380)}, sizes)
 
         ' The toolbar music button follows the menu's caption.
         f.mPlay.Text = "Play Music - Off"

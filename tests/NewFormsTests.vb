@@ -16,8 +16,10 @@ Public Class NewFormsTests
         Dim shown = Ui.Messages(Sub()
                                     Ui.Raise(f, "BtnToRoman_Click")
                                     Ui.Raise(f, "BtnToNumber_Click")
+                                    f.TextBoxRoman.Text = "0"
+                                    Ui.Raise(f, "BtnToNumber_Click")
                                 End Sub)
-        Assert.Equal({"Enter a number from 1 to 3999", "Enter a Roman number such as XIV"}, shown)
+        Assert.Equal({"Enter a number from 1 to 3999", "Enter a Roman number such as XIV", "Enter a Roman number such as XIV"}, shown)
         Assert.Equal("0", f.TextBoxNum.Text)
         f.Close()
     End Sub

@@ -294,6 +294,10 @@ Public Class NumbersTests
             ' A key that is off in this radix does nothing.
             Press(f.btnA)
             Assert.Equal("3", f.OutputWindow.Text)
+            ' The root of FF is 15.97, shown rounded.
+            f.rbHex.Checked = True
+            Press(f.btnClear, f.btnF, f.btnF, f.btnSquareRoot)
+            Assert.Equal("10", f.OutputWindow.Text)
         Finally
             f.Dispose()
         End Try
@@ -327,6 +331,11 @@ Public Class NumbersTests
             Assert.Equal("0.5", f.OutputWindow.Text)
             Press(f.btnClear, f.btn2, f.btnDecimal, f.btn5, f.btnPlusMinus)
             Assert.Equal("-2.5", f.OutputWindow.Text)
+            ' On the second number, sign and inverse leave the waiting first operand alone.
+            Press(f.btnClear, f.btn5, f.btnPlus, f.btn3, f.btnPlusMinus, f.btnEquals)
+            Assert.Equal("2", f.OutputWindow.Text)
+            Press(f.btnClear, f.btn2, f.btnPlus, f.btn4, f.btnInverse, f.btnEquals)
+            Assert.Equal("2.25", f.OutputWindow.Text)
             Press(f.btnClear)
             f.rbHex.Checked = True
             Press(f.btn1, f.btn0, f.btnMinus, f.btn1, f.btnEquals)

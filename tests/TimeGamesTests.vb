@@ -109,6 +109,18 @@ Public Class TimeGamesTests
         Assert.True(box(a).BackgroundImage Is Nothing AndAlso box(b).BackgroundImage Is Nothing)
         Assert.True(box(a).Enabled And box(b).Enabled)
         Assert.NotNull(box(7).BackgroundImage)
+
+        ' Over a few games every picture is drawn, and a Thumbs.db among them never is.
+        Dim pictures = CType(Ui.Field(f, "fnames"), String())
+        Dim member = Function(name As String) GetType(Evtelor.MemorySkill).GetMember(name, BindingFlags.NonPublic Or BindingFlags.Instance)(0)
+        CType(member("fnames"), FieldInfo).SetValue(f, pictures.Concat({"Thumbs.db"}).ToArray())
+        CType(member("FileNumbers"), FieldInfo).SetValue(f, pictures.Length + 1)
+        Dim drawn As New HashSet(Of String)
+        For game = 1 To 6
+            CType(member("FillPictures"), MethodInfo).Invoke(f, Nothing)
+            drawn.UnionWith(CType(Ui.Field(f, "Picname"), String()).Take(32))
+        Next
+        Assert.Equal(pictures.OrderBy(Function(p) p), drawn.OrderBy(Function(p) p))
         f.Close()
     End Sub
 

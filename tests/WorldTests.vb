@@ -142,6 +142,8 @@ Public Class WorldTests
         open(f.TreeFiles1, Ui.StartupPath & "/Greenkids")
         Dim count = f.Label1.Text.Split("/"c)(1)
         Assert.Equal(" 1/" & count, f.Label1.Text)
+        ' Every picture is listed, .JPG as well as .jpg.
+        Assert.Equal(CStr(Directory.GetFiles(Path.Combine(Ui.StartupPath, "Greenkids")).Length), count.Trim())
         Assert.NotNull(f.PictureBox1.Image)
         Assert.Contains("/Greenkids/", f.TextBox1.Text)
         f.btnNEXT.PerformClick()
