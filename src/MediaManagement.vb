@@ -90,19 +90,21 @@ Public Class MediaManagement
 
 
         Dim allfiles() As String
-        allfiles = Array.FindAll(Directory.GetFiles(e.Node.FullPath), Function(f) f.ToLower().EndsWith(".jpg"))
+        ' The folder is read once; each extension is matched whatever its case.
+        Dim names() As String = Directory.GetFiles(e.Node.FullPath)
+        allfiles = Array.FindAll(names, Function(f) f.ToLower().EndsWith(".jpg"))
         objArray.AddRange(allfiles)
 
-        allfiles = Array.FindAll(Directory.GetFiles(e.Node.FullPath), Function(f) f.ToLower().EndsWith(".bmp"))
+        allfiles = Array.FindAll(names, Function(f) f.ToLower().EndsWith(".bmp"))
         objArray.AddRange(allfiles)
 
-        allfiles = Array.FindAll(Directory.GetFiles(e.Node.FullPath), Function(f) f.ToLower().EndsWith(".png"))
+        allfiles = Array.FindAll(names, Function(f) f.ToLower().EndsWith(".png"))
         objArray.AddRange(allfiles)
 
-        allfiles = Array.FindAll(Directory.GetFiles(e.Node.FullPath), Function(f) f.ToLower().EndsWith(".tif"))
+        allfiles = Array.FindAll(names, Function(f) f.ToLower().EndsWith(".tif"))
         objArray.AddRange(allfiles)
 
-        allfiles = Array.FindAll(Directory.GetFiles(e.Node.FullPath), Function(f) f.ToLower().EndsWith(".gif"))
+        allfiles = Array.FindAll(names, Function(f) f.ToLower().EndsWith(".gif"))
         objArray.AddRange(allfiles)
         ' Files are grouped by extension in the order searched (all jpg, then bmp, and so on), not
         ' sorted across types.
