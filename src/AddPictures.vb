@@ -45,8 +45,9 @@ Public Class AddPictures
     End Sub
 
     Private Sub ButtonOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOK.Click
-        If Filename = Nothing Or PicName = Nothing Then
+        If Filename = Nothing Or TextBox2.Text = Nothing Then
             MessageBox.Show("Incomplete picture values")
+            Me.DialogResult = System.Windows.Forms.DialogResult.None
         Else
             tFileName = Filename
             ' Puts the extension back on the edited spelling, so "kitten" and "cat.png" give

@@ -180,9 +180,13 @@ Public Class AlphabetsTests
         Dim picture = Path.Combine(Ui.StartupPath, "Pictures", "apple.jpg")
         Dim f = Ui.Open(Of Evtelor.AddPictures)()
         Assert.Equal({"Incomplete picture values"}, Ui.Messages(AddressOf f.ButtonOK.PerformClick))
+        ' Refused, the dialog stays open: OK's own result is taken back.
+        Assert.Equal(DialogResult.None, f.DialogResult)
         Ui.Picking(picture, AddressOf f.ButtonPic.PerformClick)
         Assert.Equal("apple.jpg", f.TextBox1.Text)
         Assert.Equal("apple", f.TextBox2.Text)
+        f.TextBox2.Text = ""
+        Assert.Equal({"Incomplete picture values"}, Ui.Messages(AddressOf f.ButtonOK.PerformClick))
         f.TextBox2.Text = "red apple"
         f.ButtonOK.PerformClick()
         Assert.Equal(picture, f.NewFileName)
