@@ -41,12 +41,12 @@ Public Class BirthDays
         Dim Index As String
         Dim temp As String
 
-        ' Only the text after the last backslash is shown. With no backslash, LastIndexOf gives -1
-        ' and the whole entry is kept.
-        temp = BDDate.Item(ListBox1.SelectedIndex)
-        Index = temp.LastIndexOf("\")
-        temp = temp.Substring(Index + 1)
         Try
+            ' Only the text after the last backslash is shown. With no backslash, LastIndexOf gives -1
+            ' and the whole entry is kept.
+            temp = BDDate.Item(ListBox1.SelectedIndex)
+            Index = temp.LastIndexOf("\")
+            temp = temp.Substring(Index + 1)
             TextBox2.Text = BDName.Item(ListBox1.SelectedIndex)
 
             TextBox1.Text = temp
