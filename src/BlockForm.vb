@@ -59,6 +59,7 @@ Public Class BlockForm
             ' bounce sets a new Tag before the move. A Tag set by spikes in CheckHit can be
             ' replaced by CheckBounce in the same tick.
             CheckHit()
+            If Not GameOn Then Exit Sub
             CheckBounce()
             MoveBox()
         End If

@@ -327,6 +327,15 @@ Public Class DrawingTests
         Dim m = Text.RegularExpressions.Regex.Match(shown(0), "^You lasted ([\d.]+) seconds\.$")
         Assert.True(m.Success, shown(0))
         Assert.True(Double.Parse(m.Groups(1).Value, Globalization.CultureInfo.CurrentCulture) > 0)
+
+        ' A block that hits the main box ends the game in that tick, with every block back at its start.
+        Dim boxes = {f.Box1, f.Box2, f.Box3, f.Box4}
+        Dim starts = boxes.Select(Function(b) b.Location).ToArray()
+        Mouse(f.MainBox, "OnMouseDown", 50, 25)
+        f.Box1.Location = f.MainBox.Location
+        shown = Ui.Messages(Sub() Ui.Raise(f, "Timer1_Tick"))
+        Assert.StartsWith("You lasted", shown(0))
+        Assert.Equal(starts, boxes.Select(Function(b) b.Location).ToArray())
         f.Close()
     End Sub
 
