@@ -324,8 +324,8 @@ Public Class ColorPaper
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbBTNFillFig.Click
         SelectDrawing = DrawShapes.FillFigures
-        CtlAgent.speakAgent("Selected spray to draw")
-        CtlAgent.speakAgent("Select the color from color box and spray on the paper")
+        CtlAgent.speakAgent("Selected fill to draw")
+        CtlAgent.speakAgent("Select the color from color box and click inside a figure on the paper")
         System.Threading.Thread.Sleep(3000)
 
     End Sub
@@ -397,7 +397,11 @@ Public Class ColorPaper
 
         Dim result As DialogResult = OpenFileDialog1.ShowDialog
         If (result <> DialogResult.Cancel) Then
-            FillPic = Image.FromFile(OpenFileDialog1.FileName)
+            Dim newPic As Bitmap = Image.FromFile(OpenFileDialog1.FileName)
+            If (FillPic IsNot Nothing) Then
+                FillPic.Dispose()
+            End If
+            FillPic = newPic
         End If
         ' A cancelled dialog leaves FillPic as it was, so a picture chosen earlier still switches
         ' to Image mode.
@@ -437,7 +441,7 @@ Public Class ColorPaper
             MyIndex = MyFileName.LastIndexOf(".")
             ' Index 0 would be a leading period, which is kept; e.g. "C:\paintbox\cat.png" becomes
             ' "C:\paintbox\cat.bmp".
-            If (MyIndex > 0) Then
+            If (MyIndex > 0 AndAlso MyIndex > MyFileName.LastIndexOfAny("\/".ToCharArray())) Then
                 MyFileName = MyFileName.Substring(0, MyIndex) 'remove extension
             End If
             MyFileName = MyFileName & ".bmp"
@@ -651,8 +655,11 @@ Public Class ColorPaper
     End Sub
 
     Private Sub ToolStripComboBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripComboBox1.TextChanged
-        ' Items are the strings "3" to "15" and SelectedItem is converted implicitly, so choosing
+        ' Items are the strings "3" to "15" and the text is parsed, so choosing
         ' "7" gives a width of 7.
-        MyDrawingWidth = ToolStripComboBox1.SelectedItem
+        Dim typedWidth As Integer
+        If Integer.TryParse(ToolStripComboBox1.Text, typedWidth) Then
+            MyDrawingWidth = typedWidth
+        End If
     End Sub
 End Class
