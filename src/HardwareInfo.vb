@@ -13,11 +13,15 @@ Public Class HardwareInfo
             GroupBox1.Enabled = False
             GroupBox2.Enabled = False
             trvDevices.Nodes.Clear()
-            Dim objSearch As New ManagementObjectSearcher("Select * From Win32_ComputerSystem")
             Dim objWMI As ManagementObject
-            For Each objWMI In objSearch.Get
-                RootNode = trvDevices.Nodes.Add(objWMI.Item("Caption").ToString)
-            Next
+            Using objSearch As New ManagementObjectSearcher("Select * From Win32_ComputerSystem")
+                Using objResults As ManagementObjectCollection = objSearch.Get
+                    For Each objWMI In objResults
+                        RootNode = trvDevices.Nodes.Add(objWMI.Item("Caption").ToString)
+                    Next
+                End Using
+            End Using
+            If RootNode Is Nothing Then Exit Sub
 
             pBar.Value = 0
             pBar.Maximum = DevicesArr.Length
@@ -30,10 +34,13 @@ Public Class HardwareInfo
                     ' The category node is added before its query, so a class that throws
                     ' ManagementException keeps an empty node and the scan moves on.
                     Dim Node As TreeNode = RootNode.Nodes.Add(DevicesArr(i).Replace("Win32_", ""))
-                    objSearch = New ManagementObjectSearcher("Select * from " & DevicesArr(i))
-                    For Each objWMI In objSearch.Get
-                        Node.Nodes.Add(objWMI.Item("Caption").ToString)
-                    Next
+                    Using objSearch As New ManagementObjectSearcher("Select * from " & DevicesArr(i))
+                        Using objResults As ManagementObjectCollection = objSearch.Get
+                            For Each objWMI In objResults
+                                Node.Nodes.Add(objWMI.Item("Caption").ToString)
+                            Next
+                        End Using
+                    End Using
 
                 Catch ere As ManagementException
                     Continue For
@@ -46,7 +53,7 @@ Public Class HardwareInfo
         Catch mex As ManagementException
             Exit Sub
         Finally
-            RootNode.Expand()
+            If RootNode IsNot Nothing Then RootNode.Expand()
             GroupBox1.Enabled = True
             GroupBox2.Enabled = True
             trvDevices.EndUpdate()
@@ -68,22 +75,25 @@ Public Class HardwareInfo
             lsvProperties.Items.Clear()
             ' Category nodes drop the "Win32_" prefix, so it is put back here; "Processor" queries
             ' Win32_Processor.
-            Dim objSearch As New ManagementObjectSearcher("Select * From Win32_" & sp(1))
             Dim objWMI As ManagementObject
-            For Each objWMI In objSearch.Get
-                If objWMI.Item("Caption").ToString = sp(2) Then
-                    Dim oProperty As PropertyData
-                    For Each oProperty In objWMI.Properties
-                        item = lsvProperties.Items.Add(oProperty.Name.ToString)
-                        ' Null values still get an empty subitem so each row has a Value cell.
-                        If Not IsNothing(oProperty.Value) Then
-                            item.SubItems.Add(oProperty.Value.ToString)
-                        Else
-                            item.SubItems.Add("")
+            Using objSearch As New ManagementObjectSearcher("Select * From Win32_" & sp(1))
+                Using objResults As ManagementObjectCollection = objSearch.Get
+                    For Each objWMI In objResults
+                        If objWMI.Item("Caption").ToString = sp(2) Then
+                            Dim oProperty As PropertyData
+                            For Each oProperty In objWMI.Properties
+                                item = lsvProperties.Items.Add(oProperty.Name.ToString)
+                                ' Null values still get an empty subitem so each row has a Value cell.
+                                If Not IsNothing(oProperty.Value) Then
+                                    item.SubItems.Add(oProperty.Value.ToString)
+                                Else
+                                    item.SubItems.Add("")
+                                End If
+                            Next
                         End If
                     Next
-                End If
-            Next
+                End Using
+            End Using
         End If
         lsvProperties.EndUpdate()
     End Sub

@@ -40,9 +40,14 @@ Namespace Global.System.Management
 
     Public Class ManagementObjectCollection
         Inherits List(Of ManagementObject)
+        Implements IDisposable
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
     End Class
 
     Public Class ManagementObjectSearcher
+        Implements IDisposable
         Private ReadOnly query As String
 
         Public Sub New(ByVal queryString As String)
@@ -139,6 +144,9 @@ Namespace Global.System.Management
             Next
             Return info
         End Function
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
     End Class
 
 End Namespace
