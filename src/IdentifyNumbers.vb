@@ -108,7 +108,7 @@ Public Class IdentifyNumbers
                 CtlAgent.loadAgent(TempMSagent)
                 CtlAgent.playAgent("Pleased")
                 CtlAgent.speakAgent("Thank you")
-                CtlAgent.speakAgent("Now I will teach you alphabets")
+                CtlAgent.speakAgent("Now I will teach you numbers")
             End If
         End If
         Threading.Thread.Sleep(2000)
