@@ -259,13 +259,17 @@ Public Class MainMenu
 
     Private Sub MainMenu_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
         ' MainMenu_Load unloaded the agent, so it has to be loaded again before it can speak.
-        CtlAgent.loadAgent(TempMSagent)
-        CtlAgent.playAgent("Sad")
-        CtlAgent.playAgent("Wave")
-        CtlAgent.speakAgent("Bye Bye come back soon")
-        ' The sleep keeps the goodbye on screen before the agent is unloaded.
-        System.Threading.Thread.Sleep(7000)
-        CtlAgent.UnloadAgent(TempMSagent)
+        Try
+            CtlAgent.loadAgent(TempMSagent)
+            CtlAgent.playAgent("Sad")
+            CtlAgent.playAgent("Wave")
+            CtlAgent.speakAgent("Bye Bye come back soon")
+            ' The sleep keeps the goodbye on screen before the agent is unloaded.
+            System.Threading.Thread.Sleep(7000)
+            CtlAgent.UnloadAgent(TempMSagent)
+        Catch ex As Exception
+            ' The agent could not be loaded, so the goodbye is skipped.
+        End Try
         Me.Close()
     End Sub
 
