@@ -36,6 +36,7 @@ Public Class MyAddressBook
 
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
         Dim LOC, Tel, Place1 As String
+        If ListBox1.SelectedIndex < 0 Then Exit Sub
         ' Place and Telephone entries are kept only after the last backslash, so "Home\Delhi"
         ' shows "Delhi"; with no backslash LastIndexOf gives -1 and Substring(0) keeps the whole
         ' text.
