@@ -163,8 +163,9 @@ Public Class Myword
     End Sub
     Private Sub mnuFont_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFont.Click
         Dim dlgFont As FontDialog = FontDialog1
-        dlgFont.ShowDialog()
-        txtcontent.Font = dlgFont.Font
+        If dlgFont.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            txtcontent.Font = dlgFont.Font
+        End If
         dlgFont = Nothing
     End Sub
     Private Sub mnuLeft_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuLeft.Click
