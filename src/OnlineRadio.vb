@@ -32,6 +32,7 @@ Partial Public Class OnlineRadio
             ' its current page.
             URL = con.ConvertFromString(RadioURLs.SelectedItem)
             WB.Url = URL
+            Bpause.Text = "PAUSE"
         Catch ex As Exception
 
         End Try
@@ -88,8 +89,8 @@ Partial Public Class OnlineRadio
                 Bpause.Text = "PLAY"
                 WB.Url = con.ConvertFromString("http://www.google.co.in")
             Else
-                Bpause.Text = "PAUSE"
                 WB.Url = con.ConvertFromString(RadioURLs.SelectedItem)
+                Bpause.Text = "PAUSE"
 
             End If
 
@@ -127,8 +128,8 @@ Partial Public Class OnlineRadio
                 Bpause.Text = "PLAY"
                 WB.Url = con.ConvertFromString("http://www.google.co.in")
             Else
-                Bpause.Text = "PAUSE"
                 WB.Url = con.ConvertFromString(RadioURLs.SelectedItem)
+                Bpause.Text = "PAUSE"
 
             End If
 
