@@ -202,7 +202,7 @@ Partial Class PhoneBook
         'txtaddressbook
         '
         Me.txtaddressbook.Location = New System.Drawing.Point(384, 233)
-        Me.txtaddressbook.MaxLength = 15
+        Me.txtaddressbook.MaxLength = 32767
         Me.txtaddressbook.Multiline = True
         Me.txtaddressbook.Name = "txtaddressbook"
         Me.txtaddressbook.Size = New System.Drawing.Size(259, 96)
@@ -220,7 +220,7 @@ Partial Class PhoneBook
         'txtmailid
         '
         Me.txtmailid.Location = New System.Drawing.Point(384, 156)
-        Me.txtmailid.MaxLength = 15
+        Me.txtmailid.MaxLength = 32767
         Me.txtmailid.Name = "txtmailid"
         Me.txtmailid.Size = New System.Drawing.Size(100, 20)
         Me.txtmailid.TabIndex = 22
