@@ -161,12 +161,16 @@ Public Class PhoneBook
         If Flg = True Then
             Exit Sub
         Else
+            If SaveFlg = "Edit" AndAlso ListBox1.SelectedIndex = -1 Then
+                SaveFlg = "Add"
+                ToolStripStatusLabel2.Text = SaveFlg + " Mode"
+            End If
             If SaveFlg = "Add" Then
                 Dim ImageVariable As Byte()
                 Dim MyMemoryStream As New MemoryStream
                 ' RawFormat keeps the stored bytes in the format the image was loaded in.
                 PictureBox1.Image.Save(MyMemoryStream, PictureBox1.Image.RawFormat)
-                ImageVariable = MyMemoryStream.GetBuffer
+                ImageVariable = MyMemoryStream.ToArray()
                 MyMemoryStream.Close()
                 Dim strQuery As String = "INSERT INTO phonebook(firstname, lastname,phone,mailid,birthday,address,picture) VALUES(@firstname, @lastname,@phone,@mailid,@birthday,@address,@picture)"
                 Dim CMD As New OleDb.OleDbCommand(strQuery, CONNECTION)
@@ -182,20 +186,21 @@ Public Class PhoneBook
                     .Add(New OleDb.OleDbParameter("@Picture", SqlDbType.Image)).Value = ImageVariable
                 End With
                 CONNECTION.Open()
-                CMD.ExecuteNonQuery()
-                MessageBox.Show("Contact saved Into the DataBase", "Save Successfully", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                CONNECTION.Close()
+                Try
+                    CMD.ExecuteNonQuery()
+                    MessageBox.Show("Contact saved Into the DataBase", "Save Successfully", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Finally
+                    CONNECTION.Close()
+                End Try
             End If
             If SaveFlg = "Edit" Then
                 Dim NewImageVariable As Byte()
 
                 Dim stream2 As New MemoryStream
                 PictureBox1.Image.Save(stream2, PictureBox1.Image.RawFormat)
-                NewImageVariable = stream2.GetBuffer()
+                NewImageVariable = stream2.ToArray()
                 stream2.Close()
 
-                ' If nothing is selected, ID stays DBNull. WHERE ID = NULL matches no row, so
-                ' nothing is updated.
                 Dim EditID As Object = DBNull.Value
                 If ListBox1.SelectedIndex > -1 Then
                     EditID = DS.Tables(0).Rows(ListBox1.SelectedIndex)("ID")
@@ -215,9 +220,12 @@ Public Class PhoneBook
                     .Add(New OleDb.OleDbParameter("@ID", SqlDbType.Int)).Value = EditID
                 End With
                 CONNECTION.Open()
-                newCMD.ExecuteNonQuery()
-                MessageBox.Show("Contact saved Into the DataBase", "Save Successfully", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                CONNECTION.Close()
+                Try
+                    newCMD.ExecuteNonQuery()
+                    MessageBox.Show("Contact saved Into the DataBase", "Save Successfully", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Finally
+                    CONNECTION.Close()
+                End Try
             End If
             ' Rebinding changes the row indexes, so the selection and the fields follow the new
             ' table.
@@ -237,9 +245,12 @@ Public Class PhoneBook
                     .Add(New OleDb.OleDbParameter("@ID", SqlDbType.Int)).Value = ID
                 End With
                 CONNECTION.Open()
-                CMD.ExecuteNonQuery()
-                MessageBox.Show("Delete contact From the DataBase", "Delete Successfully", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                CONNECTION.Close()
+                Try
+                    CMD.ExecuteNonQuery()
+                    MessageBox.Show("Delete contact From the DataBase", "Delete Successfully", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Finally
+                    CONNECTION.Close()
+                End Try
                 ReloadImages()
             End If
         End If

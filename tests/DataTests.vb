@@ -110,6 +110,18 @@ Public Class DataTests
             shown = Drive(Sub() Ui.Raise(book, "ToolStripButton6_Click"))
             Assert.Equal({"Are You Sure To Delete This ?", "Delete contact From the DataBase"}, shown)
             Assert.DoesNotContain("Zubin", Names(book.ListBox1))
+
+            ' With the last contact gone nothing is selected, so a contact typed in Edit mode is added.
+            Assert.Equal(-1, book.ListBox1.SelectedIndex)
+            book.txtFname.Text = "Zubin"
+            book.txtLname.Text = "Mehta"
+            book.txtPhone.Text = "044 1234"
+            book.txtmailid.Text = "zubin@example.org"
+            book.txtbd.Text = "01/02/03"
+            book.txtaddressbook.Text = "1 Beach Road"
+            Drive(Sub() Ui.Raise(book, "btnBrowse_Click"))
+            Drive(Sub() Ui.Raise(book, "ToolStripButton5_Click"))
+            Assert.Contains("Zubin", Names(book.ListBox1))
             book.Close()
         Finally
             Sql("DELETE FROM phonebook WHERE firstname = ?", "Zubin")
