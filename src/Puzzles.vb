@@ -56,7 +56,6 @@ Partial Public Class Puzzles
         ' A forward slash: the names are handed to libgdiplus, which takes no backslash paths.
         fnames = Directory.GetFiles(Application.StartupPath & "/Puzzles")
 
-        g = PicBox.CreateGraphics()
         MyImage = New Bitmap(380, 472)
 
         g = PicBox.CreateGraphics()
@@ -72,7 +71,9 @@ Partial Public Class Puzzles
                 FileIdx = rand.Next(0, FileNumbers)
                 ' Scales the picture to 380 x 472, the size of PicBox and of the blank MyImage
                 ' above.
-                MyImage = New Bitmap(Image.FromFile(fnames(FileIdx)), 380, 472)
+                Using SourceImage As Image = Image.FromFile(fnames(FileIdx))
+                    MyImage = New Bitmap(SourceImage, 380, 472)
+                End Using
                 PicBox.Image = MyImage
 
                 OriginalPic.Image = Image.FromFile(fnames(FileIdx))
@@ -102,6 +103,9 @@ Partial Public Class Puzzles
                 PicClipDisplay()
             Catch ex As Exception
                 MessageBox.Show("Invalid Pictute Format " & fnames(FileIdx))
+                ' The unreadable file is moved out of the used range so it is not picked again.
+                fnames(FileIdx) = fnames(FileNumbers - 1)
+                FileNumbers -= 1
                 NextBTN_Click(sender, e)
             End Try
         End If
@@ -117,6 +121,9 @@ Partial Public Class Puzzles
                 PicClipDisplay()
             Catch ex As Exception
                 MessageBox.Show("Invalid Pictute Format " & fnames(FileIdx))
+                ' The unreadable file is moved out of the used range so it is not picked again.
+                fnames(FileIdx) = fnames(FileNumbers - 1)
+                FileNumbers -= 1
                 PrvBTN_Click(sender, e)
             End Try
         End If
