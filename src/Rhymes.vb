@@ -41,6 +41,7 @@ Public Class Rhymes
         AxMMControl1.Command = "Close"
         ' This raises TextChanged, which sets RhymeNo back to the same value.
         ComboBox1.SelectedIndex = RhymeNo - 1
+        Dim OldImage As System.Drawing.Image = MainPic.Image
         Try
             Select Case RhymeNo
                 Case 1
@@ -83,9 +84,13 @@ Public Class Rhymes
                     MainPic.Image = System.Drawing.Bitmap.FromFile(Application.StartupPath & "/Rhymes/This Old Man.GIF")
                     AxMMControl1.FileName = Application.StartupPath & "\Rhymes\This Old Man.mp3"
             End Select
+            If OldImage IsNot Nothing AndAlso OldImage IsNot MainPic.Image Then
+                OldImage.Dispose()
+            End If
         Catch excp As Exception
-            ' After a failure, "open" and "play" still run with whatever FileName was last set.
+            ' After a failure, "open" and "play" are skipped.
             MessageBox.Show(excp.Message)
+            Exit Sub
         End Try
         AxMMControl1.Command = "open"
         AxMMControl1.Command = "play"
