@@ -82,11 +82,13 @@ Public Class SnakeGame
             ' Segments stacked on the tail's cell, as all three are at the start, are painted only
             ' once, through the tail itself.
             If i = Bak OrElse Not (Segment(Bak).X = Segment(i).X And Segment(Bak).Y = Segment(i).Y) Then
-                G.FillEllipse(New SolidBrush(Color.Black), New Rectangle(Segment(i).X, Segment(i).Y, 10, 10))
+                G.FillEllipse(Brushes.Black, New Rectangle(Segment(i).X, Segment(i).Y, 10, 10))
             End If
         Next i
-        G.FillEllipse(New SolidBrush(Color.White), New Rectangle(GamePoint.X, GamePoint.Y, 10, 10))
-        G.DrawString(Score.ToString, Font, New SolidBrush(TextCol), 10, 10)
+        G.FillEllipse(Brushes.White, New Rectangle(GamePoint.X, GamePoint.Y, 10, 10))
+        Using TextBrush As New SolidBrush(TextCol)
+            G.DrawString(Score.ToString, Font, TextBrush, 10, 10)
+        End Using
     End Sub
 
     Private Sub Timer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer.Tick
