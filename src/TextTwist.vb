@@ -346,7 +346,8 @@ Public Class TextTwist
         llTotal = llDicAll.Length + llDic5L.Length + llDic6L.Length + llDic7L.Length 'Specify the total length of the files
         Me.PB_Loading.Style = ProgressBarStyle.Blocks
         Me.PB_Loading.Minimum = 0
-        Me.PB_Loading.Maximum = llTotal
+        ' The last line of each of the four files may have no line end, so 2 bytes per file are allowed over.
+        Me.PB_Loading.Maximum = llTotal + 8
         Me.PB_Loading.Value = 0
         ' Load the Dictionary in array list
         DicAll = New ArrayList
@@ -415,15 +416,15 @@ Public Class TextTwist
         'Generate the choosen word ' According to the level chosen
 
         If Difficulty = 1 Then
-            LenghtOfDDic = Dic5L.Count - 1
+            LenghtOfDDic = Dic5L.Count
             Y = Int(LenghtOfDDic * Rnd())
             ChoosenWord = Dic5L.Item(Y)
         ElseIf Difficulty = 2 Then
-            LenghtOfDDic = Dic6L.Count - 1
+            LenghtOfDDic = Dic6L.Count
             Y = Int(LenghtOfDDic * Rnd())
             ChoosenWord = Dic6L.Item(Y)
         Else
-            LenghtOfDDic = Dic7L.Count - 1
+            LenghtOfDDic = Dic7L.Count
             Y = Int(LenghtOfDDic * Rnd())
             ChoosenWord = Dic7L.Item(Y)
         End If
