@@ -3,10 +3,10 @@ Imports System.Runtime.InteropServices
 Public Class Wall_Paper
     Dim strpath1 As String
     ''' <summary>
-    ''' The ANSI alias passes the path as ANSI text.
+    ''' The Unicode alias passes the path as Unicode text.
     ''' </summary>
-    Private Declare Function SystemParametersInfo Lib "user32" _
-    Alias "SystemParametersInfoA" (ByVal uAction As Integer, ByVal uParam As Integer, _
+    Private Declare Unicode Function SystemParametersInfo Lib "user32" _
+    Alias "SystemParametersInfoW" (ByVal uAction As Integer, ByVal uParam As Integer, _
     ByVal lpvParam As String, ByVal fuWinIni As Integer) As Integer
 
     Private Const SPI_SETDESKWALLPAPER = 20
@@ -26,9 +26,11 @@ Public Class Wall_Paper
         oDialog.Title = "Select the image to load."
         If oDialog.ShowDialog() <> Windows.Forms.DialogResult.Cancel Then
             ' FromFile keeps the chosen file locked while shown.
+            Dim oldImage As Image = pb_image.Image
             pb_image.Image = Image.FromFile(oDialog.FileName)
-            oDialog.Dispose()
+            If oldImage IsNot Nothing Then oldImage.Dispose()
         End If
+        oDialog.Dispose()
     End Sub
     Private Sub set_wall()
         ' A forward slash: the picture is saved through libgdiplus, which takes no backslash paths.
