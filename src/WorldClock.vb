@@ -17,12 +17,12 @@ Public Class WorldClock
 
 
         If RadioButton2.Checked = True Then
-            ' Ticking Day Light Saving moves the shift one hour lower: at 12:00 local, G.M.T shows
-            ' 06:30 instead of 07:30.
+            ' Ticking Day Light Saving moves the shift one hour higher: at 12:00 local, G.M.T shows
+            ' 07:30 instead of 06:30.
             If DayLight.Checked = True Then
-                Label1.Text = DateTime.Now.AddHours(-5.5)
-            Else
                 Label1.Text = DateTime.Now.AddHours(-4.5)
+            Else
+                Label1.Text = DateTime.Now.AddHours(-5.5)
             End If
 
             Label2.Text = "G.M.T"
@@ -31,18 +31,18 @@ Public Class WorldClock
         If RadioButton3.Checked = True Then
 
             If DayLight.Checked = True Then
-                Label1.Text = DateTime.Now.AddHours(-10.5)
-            Else
                 Label1.Text = DateTime.Now.AddHours(-9.5)
+            Else
+                Label1.Text = DateTime.Now.AddHours(-10.5)
             End If
             Label2.Text = "NEW YORK TIME"
         End If
 
         If RadioButton4.Checked = True Then
             If DayLight.Checked = True Then
-                Label1.Text = DateTime.Now.AddHours(-10.5)
+                Label1.Text = DateTime.Now.AddHours(-12.5)
             Else
-                Label1.Text = DateTime.Now.AddHours(-9.5)
+                Label1.Text = DateTime.Now.AddHours(-13.5)
             End If
             Label2.Text = "VANCOUVER TIME"
         End If
@@ -59,9 +59,9 @@ Public Class WorldClock
 
         If RadioButton7.Checked = True Then
             If DayLight.Checked = True Then
-                Label1.Text = DateTime.Now.AddHours(-4.5)
-            Else
                 Label1.Text = DateTime.Now.AddHours(-3.5)
+            Else
+                Label1.Text = DateTime.Now.AddHours(-4.5)
             End If
             Label2.Text = "SWITZERLAND TIME"
         End If
@@ -83,7 +83,7 @@ Public Class WorldClock
     End Sub
 
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Label1.Font = New Font(CStr(Label1.Font.SizeInPoints), 36)
+        Label1.Font = New Font(Label1.Font.FontFamily, 36)
         ' Checking the first zone here means the first tick shows Indian time rather than an empty
         ' label.
         RadioButton1.Checked = True

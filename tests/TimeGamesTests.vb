@@ -60,11 +60,21 @@ Public Class TimeGamesTests
     <Fact>
     Public Sub WorldClockShowsAChosenCitysNameAndTime()
         Dim f = Ui.Open(Of Evtelor.WorldClock)()
-        f.RadioButton10.Checked = True
-        Dim before = Now.AddHours(3.5).AddSeconds(-1)
-        Ui.Raise(f, "Timer1_Tick")
-        Assert.Equal("TOKYO TIME", f.Label2.Text)
-        Assert.InRange(Date.Parse(f.Label1.Text), before, Now.AddHours(3.5))
+        ' Each time is an offset from Indian time, UTC+5:30.
+        Dim shows = Sub(zone As RadioButton, hours As Double, caption As String)
+                        zone.Checked = True
+                        Dim before = Now.AddHours(hours).AddSeconds(-1)
+                        Ui.Raise(f, "Timer1_Tick")
+                        Assert.Equal(caption, f.Label2.Text)
+                        Assert.InRange(Date.Parse(f.Label1.Text), before, Now.AddHours(hours))
+                    End Sub
+        shows(f.RadioButton10, 3.5, "TOKYO TIME")
+        ' Standard time, then daylight saving, which is an hour later.
+        shows(f.RadioButton2, -5.5, "G.M.T")
+        shows(f.RadioButton4, -13.5, "VANCOUVER TIME")
+        f.DayLight.Checked = True
+        shows(f.RadioButton3, -9.5, "NEW YORK TIME")
+        shows(f.RadioButton7, -3.5, "SWITZERLAND TIME")
         f.Close()
     End Sub
 
