@@ -29,6 +29,7 @@ Module XML_data
         CType(reader, XmlTextReader).XmlResolver = Nothing
         ' The lists are emptied before the file is read. If the file is missing or malformed, the
         ' read throws and the lists stay empty or partly filled.
+        Try
         Word.Clear()
         Meaning.Clear()
         Picture.Clear()
@@ -54,7 +55,9 @@ Module XML_data
             End Select
         End While
 
-        reader.Close()
+        Finally
+            reader.Close()
+        End Try
 
     End Sub
 
@@ -105,6 +108,7 @@ Module XML_data
         ' Same reading rules as the dictionary: names must match exactly, and lists are cleared
         ' first.
         CType(reader, XmlTextReader).XmlResolver = Nothing
+        Try
         BDName.Clear()
         BDDate.Clear()
 
@@ -125,7 +129,9 @@ Module XML_data
             End Select
         End While
 
-        reader.Close()
+        Finally
+            reader.Close()
+        End Try
 
     End Sub
     ''' <summary>
@@ -169,6 +175,7 @@ Module XML_data
         ' Same reading rules as the dictionary: names must match exactly, and lists are cleared
         ' first.
         CType(reader, XmlTextReader).XmlResolver = Nothing
+        Try
         MyName.Clear()
         Place.Clear()
         Telephone.Clear()
@@ -192,7 +199,9 @@ Module XML_data
             End Select
         End While
 
-        reader.Close()
+        Finally
+            reader.Close()
+        End Try
 
     End Sub
     ''' <summary>
