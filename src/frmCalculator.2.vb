@@ -32,7 +32,7 @@ Partial Public Class frmCalculator
     End Sub
 
     Private Sub frmCalculator_Leave(ByVal sender As Object, _
-    ByVal e As System.EventArgs) Handles Me.Leave
+    ByVal e As System.EventArgs) Handles Me.FormClosed
         Dim fontpath As String
         fontpath = My.Application.Info.DirectoryPath & "\Font\LEDFont.ttf"
         ' The path must match the one registered on Load for the font resource to be removed.
