@@ -6,12 +6,12 @@ Partial Public Class frmCalculator
     ''' The A alias is the ANSI entry point, and a Declare with no charset modifier marshals the
     ''' file path as ANSI to match it.
     ''' </summary>
-    Public Declare Function AddFontResource Lib "gdi32" Alias "AddFontResourceA" (ByVal lpFileName As String) As Long
+    Public Declare Function AddFontResource Lib "gdi32" Alias "AddFontResourceA" (ByVal lpFileName As String) As Integer
     ''' <summary>
     ''' Pass the same path that was given to AddFontResource so the matching font resource is
     ''' released.
     ''' </summary>
-    Public Declare Function RemoveFontResource Lib "gdi32" Alias "RemoveFontResourceA" (ByVal lpFileName As String) As Long
+    Public Declare Function RemoveFontResource Lib "gdi32" Alias "RemoveFontResourceA" (ByVal lpFileName As String) As Integer
     Private components As System.ComponentModel.IContainer
     Friend WithEvents rbBinary As System.Windows.Forms.RadioButton
     Friend WithEvents rbOctal As System.Windows.Forms.RadioButton
