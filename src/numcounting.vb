@@ -137,15 +137,15 @@ Public Class numcounting
 
             If IncCounter.Value = 2 Then
                 num = rand.Next(1, 20)
-                If num = gen_answer Then
+                While num = gen_answer
                     num = rand.Next(1, 20)
-                End If
+                End While
                 Button3.Text = num
             Else
                 num = rand.Next(1, 10)
-                If num = gen_answer Then
+                While num = gen_answer
                     num = rand.Next(1, 10)
-                End If
+                End While
                 Button3.Text = num
             End If
         Else
@@ -153,15 +153,15 @@ Public Class numcounting
 
             If IncCounter.Value = 2 Then
                 num = rand.Next(1, 20)
-                If num = gen_answer Then
+                While num = gen_answer
                     num = rand.Next(1, 20)
-                End If
+                End While
                 Button2.Text = num
             Else
                 num = rand.Next(1, 10)
-                If num = gen_answer Then
+                While num = gen_answer
                     num = rand.Next(1, 10)
-                End If
+                End While
                 Button2.Text = num
             End If
         End If
