@@ -402,7 +402,10 @@ Public Class ColorBook
     End Sub
 
     Private Sub ToolStripComboBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripComboBox1.TextChanged
-        MyDrawingWidth = CInt(ToolStripComboBox1.SelectedItem)
+        Dim typedWidth As Integer
+        If Integer.TryParse(ToolStripComboBox1.Text, typedWidth) Then
+            MyDrawingWidth = typedWidth
+        End If
     End Sub
 
     ''' <summary>
@@ -542,7 +545,7 @@ Public Class ColorBook
             TempFile = SaveFileDialog1.FileName
             DotPosition = TempFile.LastIndexOf(".")
             ' A dot at position 0 is left in place rather than treated as an extension.
-            If DotPosition > 0 Then
+            If DotPosition > 0 AndAlso DotPosition > TempFile.LastIndexOfAny("\/".ToCharArray()) Then
                 TempFile = TempFile.Substring(0, DotPosition)
             End If
             TempFile = TempFile + ".bmp"

@@ -417,9 +417,10 @@ Partial Public Class MyCanvas
             FileName = SaveFileDialog1.FileName
             ' Everything from the last dot onward is removed, then .bmp is added. For example,
             ' cat.png becomes cat.bmp and drawing becomes drawing.bmp. The index > 0 test keeps a
-            ' name that starts with a dot from becoming just ".bmp".
+            ' name that starts with a dot from becoming just ".bmp", and a dot in a folder's name is
+            ' not taken for an extension.
             index = FileName.LastIndexOf(".")
-            If (index > 0) Then
+            If (index > 0 AndAlso index > FileName.LastIndexOfAny("\/".ToCharArray())) Then
                 FileName = FileName.Substring(0, index)
             End If
             FileName = FileName + ".bmp"

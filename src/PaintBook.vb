@@ -418,9 +418,11 @@ Public Class PaintBook
 
     Private Sub ToolStripComboBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripComboBox1.TextChanged
 
-        ' The width comes from the selected list item (3 to 15). Text typed without a selection
-        ' gives CInt(Nothing), which is 0.
-        MyDrawingWidth = CInt(ToolStripComboBox1.SelectedItem)
+        ' The width is parsed from the text, so a typed width counts as well as a chosen item (3 to 15).
+        Dim typedWidth As Integer
+        If Integer.TryParse(ToolStripComboBox1.Text, typedWidth) Then
+            MyDrawingWidth = typedWidth
+        End If
 
     End Sub
 

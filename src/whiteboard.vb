@@ -324,12 +324,15 @@ Public Class whiteboard
 
 
     ''' <summary>
-    ''' The items run from 3 to 15. TextChanged also fires while typing, and when nothing is
-    ''' selected CInt(Nothing) gives a width of 0.
+    ''' The items run from 3 to 15. TextChanged also fires while typing, and the typed text is
+    ''' parsed as the width.
     ''' </summary>
     Private Sub ToolStripComboBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripComboBox1.TextChanged
         'To change pen width 
-        MyDrawingWidth = CInt(ToolStripComboBox1.SelectedItem)
+        Dim typedWidth As Integer
+        If Integer.TryParse(ToolStripComboBox1.Text, typedWidth) Then
+            MyDrawingWidth = typedWidth
+        End If
     End Sub
 
     Private Sub AxMMControl1_Done(ByVal sender As System.Object, ByVal e As AxMCI.DmciEvents_DoneEvent) Handles AxMMControl1.Done
