@@ -41,8 +41,11 @@ Public Class AddPicWord
             .Add(New OleDbParameter("@DicPicture", OleDbType.Binary, PicBytes.Length)).Value = PicBytes
         End With
         CONNECTION.Open()
-        CMD.ExecuteNonQuery()
-        CONNECTION.Close()
+        Try
+            CMD.ExecuteNonQuery()
+        Finally
+            CONNECTION.Close()
+        End Try
         Me.DialogResult = Windows.Forms.DialogResult.OK
     End Sub
 End Class

@@ -278,9 +278,12 @@ Public Class VisualDictionary
                 .Parameters.Add(New OleDbParameter("@ID", SqlDbType.Int)).Value = TheId
             End With
             CONNECTION.Open()
-            CMDDELETE.ExecuteNonQuery()
-            MessageBox.Show("Delete word From the DataBase", "Delete Successfully", MessageBoxButtons.OK, MessageBoxIcon.Information)
-            CONNECTION.Close()
+            Try
+                CMDDELETE.ExecuteNonQuery()
+                MessageBox.Show("Delete word From the DataBase", "Delete Successfully", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Finally
+                CONNECTION.Close()
+            End Try
             ' The list is rebound after the delete, so row indexes match the table again.
             ReloadImages()
 
