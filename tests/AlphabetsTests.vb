@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-''' <summary>The alphabet and word forms (issue 7), each driven as a new user would.</summary>
+''' <summary>The alphabet and word forms, each driven as a new user would.</summary>
 Public Class AlphabetsTests
     <Fact>
     Public Sub LearnAlphabetsSwitchesCaseAndSaysTheClickedLetter()
