@@ -31,7 +31,7 @@ Partial Public Class frmCalculator
         Icon = New Icon(Windows.Forms.Application.StartupPath + "\System Files\logo.ico")
     End Sub
 
-    Private Sub frmCalculator_Leave(ByVal sender As Object, _
+    Private Sub frmCalculator_FormClosed(ByVal sender As Object, _
     ByVal e As System.EventArgs) Handles Me.FormClosed
         Dim fontpath As String
         fontpath = My.Application.Info.DirectoryPath & "\Font\LEDFont.ttf"
