@@ -30,30 +30,30 @@ Module XML_data
         ' The lists are emptied before the file is read. If the file is missing or malformed, the
         ' read throws and the lists stay empty or partly filled.
         Try
-        Word.Clear()
-        Meaning.Clear()
-        Picture.Clear()
+            Word.Clear()
+            Meaning.Clear()
+            Picture.Clear()
 
-        While reader.Read()
-            Select Case reader.NodeType
-                Case XmlNodeType.Element
-                    If reader.AttributeCount > 0 Then
-                        While (reader.MoveToNextAttribute())
-                            ' Attribute names match case-sensitively. An element missing one
-                            ' attribute shifts every later pairing across the lists.
-                            If reader.Name = "Word" Then
-                                Word.Add(reader.Value)
-                            ElseIf reader.Name = "Meaning" Then
-                                Meaning.Add(reader.Value)
-                            ElseIf reader.Name = "Picture" Then
-                                Picture.Add(reader.Value)
-                            End If
+            While reader.Read()
+                Select Case reader.NodeType
+                    Case XmlNodeType.Element
+                        If reader.AttributeCount > 0 Then
+                            While (reader.MoveToNextAttribute())
+                                ' Attribute names match case-sensitively. An element missing one
+                                ' attribute shifts every later pairing across the lists.
+                                If reader.Name = "Word" Then
+                                    Word.Add(reader.Value)
+                                ElseIf reader.Name = "Meaning" Then
+                                    Meaning.Add(reader.Value)
+                                ElseIf reader.Name = "Picture" Then
+                                    Picture.Add(reader.Value)
+                                End If
 
-                        End While
-                    End If
+                            End While
+                        End If
 
-            End Select
-        End While
+                End Select
+            End While
 
         Finally
             reader.Close()
@@ -109,25 +109,25 @@ Module XML_data
         ' first.
         CType(reader, XmlTextReader).XmlResolver = Nothing
         Try
-        BDName.Clear()
-        BDDate.Clear()
+            BDName.Clear()
+            BDDate.Clear()
 
-        While reader.Read()
-            Select Case reader.NodeType
-                Case XmlNodeType.Element
-                    If reader.AttributeCount > 0 Then
-                        While (reader.MoveToNextAttribute())
-                            If reader.Name = "BDName" Then
-                                BDName.Add(reader.Value)
-                            ElseIf reader.Name = "BDDate" Then
-                                BDDate.Add(reader.Value)
-                            End If
+            While reader.Read()
+                Select Case reader.NodeType
+                    Case XmlNodeType.Element
+                        If reader.AttributeCount > 0 Then
+                            While (reader.MoveToNextAttribute())
+                                If reader.Name = "BDName" Then
+                                    BDName.Add(reader.Value)
+                                ElseIf reader.Name = "BDDate" Then
+                                    BDDate.Add(reader.Value)
+                                End If
 
-                        End While
-                    End If
+                            End While
+                        End If
 
-            End Select
-        End While
+                End Select
+            End While
 
         Finally
             reader.Close()
@@ -176,28 +176,28 @@ Module XML_data
         ' first.
         CType(reader, XmlTextReader).XmlResolver = Nothing
         Try
-        MyName.Clear()
-        Place.Clear()
-        Telephone.Clear()
+            MyName.Clear()
+            Place.Clear()
+            Telephone.Clear()
 
-        While reader.Read()
-            Select Case reader.NodeType
-                Case XmlNodeType.Element
-                    If reader.AttributeCount > 0 Then
-                        While (reader.MoveToNextAttribute())
-                            If reader.Name = "MyName" Then
-                                MyName.Add(reader.Value)
-                            ElseIf reader.Name = "Place" Then
-                                Place.Add(reader.Value)
-                            ElseIf reader.Name = "Telephone" Then
-                                Telephone.Add(reader.Value)
-                            End If
+            While reader.Read()
+                Select Case reader.NodeType
+                    Case XmlNodeType.Element
+                        If reader.AttributeCount > 0 Then
+                            While (reader.MoveToNextAttribute())
+                                If reader.Name = "MyName" Then
+                                    MyName.Add(reader.Value)
+                                ElseIf reader.Name = "Place" Then
+                                    Place.Add(reader.Value)
+                                ElseIf reader.Name = "Telephone" Then
+                                    Telephone.Add(reader.Value)
+                                End If
 
-                        End While
-                    End If
+                            End While
+                        End If
 
-            End Select
-        End While
+                End Select
+            End While
 
         Finally
             reader.Close()
