@@ -201,10 +201,7 @@ Public Class PhoneBook
                 NewImageVariable = stream2.ToArray()
                 stream2.Close()
 
-                Dim EditID As Object = DBNull.Value
-                If ListBox1.SelectedIndex > -1 Then
-                    EditID = DS.Tables(0).Rows(ListBox1.SelectedIndex)("ID")
-                End If
+                Dim EditID As Object = DS.Tables(0).Rows(ListBox1.SelectedIndex)("ID")
 
                 Dim newstrQuery As String = "Update phonebook set firstname=@firstname, lastname=@lastname,phone=@phone,mailid=@maildid,birthday=@birthday,address=@address,picture=@picture WHERE ID=@ID"
                 Dim newCMD As New OleDb.OleDbCommand(newstrQuery, CONNECTION)
