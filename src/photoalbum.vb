@@ -11,6 +11,11 @@ Public Class photoalbum
     Dim fnames() As String
     Dim FileNumbers As Integer
     Dim FileIdx As Integer
+    ''' <summary>
+    ''' The unreadable files passed over in one Next or Previous step, so a step stops once every
+    ''' file has been tried.
+    ''' </summary>
+    Dim Skipped As Integer
     Dim TempPic As Bitmap
     Dim CurrentPath As Object = System.IO.Directory.GetCurrentDirectory
     Dim CtlAgent As New MyAgentFunctions
@@ -79,9 +84,12 @@ Public Class photoalbum
             Catch ex As Exception
                 MessageBox.Show("Invalid Pictute Format" & " " & fnames(FileIdx))
 
-                ' An unreadable file is skipped by moving straight on to the next one.
-                NxtBTN_Click(sender, e)
+                ' An unreadable file is skipped by moving straight on to the next one, until every
+                ' file has been tried.
+                Skipped = Skipped + 1
+                If Skipped < FileNumbers Then NxtBTN_Click(sender, e)
             End Try
+            Skipped = 0
         End If
 
     End Sub
@@ -95,8 +103,10 @@ Public Class photoalbum
                 MainPic.Image = Image.FromFile(fnames(FileIdx))
             Catch ex As Exception
                 MessageBox.Show("Invalid Pictute Format" & " " & fnames(FileIdx))
-                PrvBTN_Click(sender, e)
+                Skipped = Skipped + 1
+                If Skipped < FileNumbers Then PrvBTN_Click(sender, e)
             End Try
+            Skipped = 0
         End If
 
     End Sub
