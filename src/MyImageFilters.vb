@@ -618,7 +618,7 @@ Public Class MyImageFilters
 
 
                 dy = rnd.Next(CInt(nDegree)) - nHalfDegree
-                If y + dy > 0 AndAlso y + dy < width Then
+                If y + dy > 0 AndAlso y + dy < height Then
                     pntOffset(x, y).Y = dy
                 Else
                     pntOffset(x, y).Y = 0

@@ -286,6 +286,16 @@ Public Class DrawingTests
             Next
             Assert.True(changed > 100, effect)
         Next
+        ' Jitter shifts the rows of a photo taller than wide down to its foot.
+        Dim tallPhoto As New Bitmap(20, 200, Imaging.PixelFormat.Format24bppRgb)
+        For y = 0 To 199
+            For x = 0 To 19
+                tallPhoto.SetPixel(x, y, Color.FromArgb(y, 0, 0))
+            Next
+        Next
+        f.MainPic.Image = tallPhoto
+        Ui.Raise(f, "mJitter_Click")
+        Assert.True(Enumerable.Range(100, 100).Any(Function(y) Enumerable.Range(0, 20).Any(Function(x) tallPhoto.GetPixel(x, y).R <> y)))
         Ui.Raise(f, "mEdges_Click")
         Assert.Equal(New Size(472, 448), f.MainPic.Image.Size)
 
@@ -304,6 +314,16 @@ Public Class DrawingTests
         Next
         File.Delete(photoFile)
         Assert.Equal({New Size(472, 380), New Size(380, 472), New Size(472, 380)}, sizes)
+
+        ' With no readable picture left, a step reports each file once and stops.
+        Dim names = CType(Ui.Field(f, "fnames"), String())
+        Dim notPhoto = Path.Combine(Path.GetTempPath(), "notes.txt")
+        File.WriteAllText(notPhoto, "not a picture")
+        For i = 0 To names.Length - 1
+            names(i) = notPhoto
+        Next
+        Assert.Equal(names.Length, Ui.Messages(Sub() Ui.Raise(f, "NxtBTN_Click")).Count)
+        Assert.Equal(names.Length, Ui.Messages(Sub() Ui.Raise(f, "PrvBTN_Click")).Count)
 
         ' The toolbar music button follows the menu's caption.
         f.mPlay.Text = "Play Music - Off"
