@@ -97,11 +97,16 @@ Public Module Ui
     ''' <summary>Runs the action, choosing the given file in each file dialog it opens.</summary>
     Public Sub Picking(ByVal file As String, ByVal action As Action)
         Dim picker As New Timer With {.Interval = 50}
+        Dim seen = 0
         AddHandler picker.Tick, Sub()
                                     For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                                         Dim owner = f.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance)
                                         Dim dialog = If(owner Is Nothing, Nothing, TryCast(owner.GetValue(f), FileDialog))
                                         If dialog Is Nothing OrElse Not f.Visible Then Continue For
+                                        ' Mono's dialog makes the folder's thumbnails on a thread of its own, and closing
+                                        ' it meanwhile deadlocks; so it is answered after half a second open.
+                                        seen += 1
+                                        If seen < 10 Then Continue For
                                         Dim part = Function(name As String) GetType(FileDialog).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog)
                                         CType(part("fileNameComboBox"), ComboBox).Text = file
                                         CType(part("openSaveButton"), Button).PerformClick()
