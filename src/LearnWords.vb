@@ -192,19 +192,24 @@ Public Class LearnWords
         If FileNumbers > 0 Then
             FileIdx = 0
             For I = 0 To FileNumbers - 1
+                ' Fifteen slots hold the first fifteen pictures; the rest are not shown.
+                If CtlIdx < 0 Then Exit For
                 PicBox.Controls(CtlIdx).Visible = True
                 Try
                     ' Each image is redrawn as a 75x75 bitmap whatever its original size. FileIdx
                     ' is always 0 here, so this reads fnames(I).
                     PicBox.Controls(CtlIdx).BackgroundImage = New Bitmap(Image.FromFile(fnames(FileIdx + I)), 75, 75)
+                    ' The name goes with the slot just filled: slot 14 is Pic01, which speaks
+                    ' Picname(0), even when a file before it failed to load.
+                    J = 14 - CtlIdx
                     CtlIdx = CtlIdx - 1
-                    Picname(I) = fnames(I)
+                    Picname(J) = fnames(I)
                     ' The spoken word is the file name without its folder and without its last
                     ' four characters. For example, "Pictures\apple.jpg" gives "apple". This works
                     ' for three-letter extensions. On Linux the folder ends at "/".
-                    Pos = Picname(I).LastIndexOfAny("\/".ToCharArray())
-                    Picname(I) = Picname(I).Substring(Pos + 1)
-                    Picname(I) = Picname(I).Substring(0, Picname(I).Length - 4)
+                    Pos = Picname(J).LastIndexOfAny("\/".ToCharArray())
+                    Picname(J) = Picname(J).Substring(Pos + 1)
+                    Picname(J) = Picname(J).Substring(0, Picname(J).Length - 4)
                 Catch ex As Exception
                     MessageBox.Show("Invalid Picture format " & fnames(FileIdx + I))
                 End Try

@@ -115,10 +115,24 @@ Public Class AlphabetsTests
             Assert.Equal({"ball", "bee"}, shown.Keys.OrderBy(Function(w) w))
             Assert.Equal(Color.Red.ToArgb(), shown("bee").GetPixel(37, 37).ToArgb())
             Assert.NotEqual(Color.Red.ToArgb(), shown("ball").GetPixel(37, 37).ToArgb())
+
+            ' A file that is no picture takes no slot, and the picture after it keeps its name;
+            ' sixteen pictures fill the fifteen slots.
+            Dim apple = Path.Combine(Ui.StartupPath, "Pictures", "apple.jpg")
+            Dim fill = Sub(names As String())
+                           f.GetType().GetField("fnames", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, names)
+                           Ui.Messages(Sub() f.GetType().GetMethod("FillPictures", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, Nothing))
+                       End Sub
+            File.WriteAllText(red & ".txt", "not a picture")
+            fill({red & ".txt", apple})
+            Assert.Equal({"apple"}, ClickThumbnails(f).Keys)
+            fill(Enumerable.Repeat(apple, 16).ToArray())
+            Assert.Equal(15, f.PicBox.Controls.OfType(Of PictureBox)().Count(Function(p) p.Visible))
         Finally
             f.Close()
             File.Delete(added)
             File.Delete(red)
+            File.Delete(red & ".txt")
         End Try
     End Sub
 
