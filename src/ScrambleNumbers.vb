@@ -209,28 +209,23 @@ Public Class ScrambleNumbers
     End Sub
 
     Private Sub ScrmBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ScrmBTN.Click
-        Dim Temp As String
-        Dim I, X, Y, Z As Integer
+        Dim I, Z As Integer
         Dim MyRand As Random = New Random
         CtlAgent.playAgent("Domagic2")
         System.Threading.Thread.Sleep(2000)
         For I = 0 To 15
-            ' Swaps below move Text only, never colours. So the blank is turned green first, and
-            ' black is given back afterwards to whichever button ends up empty.
+            ' The blank is turned green first, and black is given back afterwards to whichever
+            ' button ends up empty.
             If ScrmBox.Controls(I).Text = "" Then
                 ScrmBox.Controls(I).BackColor = Color.LawnGreen
             End If
         Next
 
-        ' 2,500 random swaps. X may equal Y, which leaves the board unchanged. Only texts are
-        ' permuted, so exactly one button stays empty.
+        ' 2,500 clicks on random tiles. Only a tile beside the blank moves, as for the player, so
+        ' the board can always be solved; exactly one button stays empty.
         For I = 1 To 50
             For Z = 1 To 50
-                X = MyRand.Next(0, 16)
-                Y = MyRand.Next(0, 16)
-                Temp = ScrmBox.Controls(X).Text
-                ScrmBox.Controls(X).Text = ScrmBox.Controls(Y).Text
-                ScrmBox.Controls(Y).Text = Temp
+                Button_Click(ScrmBox.Controls(MyRand.Next(0, 16)), e)
             Next
         Next
         For I = 0 To 15

@@ -427,7 +427,8 @@ Partial Public Class frmCalculator
                 Case 5
                     dCurrNum = GetBinDecNum(OutputWindow.Text)
             End Select
-            ' Multiplies by n-1, n-2 and so on down to 1. For 5 this is 5*4*3*2*1 = 120.
+            ' Multiplies by n-1, n-2 and so on down to 1. For 5 this is 5*4*3*2*1 = 120, and 0! is 1.
+            If dCurrNum = 0 Then dCurrNum = 1
             For i = dCurrNum - 1 To 1 Step -1
                 dCurrNum = dCurrNum * i
                 ' A Double product turns into infinity instead of throwing. 170! is the largest

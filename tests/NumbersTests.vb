@@ -149,6 +149,15 @@ Public Class NumbersTests
             tile(neighbour).PerformClick()
             Assert.Equal(moved, tile(blank).Text)
             Assert.Equal("", tile(neighbour).Text)
+            ' Every scramble can be solved: the order of the tiles has the parity of the blank's
+            ' distance from its corner.
+            For round = 1 To 6
+                Ui.Raise(f, "ScrmBTN_Click")
+                Dim cells = Enumerable.Range(1, 16).Select(Function(n) If(tile(n).Text = "", 16, CInt(tile(n).Text))).ToArray()
+                Dim inversions = (From a In Enumerable.Range(0, 16) From b In Enumerable.Range(a + 1, 15 - a) Where cells(a) > cells(b)).Count()
+                Dim hole = Array.IndexOf(cells, 16)
+                Assert.Equal((6 - hole \ 4 - hole Mod 4) Mod 2, inversions Mod 2)
+            Next
         Finally
             f.Dispose()
         End Try
@@ -294,6 +303,8 @@ Public Class NumbersTests
             ' A key that is off in this radix does nothing.
             Press(f.btnA)
             Assert.Equal("3", f.OutputWindow.Text)
+            Press(f.btnClear, f.btn0, f.btnFactorial)
+            Assert.Equal("1", f.OutputWindow.Text)
             ' The root of FF is 15.97, shown rounded.
             f.rbHex.Checked = True
             Press(f.btnClear, f.btnF, f.btnF, f.btnSquareRoot)
