@@ -42,8 +42,8 @@ Public Class MediaManagement
     End Sub
     ''' <summary>
     ''' Adds one child per subfolder, each holding a single "*" placeholder so the tree draws an
-    ''' expand glyph without reading deeper folders. If access is refused, the node keeps whatever
-    ''' children were added before the exception, possibly none.
+    ''' expand glyph without reading deeper folders. If access is refused or the drive is not
+    ''' ready, the node keeps whatever children were added before the exception, possibly none.
     ''' </summary>
     Private Sub fill(ByVal dirNode As TreeNode)
         Dim ActiveDirectory As New System.IO.DirectoryInfo(dirNode.FullPath)
@@ -59,7 +59,8 @@ Public Class MediaManagement
             Next
 
         Catch ex As UnauthorizedAccessException
-
+        Catch ex As IOException
+            ' A drive that is not ready, such as an empty optical drive, shows no folders.
         End Try
 
     End Sub

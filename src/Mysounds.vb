@@ -349,8 +349,10 @@ Public Class Mysounds
 
         ' Setting FileName does not reload an open device. Closing and reopening is what makes the
         ' file chosen in GetNextSound take effect, and Play then starts from the beginning.
+        ' GetNextSound sets the shown picture's sound again, after music has replaced it.
         AxMMControl1.Command = "stop"
         AxMMControl1.Command = "close"
+        GetNextSound()
         AxMMControl1.Command = "open"
         AxMMControl1.Command = "Play"
     End Sub
@@ -361,6 +363,7 @@ Public Class Mysounds
     Private Sub MainPic_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MainPic.Click
         AxMMControl1.Command = "stop"
         AxMMControl1.Command = "close"
+        GetNextSound()
         AxMMControl1.Command = "open"
         AxMMControl1.Command = "Play"
     End Sub
@@ -400,8 +403,8 @@ Public Class Mysounds
             If GetSoundFileForm.ShowDialog <> DialogResult.Cancel Then
                 MylocFileName = GetSoundFileForm.NewFileName
                 If MylocFileName <> Nothing Then
-                    ' This replaces the picture sound. The next picture change or sound click
-                    ' overwrites the file name, and it closes the music too.
+                    ' This replaces the picture sound until the next picture change or sound
+                    ' click, which sets the picture's sound again and closes the music too.
                     AxMMControl1.FileName = MylocFileName
                     AxMMControl1.Command = "Open"
                     AxMMControl1.Command = "Play"

@@ -87,6 +87,14 @@ Public Class WorldTests
         Assert.Equal("Chicken", f.Button1.Text)
         played = Ui.Output(Sub() f.ButtonSound.PerformClick())
         Assert.Contains("MCI play: " & Ui.StartupPath & "\Sounds\Birds\Chicken.mp3", played)
+        ' After music, the sound button plays the picture's sound again.
+        Dim song = Path.Combine(Ui.StartupPath, "My Audio", "Song1.mp3")
+        Ui.Output(Sub() Ui.Answer(Of Evtelor.GetSoundFiles)(Sub() f.mPlay.PerformClick(), Sub(d)
+                                                                                            d.TextBox1.Text = song
+                                                                                            d.ButtonOK.PerformClick()
+                                                                                        End Sub))
+        played = Ui.Output(Sub() f.ButtonSound.PerformClick())
+        Assert.Contains("MCI play: " & Ui.StartupPath & "\Sounds\Birds\Chicken.mp3", played)
         ' Each category wraps at its own count: before the first bird comes the 18th.
         f.PrvBTN.PerformClick()
         Assert.Equal("Turkey", f.Button1.Text)
@@ -157,6 +165,10 @@ Public Class WorldTests
         Dim played = Ui.Output(Sub() f.ListBox1.SelectedIndex = 1)
         Assert.Contains("Media player plays: /", played)
         Assert.EndsWith("/My Audio/Song2.wav" & Environment.NewLine, played)
+
+        ' A drive that is not ready shows no folders.
+        f.ComboBox3.SelectedIndex = f.ComboBox3.Items.Add("/media/cdrom-empty")
+        Assert.Equal(0, f.TreeFiles3.Nodes(0).Nodes.Count)
         f.Close()
     End Sub
 
