@@ -352,6 +352,7 @@ Public Class WorldAround
 
             ' Removes the last four characters: "owl.jpg" (7 characters) becomes "owl".
             ListBox1.Items.Add(NewPicName.Substring(0, NewPicName.Length - 4))
+            FileNumbers = ListBox1.Items.Count
         Else
 
             ' Cancelling while the current category has no pictures closes the program.
@@ -690,8 +691,8 @@ Public Class WorldAround
         stream.Close()
         str.Close()
 
-        ' FileNumbers is set only here, from the number of list items, so it always matches
-        ' ListBox1.
+        ' FileNumbers is set here and on an added picture, from the number of list items, so it
+        ' always matches ListBox1.
         If ListBox1.Items.Count > 0 Then
             ListBox1.SelectedIndex = 0
             FileNumbers = ListBox1.Items.Count

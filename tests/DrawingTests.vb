@@ -218,6 +218,23 @@ Public Class DrawingTests
         Assert.True(Color.FromArgb(Pixel(f, 150, 125)).GetBrightness() > 0.9)
         Assert.Equal(black, Pixel(f, 250, 125))
         Assert.Equal(black, Pixel(f, 150, 200))
+
+        ' A picture added to the category is reached by Next.
+        Dim data = Path.Combine(Ui.StartupPath, "Worldaround", "myworld.dat")
+        Dim kept = File.ReadAllBytes(data)
+        Try
+            Ui.Answer(Of Evtelor.AddPictures)(Sub() f.mAddPic.PerformClick(), Sub(d)
+                                                                                 Ui.Picking(Path.Combine(Ui.StartupPath, "Pictures", "ball.jpg"), AddressOf d.ButtonPic.PerformClick)
+                                                                                 d.TextBox2.Text = "bee"
+                                                                                 d.ButtonOK.PerformClick()
+                                                                             End Sub)
+            Ui.Raise(f, "NxtBTN_Click")
+            Ui.Raise(f, "NxtBTN_Click")
+            Assert.Equal("bee", f.Button1.Text)
+        Finally
+            File.WriteAllBytes(data, kept)
+            File.Delete(Path.Combine(Ui.StartupPath, "Worldaround", "bee.jpg"))
+        End Try
         f.Close()
     End Sub
 
