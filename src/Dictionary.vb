@@ -34,6 +34,8 @@ Public Class Dictionary
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
         Dim FullPicname, Picname, name As String
         Dim indx As String
+        ' Clearing the list for an add or a delete leaves no word selected.
+        If ListBox1.SelectedIndex < 0 Then Exit Sub
         Picname = CType(XML_data.Picture(ListBox1.SelectedIndex), String)
         ' Only the file name part of the stored path is kept, so pictures always load from System
         ' Files. For example, "C:\pics\cat.jpg" becomes "cat.jpg". With no backslash, LastIndexOf
