@@ -4,7 +4,6 @@ Partial Public Class MyActivities
     Inherits System.Windows.Forms.Form
 
     Private Sub ToolStripMenuItem151_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem151.Click
-        Dim myagent As New MyAgentFunctions
         Dim newAgentFile As String
         Dim n As Integer
 
@@ -20,10 +19,13 @@ Partial Public Class MyActivities
             ' "Genie", because loadAgent adds ".acs" itself.
             mypic = mypic.Substring(0, mypic.Length - 4)
             Try
-                ' Loads and then unloads the character, so the check leaves nothing in the
-                ' controller's Characters collection.
-                myagent.loadAgent(mypic)
-                myagent.UnloadAgent(mypic)
+                ' Loads the chosen file and then unloads it, on a controller of its own, so a file
+                ' that is no character throws here and nothing is copied.
+                With New AgentObjects.Agent
+                    .Connected = True
+                    .Characters.Load(mypic, newAgent)
+                    .Characters.Unload(mypic)
+                End With
 
             Catch ex As Exception
                 MessageBox.Show("Invalid agent/ not setup properly/not able to support all fucntions", "Add Agents")

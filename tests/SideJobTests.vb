@@ -151,4 +151,21 @@ Public Class SideJobTests
         Assert.Equal("Play Music - On", words.mPlay.Text)
         words.Close()
     End Sub
+
+    <Fact>
+    Public Sub AddAgentsChecksTheChosenCharacterAndCopiesIt()
+        Dim chosen = Path.Combine(Path.GetTempPath(), "Clippy.acs")
+        File.Copy(Path.Combine(Ui.StartupPath, "MSAgents", "Genie.acs"), chosen, True)
+        Dim copied = Path.Combine(Ui.StartupPath, "MSAgents", "Clippy.acs")
+        Dim main As Evtelor.MyActivities = Nothing
+        Ui.Output(Sub() main = Ui.Open(Of Evtelor.MyActivities)())
+        Try
+            Assert.Empty(Ui.Messages(Sub() Ui.Answer(Of Evtelor.AddAgents)(Sub() main.ToolStripMenuItem151.PerformClick(), Sub(d) PickSound(d, chosen))))
+            Assert.True(File.Exists(copied))
+        Finally
+            main.Close()
+            File.Delete(copied)
+            File.Delete(chosen)
+        End Try
+    End Sub
 End Class
