@@ -82,7 +82,7 @@ Public MustInherit Class AgentActivity
     End Sub
 
     Private Sub AxMMControl1_Done(ByVal sender As System.Object, ByVal e As AxMCI.DmciEvents_DoneEvent) Handles AxMMControl1.Done
-        If e.notifyCode = 1 Then mPlay.Text = "Play Music - On"
+        If e.notifyCode = 1 Then mPlay.Text = "Play Music - On" : AxMMControl1.Command = "Close"
     End Sub
 
     Private Sub HelpToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripMenuItem.Click

@@ -220,6 +220,7 @@ MP_Skip:
         ' Resetting the text makes the next click pick a file again instead of stopping.
         If e.notifyCode = 1 Then
             mPlay.Text = "Play Music - On"
+            AxMMControl1.Command = "Close"
         End If
     End Sub
 

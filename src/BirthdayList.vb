@@ -161,6 +161,7 @@ Public Class BirthdayList
         ' sends stop and Close.
         If e.notifyCode = 1 Then
             mPlay.Text = "Play Music - On"
+            AxMMControl1.Command = "Close"
         End If
     End Sub
 

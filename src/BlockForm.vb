@@ -1425,6 +1425,7 @@ Public Class BlockForm
         ' to "On", and the next click asks for a new file.
         If e.notifyCode = 1 Then
             mPlay.Text = "Play Music - On"
+            AxMMControl1.Command = "Close"
         End If
     End Sub
 

@@ -156,6 +156,7 @@ Partial Public Class CalcAge
         If e.notifyCode = 1 Then
             ' Resetting the text makes the next click open a file instead of trying to stop.
             mPlay.Text = "Play Music - On"
+            AxMMControl1.Command = "Close"
         End If
     End Sub
 

@@ -108,6 +108,7 @@ Public Class Calendar
         ' the next click asks for a file again.
         If e.notifyCode = 1 Then
             mPlay.Text = "Play Music - On"
+            AxMMControl1.Command = "Close"
         End If
     End Sub
 

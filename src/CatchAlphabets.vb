@@ -368,6 +368,7 @@ Public Class CatchAlphabets
         ' track ends.
         If e.notifyCode = 1 Then
             mPlay.Text() = "Play Music - On"
+            AxMMControl1.Command = "Close"
         End If
     End Sub
 

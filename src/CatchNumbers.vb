@@ -405,6 +405,7 @@ Public Class CatchNumbers
         If e.notifyCode = 1 Then
             'Stop the music
             mPlay.Text = "Play Music - On"
+            AxMMControl1.Command = "Close"
         End If
 
     End Sub

@@ -214,6 +214,7 @@ Public Class Clock
         ' offering play.
         If e.notifyCode = 1 Then
             mPlay.Text = "Play Music - On"
+            AxMMControl1.Command = "Close"
         End If
     End Sub
 

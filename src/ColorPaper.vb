@@ -513,6 +513,7 @@ Public Class ColorPaper
         ' Only notifyCode 1 resets the menu text; other codes leave it as it is.
         If e.notifyCode = 1 Then
             mPlay.Text = "Play Music - On"
+            AxMMControl1.Command = "Close"
         End If
 
     End Sub

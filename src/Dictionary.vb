@@ -206,6 +206,7 @@ Public Class Dictionary
         ' opens a file instead of stopping.
         If e.notifyCode = 1 Then
             mPlay.Text = "Play Music - On"
+            AxMMControl1.Command = "Close"
         End If
     End Sub
 

@@ -122,7 +122,7 @@ Public Class EnergySources
     Private Sub AxMMControl1_Done(ByVal sender As Object, ByVal e As AxMCI.DmciEvents_DoneEvent) Handles AxMMControl1.Done
         ' Notify code 1 resets the menu text when playback finishes. The next click then opens a
         ' file instead of stopping.
-        If e.notifyCode = 1 Then mPlay.Text = "Play Music - On"
+        If e.notifyCode = 1 Then mPlay.Text = "Play Music - On" : AxMMControl1.Command = "Close"
     End Sub
 #End Region
 

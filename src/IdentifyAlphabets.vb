@@ -257,6 +257,7 @@ Public Class IdentifyAlphabets
         ' sending stop.
         If (e.notifyCode = 1) Then
             Me.mPlay.Text = "Play Music - On"
+            AxMMControl1.Command = "Close"
         End If
     End Sub
 

@@ -193,6 +193,7 @@ Public Class IdentifyNumbers
         ' so the next click asks for a file again.
         If e.notifyCode = 1 Then
             mPlay.Text = "Play Music - On"
+            AxMMControl1.Command = "Close"
         End If
     End Sub
 

@@ -385,6 +385,7 @@ Public Class LearnAlphabets
         ' the next click asks for a new file instead of trying to stop.
         If (e.notifyCode = 1) Then
             MusicToolStripMenuItem.Text = "Play Music - On"
+            AxMMControl1.Command = "Close"
         End If
     End Sub
     ''' <summary>

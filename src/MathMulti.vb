@@ -551,6 +551,7 @@ Public Class MathMulti
         ' asks for a new file instead of trying to stop.
         If e.notifyCode = 1 Then
             mPlay.Text = "Play Music - On"
+            AxMMControl1.Command = "Close"
         End If
     End Sub
 

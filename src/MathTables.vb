@@ -200,6 +200,7 @@ Public Class MathTables
         ' stop playback that has ended.
         If e.notifyCode = 1 Then
             mPlay.Text = "Play Music - On"
+            AxMMControl1.Command = "Close"
 
         End If
 

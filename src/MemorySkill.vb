@@ -466,6 +466,7 @@ Public Class MemorySkill
         ' again.
         If (e.notifyCode = 1) Then 'SUCCESSFUL
             mPlay.Text = "Play Music - On" ' RESET THE BTN
+            AxMMControl1.Command = "Close"
         End If
     End Sub
     Private Sub Init()

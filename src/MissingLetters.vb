@@ -380,6 +380,7 @@ Public Class MissingLetters
         ' stopping.
         If e.notifyCode = 1 Then
             mPlay.Text = "Play Music - On"
+            AxMMControl1.Command = "Close"
         End If
     End Sub
     ''' <summary>

@@ -325,6 +325,7 @@ Public Class MissingNumbers
         ' stopping.
         If e.notifyCode = 1 Then
             mPlay.Text = "Play Music - On"
+            AxMMControl1.Command = "Close"
         End If
     End Sub
 

@@ -188,6 +188,7 @@ Public Class MyAddressBook
         ' Only notify code 1 resets the text; other codes leave the state as playing.
         If e.notifyCode = 1 Then
             mPlay.Text = "Play Music - On"
+            AxMMControl1.Command = "Close"
         End If
     End Sub
 

@@ -124,6 +124,7 @@ Public Class Myinternet
         ' state when a song ends.
         If e.notifyCode = 1 Then
             mPlay.Text = "Play Music - On"
+            AxMMControl1.Command = "Close"
         End If
     End Sub
 

@@ -302,6 +302,7 @@ Public Class Myword
         ' then starts a new play instead of sending stop.
         If e.notifyCode = 1 Then
             mPlay.Text = "Play Music - On"
+            AxMMControl1.Command = "Close"
         End If
 
     End Sub

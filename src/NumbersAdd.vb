@@ -247,6 +247,7 @@ Public Class NumbersAdd
         ' the menu offers play again.
         If e.notifyCode = 1 Then
             mPlay.Text = "Play Music - On"
+            AxMMControl1.Command = "Close"
         End If
     End Sub
 

@@ -315,6 +315,7 @@ Public Class NumbersSub
         ' sending stop.
         If e.notifyCode = 1 Then
             mPlay.Text = "Play Music - On"
+            AxMMControl1.Command = "Close"
         End If
     End Sub
 

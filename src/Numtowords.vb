@@ -96,6 +96,7 @@ Public Class Numtowords
         ' Only the caption is reset here, which lets the next click take the play path.
         If e.notifyCode = 1 Then        'When the file is played completely, turn off the player 
             mPlay.Text = "Play Music - On"
+            AxMMControl1.Command = "Close"
         End If
     End Sub
 

@@ -673,6 +673,7 @@ Public Class PaintBook
         ' offers to play again.
         If e.notifyCode = 1 Then
             mPlay.Text = "Play Music - On"
+            AxMMControl1.Command = "Close"
         End If
     End Sub
 

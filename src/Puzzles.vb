@@ -412,6 +412,7 @@ Partial Public Class Puzzles
         ' Notify code 1 marks a successful completion, which resets the menu to On.
         If e.notifyCode = 1 Then
             mPlay.Text = "Play Music - On"
+            AxMMControl1.Command = "Close"
         End If
     End Sub
 

@@ -105,6 +105,7 @@ Public Class SaveWater
         ' file instead of stopping.
         If e.notifyCode = 1 Then
             mPlay.Text = "Play Music - On"
+            AxMMControl1.Command = "Close"
         End If
     End Sub
 

@@ -337,6 +337,7 @@ Public Class ScrambleNumbers
             ' Restoring the caption makes the next click open a new file rather than send stop and
             ' close.
             mPlay.Text = "Play Music - On"
+            AxMMControl1.Command = "Close"
         End If
 
     End Sub

@@ -367,6 +367,7 @@ Public Class Spellwords
         ' itself, the menu offers to play again.
         If e.notifyCode = 1 Then
             mPlay.Text = "Play Music - On"
+            AxMMControl1.Command = "Close"
         End If
     End Sub
 

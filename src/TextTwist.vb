@@ -665,6 +665,7 @@ Private Sub CursorsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal 
         ' resets so the next click picks a new file.
         If e.notifyCode = 1 Then
             mPlay.Text = "Play Music - On"
+            AxMMControl1.Command = "Close"
         End If
     End Sub
 

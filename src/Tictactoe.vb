@@ -365,6 +365,7 @@ Public Class tictactoe
         'check if player click close then close player
         If e.notifyCode = 1 Then
             mPlay.Text = "Play Music - On"
+            AxMMControl1.Command = "Close"
         End If
 
     End Sub

@@ -155,6 +155,7 @@ Public Class VisualDictionary
         ' next click starts a new file.
         If e.notifyCode = 1 Then
             mPlay.Text = "Play Music - On"
+            AxMMControl1.Command = "Close"
         End If
     End Sub
     Private Sub Init()

@@ -112,6 +112,7 @@ Public Class WasteManagement
         ' code 1.
         If e.notifyCode = 1 Then
             mPlay.Text = "Play Music - On"
+            AxMMControl1.Command = "Close"
         End If
     End Sub
 

@@ -934,6 +934,7 @@ Public Class WorldAround
 
         If e.notifyCode = 1 Then
             mPlay.Text = "Play Music - On"
+            AxMMControl1.Command = "Close"
         End If
     End Sub
     Private Sub Init()

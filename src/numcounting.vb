@@ -348,6 +348,7 @@ Public Class numcounting
         ' Resets the menu text so the next click opens a file instead of stopping.
         If e.notifyCode = 1 Then
             mPlay.Text = "Play Music - On"
+            AxMMControl1.Command = "Close"
         End If
 
     End Sub

@@ -393,6 +393,7 @@ Public Class photoalbum
         ' Notify code 1 resets the label so the next click starts music again.
         If e.notifyCode = 1 Then
             mPlay.Text = "Play Music - On"
+            AxMMControl1.Command = "Close"
         End If
     End Sub
 

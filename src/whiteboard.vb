@@ -339,6 +339,7 @@ Public Class whiteboard
         'To indicate when a sound has stopped playing
         If e.notifyCode = 1 Then
             mPlay.Text = "Play Music - On"
+            AxMMControl1.Command = "Close"
         End If
     End Sub
     ''' <summary>

@@ -66,14 +66,18 @@ Public Class SideJobTests
         Assert.Contains("MCI stop: " & song, said)
         Assert.Contains("MCI close: " & song, said)
         Assert.Equal("Play Music - On", paper.mPlay.Text)
-        ' A song that ends by itself turns the toggle back to On.
+        ' A song that ends by itself turns the toggle back to On, and closes the device so that
+        ' the next Open loads another file.
         Dim cat = Path.Combine(Ui.StartupPath, "Sounds", "Animals", "Cat.mp3")
-        Ui.Answer(Of Evtelor.GetSoundFiles)(Sub() paper.ToolStripButton1.PerformClick(), Sub(d) PickSound(d, cat))
         Dim until = DateTime.Now.AddSeconds(2)
-        While paper.mPlay.Text <> "Play Music - On" AndAlso DateTime.Now < until
-            Application.DoEvents()
-        End While
+        said = Ui.Output(Sub()
+                             Ui.Answer(Of Evtelor.GetSoundFiles)(Sub() paper.ToolStripButton1.PerformClick(), Sub(d) PickSound(d, cat))
+                             While paper.mPlay.Text <> "Play Music - On" AndAlso DateTime.Now < until
+                                 Application.DoEvents()
+                             End While
+                         End Sub)
         Assert.Equal("Play Music - On", paper.mPlay.Text)
+        Assert.Contains("MCI close: " & cat, said)
 
         said = Ui.Output(Sub() Ui.Answer(Of Evtelor.MoveAgent)(Sub() paper.mMoveagent.PerformClick(),
                                                               Sub(d)
