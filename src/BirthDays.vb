@@ -148,7 +148,7 @@ SKIP:
         ' Blocks for five seconds before the character is unloaded.
         System.Threading.Thread.Sleep(5000)
         CtlAgent.UnloadAgent(TempMSagent)
-        Me.Cursor.Dispose()
+        If Me.Cursor IsNot Cursors.Default Then Me.Cursor.Dispose()
         Me.Close()
     End Sub
 

@@ -96,7 +96,7 @@ Public Class BirthdayList
         ' been queued.
         Threading.Thread.Sleep(5000)
         CtlAgent.UnloadAgent(TempMSagent)
-        Cursor.Dispose()
+        If Cursor IsNot Cursors.Default Then Cursor.Dispose()
         Me.Close()
     End Sub
 

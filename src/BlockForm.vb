@@ -905,7 +905,7 @@ Public Class BlockForm
         ' This blocks the UI thread for five seconds while the helper speaks.
         System.Threading.Thread.Sleep(5000)
         CtlAgent.UnloadAgent(TempMSagent)
-        Me.Cursor.Dispose()
+        If Me.Cursor IsNot Cursors.Default Then Me.Cursor.Dispose()
 
         Me.Close()
     End Sub

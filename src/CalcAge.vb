@@ -18,7 +18,7 @@ Partial Public Class CalcAge
         ' This blocks the UI thread for five seconds before the character is unloaded.
         System.Threading.Thread.Sleep(5000)
         CtlAgent.UnloadAgent(TempMSagent)
-        Me.Cursor.Dispose()
+        If Me.Cursor IsNot Cursors.Default Then Me.Cursor.Dispose()
         Close()
 
     End Sub

@@ -54,7 +54,7 @@ Public Class Calendar
         CtlAgent.speakAgent("Bye Bye come back soon")
         System.Threading.Thread.Sleep(5000)
         CtlAgent.UnloadAgent(TempMSagent)
-        Cursor.Dispose()
+        If Cursor IsNot Cursors.Default Then Cursor.Dispose()
         Me.Close()
     End Sub
 

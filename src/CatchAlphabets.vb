@@ -40,7 +40,7 @@ Public Class CatchAlphabets
 
         Timer1.Enabled = False
         Timer2.Enabled = False
-        Cursor.Dispose()
+        If Cursor IsNot Cursors.Default Then Cursor.Dispose()
         Me.Close()
     End Sub
 

@@ -45,7 +45,7 @@ Public Class CatchNumbers
         Timer2.Enabled = False
 
         'Dispose the cursor to avoid memory leak
-        Me.Cursor.Dispose()
+        If Me.Cursor IsNot Cursors.Default Then Me.Cursor.Dispose()
         Me.Close()
     End Sub
     Private Sub CatchNumbers_Load(sender As Object, e As System.EventArgs) Handles Me.Load

@@ -52,7 +52,7 @@ Public Class ColorAlphabets
         ' Must come after the pause and must use TempMSagent. After a character change in
         ' GetNewAgent, this is the name of the new character, not the one loaded at start.
         CtlAgent.UnloadAgent(TempMSagent)
-        Me.Cursor.Dispose()
+        If Me.Cursor IsNot Cursors.Default Then Me.Cursor.Dispose()
         Me.Close()
     End Sub
     ''' <summary>

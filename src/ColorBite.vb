@@ -244,7 +244,7 @@ Public Class ColorBite
         CtlAgent.speakAgent("Bye Bye come back soon")
         Threading.Thread.Sleep(5000)
         CtlAgent.UnloadAgent(TempMSagent)
-        Me.Cursor.Dispose()
+        If Me.Cursor IsNot Cursors.Default Then Me.Cursor.Dispose()
         Me.Close()
     End Sub
 

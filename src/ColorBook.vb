@@ -68,7 +68,7 @@ Public Class ColorBook
         CtlAgent.speakAgent("Bye Bye come back soon")
         Threading.Thread.Sleep(5000)
         CtlAgent.UnloadAgent(TempMSagent)
-        Me.Cursor.Dispose()
+        If Me.Cursor IsNot Cursors.Default Then Me.Cursor.Dispose()
         Me.Close()
     End Sub
 
@@ -183,7 +183,7 @@ Public Class ColorBook
             CtlAgent.speakAgent("Bye Bye come back soon")
             Threading.Thread.Sleep(5000)
             CtlAgent.UnloadAgent(TempMSagent)
-            Me.Cursor.Dispose()
+            If Me.Cursor IsNot Cursors.Default Then Me.Cursor.Dispose()
             Me.Close()
         End If
 

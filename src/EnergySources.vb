@@ -11,7 +11,7 @@ Public Class EnergySources
         Threading.Thread.Sleep(5000)
 
         CtlAgent.UnloadAgent(TempMSagent)
-        Me.Cursor.Dispose()
+        If Me.Cursor IsNot Cursors.Default Then Me.Cursor.Dispose()
         Me.Close()
     End Sub
     ''' <summary>

@@ -14,7 +14,7 @@ Public Class IdentifyNumbers
         ' Waits so the goodbye is heard before the agent is unloaded.
         Threading.Thread.Sleep(5000)
         CtlAgent.UnloadAgent(TempMSagent)
-        Cursor.Dispose()
+        If Cursor IsNot Cursors.Default Then Cursor.Dispose()
         Me.Close()
     End Sub
 

@@ -19,7 +19,7 @@ Public Class LearnAlphabets
         System.Threading.Thread.Sleep(5000)
         ' TempMSagent names the character loaded last, either from the cookie or from GetNewAgent.
         CtlAgent.UnloadAgent(TempMSagent)
-        Me.Cursor.Dispose()
+        If Me.Cursor IsNot Cursors.Default Then Me.Cursor.Dispose()
         Me.Close()
     End Sub
     'Show text in opening on form Load event

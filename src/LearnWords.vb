@@ -462,7 +462,7 @@ Public Class LearnWords
         CtlAgent.speakAgent("Bye Bye come back soon")
         System.Threading.Thread.Sleep(5000)
         CtlAgent.UnloadAgent(TempMSagent)
-        Me.Cursor.Dispose()
+        If Me.Cursor IsNot Cursors.Default Then Me.Cursor.Dispose()
         Me.Close()
     End Sub
 

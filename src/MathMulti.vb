@@ -481,7 +481,7 @@ Public Class MathMulti
         CtlAgent.speakAgent("Bye Bye come back soon")
         Thread.Sleep(5000)
         CtlAgent.UnloadAgent(TempMSagent)
-        Me.Cursor.Dispose()
+        If Me.Cursor IsNot Cursors.Default Then Me.Cursor.Dispose()
         Me.Close()
     End Sub
 

@@ -381,7 +381,7 @@ Public Class MemorySkill
         ' Waits 5 s so the farewell can play before the character is unloaded.
         Threading.Thread.Sleep(5000)
         CtlAgent.UnloadAgent(TempMSagent)
-        Me.Cursor.Dispose()
+        If Me.Cursor IsNot Cursors.Default Then Me.Cursor.Dispose()
         Me.Close()
     End Sub
 

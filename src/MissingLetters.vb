@@ -25,7 +25,7 @@ Public Class MissingLetters
         ' This blocks the UI thread for five seconds before the agent is unloaded.
         Threading.Thread.Sleep(5000)
         CtlAgent.UnloadAgent(TempMSagent)
-        Me.Cursor.Dispose()
+        If Me.Cursor IsNot Cursors.Default Then Me.Cursor.Dispose()
         Me.Close()
     End Sub
     Private Sub MissingLetters_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

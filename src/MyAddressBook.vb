@@ -136,7 +136,7 @@ Public Class MyAddressBook
         ' unload agent
         Call CtlAgent.UnloadAgent(TempMSagent)
         ' dispose the cursor and close the form.
-        Me.Cursor.Dispose()
+        If Me.Cursor IsNot Cursors.Default Then Me.Cursor.Dispose()
         Me.Close()
     End Sub
 

@@ -149,7 +149,7 @@ Public Class MyAudioList
         Threading.Thread.Sleep(5000)
         ' Unloaded only after the farewell and the wait, so the goodbye can play.
         CtlAgent.UnloadAgent(TempMSagent)
-        Me.Cursor.Dispose()
+        If Me.Cursor IsNot Cursors.Default Then Me.Cursor.Dispose()
         Me.Close()
     End Sub
 

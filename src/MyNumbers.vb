@@ -17,7 +17,7 @@ Public Class MyNumbers
         CtlAgent.speakAgent("Bye Bye come back soon")
         System.Threading.Thread.Sleep(5000)
         CtlAgent.UnloadAgent(TempMSagent)
-        Cursor.Dispose()
+        If Cursor IsNot Cursors.Default Then Cursor.Dispose()
         Me.Close()
     End Sub
     Private Sub MyNumbers_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -27,7 +27,7 @@ Public Class Myinternet
         ' The helper is unloaded only after a 5-second pause on the UI thread.
         Threading.Thread.Sleep(5000)
         CtlAgent.UnloadAgent(TempMSagent)
-        Me.Cursor.Dispose()
+        If Me.Cursor IsNot Cursors.Default Then Me.Cursor.Dispose()
         Me.Close()
     End Sub
     Private Sub MSpeechChar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MSpeechChar.Click

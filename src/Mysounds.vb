@@ -90,7 +90,7 @@ Public Class Mysounds
         ' sound or the user's music.
         AxMMControl1.Command = "close"
 
-        Me.Cursor.Dispose()
+        If Me.Cursor IsNot Cursors.Default Then Me.Cursor.Dispose()
 
         Me.Close()
 

@@ -266,7 +266,7 @@ Public Class Myword
         System.Threading.Thread.Sleep(5000)
         ' terminate
         CtlAgent.UnloadAgent(TempMSagent) 'unload Agent
-        Me.Cursor.Dispose()
+        If Me.Cursor IsNot Cursors.Default Then Me.Cursor.Dispose()
 
         Me.Close()
     End Sub

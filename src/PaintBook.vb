@@ -58,7 +58,7 @@ Public Class PaintBook
         ' for the goodbye to play before the character is unloaded.
         Threading.Thread.Sleep(5000)
         CtlAgent.UnloadAgent(TempMSagent)
-        Cursor.Dispose()
+        If Cursor IsNot Cursors.Default Then Cursor.Dispose()
         Me.Close()
     End Sub
 
@@ -192,7 +192,7 @@ Public Class PaintBook
             CtlAgent.speakAgent("Bye Bye come back soon")
             Threading.Thread.Sleep(5000)
             CtlAgent.UnloadAgent(TempMSagent)
-            Cursor.Dispose()
+            If Cursor IsNot Cursors.Default Then Cursor.Dispose()
             Me.Close()
         End If
     End Sub

@@ -132,7 +132,7 @@ Public Class Rhymes
         CtlAgent.speakAgent("Bye Bye come back soon")
         System.Threading.Thread.Sleep(5000)
         CtlAgent.UnloadAgent(TempMSagent)
-        Me.Cursor.Dispose()
+        If Me.Cursor IsNot Cursors.Default Then Me.Cursor.Dispose()
         Me.Close()
     End Sub
     '*********************************     Agent code to modify agent just copy

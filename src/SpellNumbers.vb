@@ -136,7 +136,7 @@ Public Class SpellNumbers
         ' The wait lets the goodbye play before the agent is unloaded.
         Threading.Thread.Sleep(5000)
         CtlAgent.UnloadAgent(TempMSagent)
-        Me.Cursor.Dispose()
+        If Me.Cursor IsNot Cursors.Default Then Me.Cursor.Dispose()
         Me.Close()
     End Sub
 

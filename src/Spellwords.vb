@@ -16,7 +16,7 @@ Public Class Spellwords
         ' The pause gives the wave and the farewell time to play before the character is unloaded.
         Threading.Thread.Sleep(5000)
         CtlAgent.UnloadAgent(TempMSagent)
-        Cursor.Dispose()
+        If Cursor IsNot Cursors.Default Then Cursor.Dispose()
         Me.Close()
     End Sub
 
@@ -154,7 +154,7 @@ Public Class Spellwords
             CtlAgent.speakAgent("Bye Bye come back soon")
             Threading.Thread.Sleep(5000)
             CtlAgent.UnloadAgent(TempMSagent)
-            Cursor.Dispose()
+            If Cursor IsNot Cursors.Default Then Cursor.Dispose()
             Me.Close()
         End If
         ' Puts focus back on BTNPicno so its KeyPress handler keeps getting the typed letters.

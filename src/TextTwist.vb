@@ -21,7 +21,7 @@ Public Class TextTwist
         System.Threading.Thread.Sleep(5000)
         ' The agent is unloaded by the same name it was loaded with.
         CtlAgent.UnloadAgent(TempMSagent)
-        Me.Cursor.Dispose()
+        If Me.Cursor IsNot Cursors.Default Then Me.Cursor.Dispose()
         Me.Close()
     End Sub
 

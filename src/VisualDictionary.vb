@@ -101,7 +101,7 @@ Public Class VisualDictionary
         CtlAgent.speakAgent("Bye Bye come back soon")
         System.Threading.Thread.Sleep(5000)
         CtlAgent.UnloadAgent(TempMSagent)
-        Me.Cursor.Dispose()
+        If Me.Cursor IsNot Cursors.Default Then Me.Cursor.Dispose()
         Me.Close()
     End Sub
 

@@ -301,7 +301,7 @@ Public Class WorldAround
         System.Threading.Thread.Sleep(5000)
 
         CtlAgent.UnloadAgent(TempMSagent)
-        Me.Cursor.Dispose()
+        If Me.Cursor IsNot Cursors.Default Then Me.Cursor.Dispose()
 
         Me.Close()
 

@@ -339,7 +339,7 @@ Public Class photoalbum
         ' The wait lets the farewell speech finish before the agent is unloaded.
         Thread.Sleep(5000)
         CtlAgent.UnloadAgent(TempMSagent)
-        Me.Cursor.Dispose()
+        If Me.Cursor IsNot Cursors.Default Then Me.Cursor.Dispose()
         Me.Close()
     End Sub
 
