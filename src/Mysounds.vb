@@ -31,6 +31,11 @@ Public Class Mysounds
     ''' leave the previous picture and sound in place.
     ''' </summary>
     Dim NumberofSounds As Integer
+    ''' <summary>
+    ''' The shown picture's sound, as GetNextSound set it, for the sound button after music has
+    ''' replaced the control's file name.
+    ''' </summary>
+    Dim PicSound As String
 
 
     Private Sub worldaround_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -342,6 +347,7 @@ Public Class Mysounds
                     Button1.Text = "Train"
             End Select
         End If
+        PicSound = AxMMControl1.FileName
 
     End Sub
 
@@ -349,10 +355,10 @@ Public Class Mysounds
 
         ' Setting FileName does not reload an open device. Closing and reopening is what makes the
         ' file chosen in GetNextSound take effect, and Play then starts from the beginning.
-        ' GetNextSound sets the shown picture's sound again, after music has replaced it.
+        ' The shown picture's sound is set again, after music has replaced it.
         AxMMControl1.Command = "stop"
         AxMMControl1.Command = "close"
-        GetNextSound()
+        AxMMControl1.FileName = PicSound
         AxMMControl1.Command = "open"
         AxMMControl1.Command = "Play"
     End Sub
@@ -363,7 +369,7 @@ Public Class Mysounds
     Private Sub MainPic_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MainPic.Click
         AxMMControl1.Command = "stop"
         AxMMControl1.Command = "close"
-        GetNextSound()
+        AxMMControl1.FileName = PicSound
         AxMMControl1.Command = "open"
         AxMMControl1.Command = "Play"
     End Sub

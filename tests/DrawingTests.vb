@@ -341,6 +341,7 @@ Public Class DrawingTests
         Next
         Assert.Equal(names.Length, Ui.Messages(Sub() Ui.Raise(f, "NxtBTN_Click")).Count)
         Assert.Equal(names.Length, Ui.Messages(Sub() Ui.Raise(f, "PrvBTN_Click")).Count)
+        File.Delete(notPhoto)
 
         ' The toolbar music button follows the menu's caption.
         f.mPlay.Text = "Play Music - Off"
