@@ -418,12 +418,12 @@ Partial Public Class frmCalculator
                     ' Val reads the &H prefix as hexadecimal, so "FF" gives 255. The &O prefix
                     ' means octal, so "17" gives 15. Val returns 0 for text it cannot read instead
                     ' of throwing.
-                    dCurrNum = Val("&H" & OutputWindow.Text)
+                    dCurrNum = Val("&H" & OutputWindow.Text & "&")
                 Case 3
                     ' Decimal text is converted implicitly, which throws on non-numeric text.
                     dCurrNum = OutputWindow.Text
                 Case 4
-                    dCurrNum = Val("&O" & OutputWindow.Text)
+                    dCurrNum = Val("&O" & OutputWindow.Text & "&")
                 Case 5
                     dCurrNum = GetBinDecNum(OutputWindow.Text)
             End Select
@@ -468,11 +468,11 @@ Partial Public Class frmCalculator
                 Case 1
                     dNumber = GetRomanDecNum(OutputWindow.Text)
                 Case 2
-                    dNumber = Val("&H" & OutputWindow.Text)
+                    dNumber = Val("&H" & OutputWindow.Text & "&")
                 Case 3
                     dNumber = OutputWindow.Text
                 Case 4
-                    dNumber = Val("&O" & OutputWindow.Text)
+                    dNumber = Val("&O" & OutputWindow.Text & "&")
                 Case 5
                     dNumber = GetBinDecNum(OutputWindow.Text)
             End Select
@@ -690,11 +690,11 @@ Partial Public Class frmCalculator
                     Case 1
                         dSecondNum = GetRomanDecNum(OutputWindow.Text)
                     Case 2
-                        dSecondNum = Val("&H" & OutputWindow.Text)
+                        dSecondNum = Val("&H" & OutputWindow.Text & "&")
                     Case 3
                         dSecondNum = OutputWindow.Text
                     Case 4
-                        dSecondNum = Val("&O" & OutputWindow.Text)
+                        dSecondNum = Val("&O" & OutputWindow.Text & "&")
                     Case 5
                         dSecondNum = GetBinDecNum(OutputWindow.Text)
                 End Select
@@ -713,11 +713,11 @@ Partial Public Class frmCalculator
                     Case 1
                         dFirstNum = GetRomanDecNum(OutputWindow.Text)
                     Case 2
-                        dFirstNum = Val("&H" & OutputWindow.Text)
+                        dFirstNum = Val("&H" & OutputWindow.Text & "&")
                     Case 3
                         dFirstNum = OutputWindow.Text
                     Case 4
-                        dFirstNum = Val("&O" & OutputWindow.Text)
+                        dFirstNum = Val("&O" & OutputWindow.Text & "&")
                     Case 5
                         dFirstNum = GetBinDecNum(OutputWindow.Text)
                 End Select
@@ -733,11 +733,11 @@ Partial Public Class frmCalculator
                     Case 1
                         dSecondNum = GetRomanDecNum(OutputWindow.Text)
                     Case 2
-                        dSecondNum = Val("&H" & OutputWindow.Text)
+                        dSecondNum = Val("&H" & OutputWindow.Text & "&")
                     Case 3
                         dSecondNum = OutputWindow.Text
                     Case 4
-                        dSecondNum = Val("&O" & OutputWindow.Text)
+                        dSecondNum = Val("&O" & OutputWindow.Text & "&")
                     Case 5
                         dSecondNum = GetBinDecNum(OutputWindow.Text)
                 End Select
@@ -753,11 +753,11 @@ Partial Public Class frmCalculator
                     Case 1
                         dFirstNum = GetRomanDecNum(OutputWindow.Text)
                     Case 2
-                        dFirstNum = Val("&H" & OutputWindow.Text)
+                        dFirstNum = Val("&H" & OutputWindow.Text & "&")
                     Case 3
                         dFirstNum = OutputWindow.Text
                     Case 4
-                        dFirstNum = Val("&O" & OutputWindow.Text)
+                        dFirstNum = Val("&O" & OutputWindow.Text & "&")
                     Case 5
                         dFirstNum = GetBinDecNum(OutputWindow.Text)
                 End Select
@@ -773,11 +773,11 @@ Partial Public Class frmCalculator
                     Case 1
                         dSecondNum = GetRomanDecNum(OutputWindow.Text)
                     Case 2
-                        dSecondNum = Val("&H" & OutputWindow.Text)
+                        dSecondNum = Val("&H" & OutputWindow.Text & "&")
                     Case 3
                         dSecondNum = OutputWindow.Text
                     Case 4
-                        dSecondNum = Val("&O" & OutputWindow.Text)
+                        dSecondNum = Val("&O" & OutputWindow.Text & "&")
                     Case 5
                         dSecondNum = GetBinDecNum(OutputWindow.Text)
                 End Select
@@ -793,11 +793,11 @@ Partial Public Class frmCalculator
                     Case 1
                         dFirstNum = GetRomanDecNum(OutputWindow.Text)
                     Case 2
-                        dFirstNum = Val("&H" & OutputWindow.Text)
+                        dFirstNum = Val("&H" & OutputWindow.Text & "&")
                     Case 3
                         dFirstNum = OutputWindow.Text
                     Case 4
-                        dFirstNum = Val("&O" & OutputWindow.Text)
+                        dFirstNum = Val("&O" & OutputWindow.Text & "&")
                     Case 5
                         dFirstNum = GetBinDecNum(OutputWindow.Text)
                 End Select
@@ -813,11 +813,11 @@ Partial Public Class frmCalculator
                     Case 1
                         dSecondNum = GetRomanDecNum(OutputWindow.Text)
                     Case 2
-                        dSecondNum = Val("&H" & OutputWindow.Text)
+                        dSecondNum = Val("&H" & OutputWindow.Text & "&")
                     Case 3
                         dSecondNum = OutputWindow.Text
                     Case 4
-                        dSecondNum = Val("&O" & OutputWindow.Text)
+                        dSecondNum = Val("&O" & OutputWindow.Text & "&")
                     Case 5
                         dSecondNum = GetBinDecNum(OutputWindow.Text)
                 End Select
@@ -833,11 +833,11 @@ Partial Public Class frmCalculator
                     Case 1
                         dFirstNum = GetRomanDecNum(OutputWindow.Text)
                     Case 2
-                        dFirstNum = Val("&H" & OutputWindow.Text)
+                        dFirstNum = Val("&H" & OutputWindow.Text & "&")
                     Case 3
                         dFirstNum = OutputWindow.Text
                     Case 4
-                        dFirstNum = Val("&O" & OutputWindow.Text)
+                        dFirstNum = Val("&O" & OutputWindow.Text & "&")
                     Case 5
                         dFirstNum = GetBinDecNum(OutputWindow.Text)
                 End Select

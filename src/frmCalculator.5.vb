@@ -258,12 +258,13 @@ Partial Public Class frmCalculator
 					dSecondNum = GetRomanDecNum(OutputWindow.Text)
 				Case 2
 					' Val with the "&H" prefix reads the text as hexadecimal, so "1A" gives 26;
-					' the "&O" prefix below reads octal the same way.
-					dSecondNum = Val("&H" & OutputWindow.Text)
+					' the "&O" prefix below reads octal the same way. The "&" suffix reads it as a
+					' Long, so "FFFF" gives 65535, not the 16-bit -1.
+					dSecondNum = Val("&H" & OutputWindow.Text & "&")
 				Case 3
 					dSecondNum = CDbl(OutputWindow.Text)
 				Case 4
-					dSecondNum = Val("&O" & OutputWindow.Text)
+					dSecondNum = Val("&O" & OutputWindow.Text & "&")
 				Case 5
 					dSecondNum = GetBinDecNum(OutputWindow.Text)
 			End Select
@@ -348,11 +349,11 @@ Partial Public Class frmCalculator
 				Case 1
 					dMemoryNum = GetRomanDecNum(OutputWindow.Text)
 				Case 2
-					dMemoryNum = Val("&H" & OutputWindow.Text)
+					dMemoryNum = Val("&H" & OutputWindow.Text & "&")
 				Case 3
 					dMemoryNum = CDbl(OutputWindow.Text)
 				Case 4
-					dMemoryNum = Val("&O" & OutputWindow.Text)
+					dMemoryNum = Val("&O" & OutputWindow.Text & "&")
 				Case 5
 					dMemoryNum = GetBinDecNum(OutputWindow.Text)
 			End Select
@@ -366,11 +367,11 @@ Partial Public Class frmCalculator
 				Case 1
 					dMemoryNum = dMemoryNum + GetRomanDecNum(OutputWindow.Text)
 				Case 2
-					dMemoryNum = dMemoryNum + Val("&H" & OutputWindow.Text)
+					dMemoryNum = dMemoryNum + Val("&H" & OutputWindow.Text & "&")
 				Case 3
 					dMemoryNum = dMemoryNum + CDbl(OutputWindow.Text)
 				Case 4
-					dMemoryNum = dMemoryNum + Val("&O" & OutputWindow.Text)
+					dMemoryNum = dMemoryNum + Val("&O" & OutputWindow.Text & "&")
 				Case 5
 					dMemoryNum = dMemoryNum + GetBinDecNum(OutputWindow.Text)
 			End Select
@@ -383,11 +384,11 @@ Partial Public Class frmCalculator
 				Case 1
 					dMemoryNum = dMemoryNum - GetRomanDecNum(OutputWindow.Text)
 				Case 2
-					dMemoryNum = dMemoryNum - Val("&H" & OutputWindow.Text)
+					dMemoryNum = dMemoryNum - Val("&H" & OutputWindow.Text & "&")
 				Case 3
 					dMemoryNum = dMemoryNum - CDbl(OutputWindow.Text)
 				Case 4
-					dMemoryNum = dMemoryNum - Val("&O" & OutputWindow.Text)
+					dMemoryNum = dMemoryNum - Val("&O" & OutputWindow.Text & "&")
 				Case 5
 					dMemoryNum = dMemoryNum - GetBinDecNum(OutputWindow.Text)
 			End Select
@@ -426,15 +427,15 @@ Partial Public Class frmCalculator
 			Case 2 'From Hexadecimal
 				Select Case iNewRadix
 					Case 1 'to Roman Numerals
-						dOutput = Val("&H" & OutputWindow.Text)
+						dOutput = Val("&H" & OutputWindow.Text & "&")
 						OutputWindow.Text = GetDecRomanStr(dOutput)
 					Case 3 'to Decimal
-						OutputWindow.Text = CStr(Val("&H" & OutputWindow.Text))
+						OutputWindow.Text = CStr(Val("&H" & OutputWindow.Text & "&"))
 					Case 4 'to Octal
-						OutputWindow.Text = CStr(Val("&H" & OutputWindow.Text))
+						OutputWindow.Text = CStr(Val("&H" & OutputWindow.Text & "&"))
 						OutputWindow.Text = GetDecOctStr(CDbl(OutputWindow.Text))
 					Case 5 'to Binary
-						OutputWindow.Text = CStr(Val("&H" & OutputWindow.Text)) 'Val for base 16 getting this string to the decimal equivalent
+						OutputWindow.Text = CStr(Val("&H" & OutputWindow.Text & "&")) 'Val for base 16 getting this string to the decimal equivalent
 						OutputWindow.Text = GetDecBinStr(CDbl(OutputWindow.Text)) 'GetDecStr values returns the decimal number as string in the proper radix
 				End Select
 			Case 3 'From Decimal
@@ -451,15 +452,15 @@ Partial Public Class frmCalculator
 			Case 4 'From Octal
 				Select Case iNewRadix
 					Case 1 'to Roman Numerals
-						dOutput = Val("&O" & OutputWindow.Text) 'Val for base 8 getting this string to the decimal equivalent
+						dOutput = Val("&O" & OutputWindow.Text & "&") 'Val for base 8 getting this string to the decimal equivalent
 						OutputWindow.Text = GetDecRomanStr(dOutput)
 					Case 2 'to Hexadecimal
-						OutputWindow.Text = CStr(Val("&O" & OutputWindow.Text))
+						OutputWindow.Text = CStr(Val("&O" & OutputWindow.Text & "&"))
 						OutputWindow.Text = GetDecHexStr(CDbl(OutputWindow.Text))
 					Case 3 'to Decimal
-						OutputWindow.Text = CStr(Val("&O" & OutputWindow.Text))
+						OutputWindow.Text = CStr(Val("&O" & OutputWindow.Text & "&"))
 					Case 5 'to Binary
-						OutputWindow.Text = CStr(Val("&O" & OutputWindow.Text))
+						OutputWindow.Text = CStr(Val("&O" & OutputWindow.Text & "&"))
 						OutputWindow.Text = GetDecBinStr(CDbl(OutputWindow.Text))
 				End Select
 			Case 5 'From Binary
@@ -643,7 +644,7 @@ Partial Public Class frmCalculator
 	''' <summary>
 	''' Splits the value into thousands, hundreds, tens and ones, then appends the matching letters;
 	''' 1994 gives "M" + "CM" + "XC" + "IV". Thousands are written as repeated M with no upper
-	''' limit, so 4000 gives "MMMM".
+	''' limit, so 4000 gives "MMMM". As in GetDecHexStr, a fraction is rounded first: 9.5 gives "X".
 	''' </summary>
 	Public Function GetDecRomanStr(ByVal dDecimal As Double) As String
 		Dim iCount As Integer
@@ -688,6 +689,7 @@ Partial Public Class frmCalculator
 		sOnes(9) = "IX"
 		
 		'Split the number into its decimal places
+		dDecimal = CLng(dDecimal)
 		iThousands = CInt((dDecimal - dDecimal Mod 1000) / 1000)
 		dDecimal = dDecimal Mod 1000
 		iHundreds = CInt((dDecimal - dDecimal Mod 100) / 100)

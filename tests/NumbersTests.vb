@@ -355,6 +355,13 @@ Public Class NumbersTests
             Press(f.btnClear, f.btnV, f.btnI)
             f.rbDecimal.Checked = True
             Assert.Equal("6", f.OutputWindow.Text)
+            ' A Roman fraction is rounded, and four hex F's read as 65535, not -1.
+            f.rbRom.Checked = True
+            Press(f.btnClear, f.btnX, f.btnI, f.btnX, f.btnDivide, f.btnI, f.btnI, f.btnEquals)
+            Assert.Equal("X", f.OutputWindow.Text)
+            f.rbHex.Checked = True
+            Press(f.btnClear, f.btnF, f.btnF, f.btnF, f.btnF, f.btnPlus, f.btn1, f.btnEquals)
+            Assert.Equal("10000", f.OutputWindow.Text)
             ' About tells of the program that runs (here the test runner).
             Dim about = Assert.Single(Ui.Messages(Sub() Press(f.btnAbout)))
             Dim info As New Microsoft.VisualBasic.ApplicationServices.AssemblyInfo(Reflection.Assembly.GetEntryAssembly())
