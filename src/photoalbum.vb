@@ -148,10 +148,11 @@ Public Class photoalbum
             FileIdx = FileIdx + 1
             If FileIdx > FileNumbers - 1 Then FileIdx = 0
             Try
-                ' The previous image is disposed before the next one loads. Any failure here is
+                ' The previous image is disposed once the next one has loaded. Any failure here is
                 ' ignored so the show keeps running, and the next tick tries the following file.
-                MainPic.Image.Dispose()
-                MainPic.Image = Image.FromFile(fnames(FileIdx))
+                Dim NextPic As Image = Image.FromFile(fnames(FileIdx))
+                If MainPic.Image IsNot Nothing Then MainPic.Image.Dispose()
+                MainPic.Image = NextPic
             Catch ex As Exception
             End Try
         End If

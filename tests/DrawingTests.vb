@@ -341,6 +341,18 @@ Public Class DrawingTests
         Next
         Assert.Equal(names.Length, Ui.Messages(Sub() Ui.Raise(f, "NxtBTN_Click")).Count)
         Assert.Equal(names.Length, Ui.Messages(Sub() Ui.Raise(f, "PrvBTN_Click")).Count)
+        ' The slide show starts from an empty frame and keeps the last picture past an unreadable one.
+        Dim photoPath = Path.Combine(Path.GetTempPath(), "photo.bmp")
+        Using photo As New Bitmap(30, 20)
+            photo.Save(photoPath, Imaging.ImageFormat.Bmp)
+        End Using
+        names(0) = photoPath
+        f.MainPic.Image = Nothing
+        For i = 0 To names.Length - 1
+            Ui.Raise(f, "Timer1_Tick")
+        Next
+        Assert.Equal(New Size(30, 20), f.MainPic.Image.Size)
+        File.Delete(photoPath)
         File.Delete(notPhoto)
 
         ' The toolbar music button follows the menu's caption.
