@@ -95,7 +95,7 @@ Public Class Dictionary
         Dim dumword As String
         Try
             'Clear  the picture as well the from the folder
-            PictureBox1.Image.Dispose()
+            If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
             ' Word, Meaning and Picture are parallel lists. The same index must be removed from
             ' all three, before the list box is cleared.
             XML_data.Word.RemoveAt(ListBox1.SelectedIndex)
@@ -113,6 +113,7 @@ Public Class Dictionary
             ListBox1.Focus()
             IO.File.Delete(FullPicname)
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 

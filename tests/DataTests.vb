@@ -21,11 +21,19 @@ Public Class DataTests
         Dim boxes As New List(Of Form)
         Dim seen As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form))
         Dim timer As New Timer With {.Interval = 100}
+        Dim waited = 0
         AddHandler timer.Tick,
             Sub()
                 For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                    If Not f.Visible OrElse Not seen.Add(f) Then Continue For
+                    If Not f.Visible OrElse seen.Contains(f) Then Continue For
                     Dim kind = f.GetType()
+                    ' As in Ui.Picking, a file dialog is answered only after half a second open.
+                    If kind.Name = "DialogForm" Then
+                        waited += 1
+                        If waited < 5 Then Continue For
+                        waited = 0
+                    End If
+                    seen.Add(f)
                     If kind.Name = "MessageBoxForm" Then
                         boxes.Add(f)
                         texts.Add(CStr(kind.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
@@ -273,6 +281,8 @@ Public Class DataTests
                     dict.ListBox1.SelectedIndex = Names(dict.ListBox1).IndexOf("Umbrella")
                     Assert.Equal("It keeps the rain off", dict.TextBox2.Text)
                     Assert.NotSame(first, dict.PictureBox1.Image)
+                    ' A word whose picture is not shown is deleted as well.
+                    dict.PictureBox1.Image = Nothing
                     Ui.Raise(dict, "BtnDelete_Click")
                     Assert.DoesNotContain("Umbrella", Names(dict.ListBox1))
                     Assert.False(File.Exists(copied))
