@@ -91,22 +91,27 @@ Public Class MediaManagement
 
 
         Dim allfiles() As String
-        ' The folder is read once; each extension is matched whatever its case.
-        Dim names() As String = Directory.GetFiles(e.Node.FullPath)
-        allfiles = Array.FindAll(names, Function(f) f.ToLower().EndsWith(".jpg"))
-        objArray.AddRange(allfiles)
+        Try
+            ' The folder is read once; each extension is matched whatever its case.
+            Dim names() As String = Directory.GetFiles(e.Node.FullPath)
+            allfiles = Array.FindAll(names, Function(f) f.ToLower().EndsWith(".jpg"))
+            objArray.AddRange(allfiles)
 
-        allfiles = Array.FindAll(names, Function(f) f.ToLower().EndsWith(".bmp"))
-        objArray.AddRange(allfiles)
+            allfiles = Array.FindAll(names, Function(f) f.ToLower().EndsWith(".bmp"))
+            objArray.AddRange(allfiles)
 
-        allfiles = Array.FindAll(names, Function(f) f.ToLower().EndsWith(".png"))
-        objArray.AddRange(allfiles)
+            allfiles = Array.FindAll(names, Function(f) f.ToLower().EndsWith(".png"))
+            objArray.AddRange(allfiles)
 
-        allfiles = Array.FindAll(names, Function(f) f.ToLower().EndsWith(".tif"))
-        objArray.AddRange(allfiles)
+            allfiles = Array.FindAll(names, Function(f) f.ToLower().EndsWith(".tif"))
+            objArray.AddRange(allfiles)
 
-        allfiles = Array.FindAll(names, Function(f) f.ToLower().EndsWith(".gif"))
-        objArray.AddRange(allfiles)
+            allfiles = Array.FindAll(names, Function(f) f.ToLower().EndsWith(".gif"))
+            objArray.AddRange(allfiles)
+        Catch ex As UnauthorizedAccessException
+        Catch ex As IOException
+            ' A folder that refuses access, or a drive that is not ready, lists no files.
+        End Try
         ' Files are grouped by extension in the order searched (all jpg, then bmp, and so on), not
         ' sorted across types.
         filenames1 = CType(objArray.ToArray(GetType(String)), String())
@@ -216,16 +221,21 @@ Public Class MediaManagement
         Dim allfiles() As String
 
 
-        allfiles = Directory.GetFiles(e.Node.FullPath, "*.mp3")
-        objArray.AddRange(allfiles)
+        Try
+            allfiles = Directory.GetFiles(e.Node.FullPath, "*.mp3")
+            objArray.AddRange(allfiles)
 
-        allfiles = Directory.GetFiles(e.Node.FullPath, "*.wma")
-        objArray.AddRange(allfiles)
+            allfiles = Directory.GetFiles(e.Node.FullPath, "*.wma")
+            objArray.AddRange(allfiles)
 
-        allfiles = Directory.GetFiles(e.Node.FullPath, "*.wav")
-        objArray.AddRange(allfiles)
-        allfiles = Directory.GetFiles(e.Node.FullPath, "*.cda")
-        objArray.AddRange(allfiles)
+            allfiles = Directory.GetFiles(e.Node.FullPath, "*.wav")
+            objArray.AddRange(allfiles)
+            allfiles = Directory.GetFiles(e.Node.FullPath, "*.cda")
+            objArray.AddRange(allfiles)
+        Catch ex As UnauthorizedAccessException
+        Catch ex As IOException
+            ' As with pictures, such a folder lists no files.
+        End Try
 
 
         filenames2 = CType(objArray.ToArray(GetType(String)), String())
@@ -297,20 +307,25 @@ Public Class MediaManagement
 
         Dim allfiles() As String
 
-        allfiles = Directory.GetFiles(e.Node.FullPath, "*.wmv")
-        objArray.AddRange(allfiles)
+        Try
+            allfiles = Directory.GetFiles(e.Node.FullPath, "*.wmv")
+            objArray.AddRange(allfiles)
 
-        allfiles = Directory.GetFiles(e.Node.FullPath, "*.wm")
-        objArray.AddRange(allfiles)
+            allfiles = Directory.GetFiles(e.Node.FullPath, "*.wm")
+            objArray.AddRange(allfiles)
 
-        allfiles = Directory.GetFiles(e.Node.FullPath, "*.avi")
-        objArray.AddRange(allfiles)
-        allfiles = Directory.GetFiles(e.Node.FullPath, "*.ivf")
-        objArray.AddRange(allfiles)
-        allfiles = Directory.GetFiles(e.Node.FullPath, "*.mov")
-        objArray.AddRange(allfiles)
-        allfiles = Directory.GetFiles(e.Node.FullPath, "*.mp4")
-        objArray.AddRange(allfiles)
+            allfiles = Directory.GetFiles(e.Node.FullPath, "*.avi")
+            objArray.AddRange(allfiles)
+            allfiles = Directory.GetFiles(e.Node.FullPath, "*.ivf")
+            objArray.AddRange(allfiles)
+            allfiles = Directory.GetFiles(e.Node.FullPath, "*.mov")
+            objArray.AddRange(allfiles)
+            allfiles = Directory.GetFiles(e.Node.FullPath, "*.mp4")
+            objArray.AddRange(allfiles)
+        Catch ex As UnauthorizedAccessException
+        Catch ex As IOException
+            ' As with pictures, such a folder lists no files.
+        End Try
 
 
         filenames3 = CType(objArray.ToArray(GetType(String)), String())

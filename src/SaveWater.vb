@@ -264,12 +264,12 @@ Public Class SaveWater
         If NumVal = 4 Then
             Label1.Text = "Use of Water"
             Me.PictureBox1.Image = System.Drawing.Bitmap.FromFile(Application.StartupPath + "/Greenkids/water9.png")
-            TextBox1.Text = "We can reuse water on plants in the garden. Wastewater is greywater from kitchen sinks, dishwashers, bathroom sinks, tubs and showers,"
-            TextBox1.Text += " can be reused."
+            TextBox1.Text = "We need water to drink, to cook our food, to bathe and to wash our clothes. Plants and animals also need"
+            TextBox1.Text += " water to live."
 
             Label2.Text = "Use of Water"
             Me.PictureBox2.Image = System.Drawing.Bitmap.FromFile(Application.StartupPath + "/Greenkids/water10.png")
-            TextBox2.Text = "Rain water can be collected by various ways and can be used to plant the water. It can be used to wash the cars and other machines."
+            TextBox2.Text = "Farmers use water to grow crops in their fields. Factories use water to make many things, and flowing water makes electricity."
         End If
         If NumVal = 5 Then
             Label1.Text = "Water Pollution"

@@ -166,9 +166,11 @@ Public Class WorldTests
         Assert.Contains("Media player plays: /", played)
         Assert.EndsWith("/My Audio/Song2.wav" & Environment.NewLine, played)
 
-        ' A drive that is not ready shows no folders.
+        ' A drive that is not ready shows no folders, and choosing it lists no files.
         f.ComboBox3.SelectedIndex = f.ComboBox3.Items.Add("/media/cdrom-empty")
         Assert.Equal(0, f.TreeFiles3.Nodes(0).Nodes.Count)
+        f.TreeFiles3.SelectedNode = f.TreeFiles3.Nodes(0)
+        Assert.Equal(0, f.ListBox2.Items.Count)
         f.Close()
     End Sub
 
@@ -239,8 +241,14 @@ Public Class WorldTests
         Dim said = Ui.Output(Sub() Ui.Raise(f, "PictureBox2_Click"))
         Assert.Contains("speaks: Water Saving Tips", said)
         Assert.Contains("speaks: " & f.TextBox2.Text, said)
-        ' The pages stop at the fifth.
-        For page = 1 To 4
+        ' The fourth page tells of its own topic, not the third's texts. The pages stop at the fifth.
+        f.NextBTN.PerformClick()
+        Dim third = {f.TextBox1.Text, f.TextBox2.Text}
+        f.NextBTN.PerformClick()
+        Assert.Equal("Use of Water", f.Label1.Text)
+        Assert.DoesNotContain(f.TextBox1.Text, third)
+        Assert.DoesNotContain(f.TextBox2.Text, third)
+        For page = 1 To 2
             f.NextBTN.PerformClick()
         Next
         Assert.Equal("Water Pollution", f.Label1.Text)
