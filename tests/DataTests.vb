@@ -21,29 +21,18 @@ Public Class DataTests
         Dim boxes As New List(Of Form)
         Dim seen As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form))
         Dim timer As New Timer With {.Interval = 100}
-        Dim waited = 0
         AddHandler timer.Tick,
             Sub()
                 For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                    If Not f.Visible OrElse seen.Contains(f) Then Continue For
+                    If Not f.Visible OrElse Not seen.Add(f) Then Continue For
                     Dim kind = f.GetType()
-                    ' As in Ui.Picking, a file dialog is answered only after half a second open.
-                    If kind.Name = "DialogForm" Then
-                        waited += 1
-                        If waited < 5 Then Continue For
-                        waited = 0
-                    End If
-                    seen.Add(f)
                     If kind.Name = "MessageBoxForm" Then
                         boxes.Add(f)
                         texts.Add(CStr(kind.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
                         Dim buttons = CType(kind.GetField("buttons", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), Button())
                         f.BeginInvoke(Sub() buttons(0).PerformClick())
                     ElseIf kind.Name = "DialogForm" Then
-                        Dim dialog = kind.GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
-                        Dim dialogType = GetType(FileDialog)
-                        CType(dialogType.GetField("fileNameComboBox", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog), ComboBox).Text = Picture
-                        f.BeginInvoke(Sub() dialogType.GetMethod("OnClickOpenSaveButton", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(dialog, {f, EventArgs.Empty}))
+                        ' Ui.Picking below answers it.
                     ElseIf answer IsNot Nothing Then
                         f.BeginInvoke(Sub() answer(f))
                     End If
@@ -51,7 +40,7 @@ Public Class DataTests
             End Sub
         timer.Start()
         Try
-            action()
+            Ui.Picking(Picture, action)
         Finally
             timer.Stop()
             timer.Dispose()
